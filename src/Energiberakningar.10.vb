@@ -1,0 +1,104 @@
+Option Strict Off
+
+Option Explicit On
+
+Imports VB = Microsoft.VisualBasic
+
+Imports System.Drawing.Printing
+
+Partial Friend Class Energiberakningar
+	Inherits System.Windows.Forms.Form
+
+	''' <summary>
+	''' Page 1 prints portrait, all other pages landscape.
+	''' </summary>
+	Private Sub PrintDocument1_QueryPageSettings(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs)
+		' _Forms! Utskriftskontroll 
+		If ((SkrivutSida1)) Then 
+			' Portrait 
+			e.PageSettings.Landscape = False 
+		Else 
+			' Landscape 
+			e.PageSettings.Landscape = True 
+		End If 
+	End Sub
+
+	Private Sub Arkiv_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Arkiv.Click
+
+	End Sub
+
+	Private Sub Label3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label3.Click
+
+	End Sub
+
+	Private Sub MainMenu1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MainMenu1.ItemClicked
+
+	End Sub
+
+	''' <summary>
+	''' Show then Hide runs each form's Load once while keeping it hidden.
+	''' </summary>
+	Private Sub Energiberakningar_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+		Varmepump.Show()
+		Varmepump.Hide()
+		BorrhalFrm.Show()
+		BorrhalFrm.Hide()
+	End Sub
+
+	Private Sub EnergiVSArlbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnergiVSArlbl.Click
+
+	End Sub
+
+	Private Sub UppvStartTempTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(e.KeyChar) 
+		
+		' Enter is swallowed and moves focus to datum1.
+		If KeyAscii = 13 Then 
+			KeyAscii = 0 
+			datum1.Focus() 
+		End If 
+		
+		' A period becomes a comma, the only decimal separator accepted.
+		If KeyAscii = 46 Then 
+			KeyAscii = 44 
+		End If 
+		
+		' And binds before Or, so this rejects everything above '9', the '/' key, and everything
+		' below ',' except 0 and backspace. Minus passes here, then is dropped silently below.
+		If KeyAscii > 57 Or KeyAscii < 44 And KeyAscii <> 0 And KeyAscii <> 8 Or KeyAscii = 47 Then 
+			KeyAscii = 0 
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) 
+		End If 
+		
+		If KeyAscii = 45 Then 
+			KeyAscii = 0 
+		End If 
+		
+		If KeyAscii = 0 Then 
+			e.Handled = True 
+		End If 
+		
+		e.KeyChar = Convert.ToChar(KeyAscii) 
+	End Sub
+
+	Private Sub UppvStartTempTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+		Dim Msg1 As String = "" 
+		
+		If UppvStartTempTxt.Text = "" Then 
+			' Empty input falls back to 17. Values outside 5–22 only warn and are kept.
+			UppvStartTempTxt.Text = 17 
+		Else 
+			If CDbl(UppvStartTempTxt.Text) > 22 Or CDbl(UppvStartTempTxt.Text) < 5 Then 
+				Msg1 = "Kontrollera om angivet värde stämmer " 
+				MessageBox.Show(Msg1, "Orimligt värde?", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) 
+			End If 
+		End If 
+	End Sub
+
+	Private Sub UppvStartTempTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+		' Clearing the box keeps the previous Innetemperatur.
+		If UppvStartTempTxt.Text = "" Then Exit Sub 
+		Innetemperatur = CDbl(UppvStartTempTxt.Text) 
+		MaxeffektPrd() 
+	End Sub
+End Class

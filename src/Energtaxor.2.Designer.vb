@@ -1,0 +1,4 @@
+Partial Class Energtaxor
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,846 @@
+Option Strict Off
+Option Explicit On
+
+Imports VB = Microsoft.VisualBasic
+Imports Microsoft.VisualBasic.Compatibility
+#If Not OVERVIEWPRES Then
+Partial Friend Class Energtaxor
+    Inherits System.Windows.Forms.Form
+
+	''' <summary>
+	''' Each tariff box follows the same pattern. Enter selects all of its text, KeyPress filters
+	''' keys and moves on with Enter, and Leave writes the value into its slot in the shared cost
+	''' tables.
+	''' </summary>
+	Private Sub FastAvgiftGasTxt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FastAvgiftGasTxt.Enter
+		
+		' Home followed by Shift+End selects the whole text, so the first key typed replaces the
+		' old value instead of appending to it. SendKeys sends the keys to whichever control has
+		' focus, so the order of these two calls matters.
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FastAvgiftGasTxt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FastAvgiftGasTxt.KeyPress
+		' Asc gives the key's code, and setting KeyAscii to 0 marks the key as rejected. The
+		' checks run in order, and each one sees the value left by the one before.
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		' Enter is handled first and set to 0, so the range check below, which skips 0, shows no
+		' message for it. Focus then moves to FastAvgiftElTxt.
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FastAvgiftElTxt.Focus()
+		End If
+		
+		' A typed period becomes a comma, so "12.5" is entered as "12,5" and both keys give the
+		' same decimal mark.
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		' Only digits (48 to 57), the comma (44), the minus sign (45) and Backspace (8) pass this
+		' check. The period was already turned into a comma above. Letters, spaces, other
+		' punctuation and non-ASCII characters, such as Swedish letters, are rejected with a
+		' message.
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		' The minus sign passes the check above but is dropped here without a message, so negative
+		' amounts cannot be typed.
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+
+        ' Handled stops the TextBox from inserting the key. The KeyChar set below then only
+        ' matters for accepted keys, for example to insert the comma that replaced a period.
+        If KeyAscii = 0 Then eventArgs.Handled = True
+
+        eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+    End Sub
+
+    Private Sub FastAvgiftGasTxt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FastAvgiftGasTxt.Leave
+        ' Double_ only receives the parse result. What gets stored is the text itself.
+        Dim Double_ As Double = Nothing
+		
+		' The text is parsed by the current culture's rules. A comma from the key filter counts as
+		' the decimal separator only where the current culture uses a comma for that.
+		If Double.TryParse(FastAvgiftGasTxt.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture.NumberFormat, Double_) Then
+			FastAvgiftGas = FastAvgiftGasTxt.Text
+		Else
+			' An empty or unparsable box stores 0 and writes "0" back, so the box and the stored
+			' value stay the same.
+			FastAvgiftGas = 0
+			FastAvgiftGasTxt.Text = FastAvgiftGas
+		End If
+	End Sub
+
+    ''' <summary>
+    ''' This handler and the FastAvgiftTxt handlers below work like the FastAvgiftGasTxt ones above.
+    ''' They carry no Handles clause, so they run only where they are attached to the control's
+    ''' events.
+    ''' </summary>
+    Private Sub FastAvgiftTxt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FastAvgiftTxt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			' Enter moves from FastAvgiftTxt to the first month of energy fees, EnergiavgiftM1Txt.
+			EnergiavgiftM1Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FastAvgiftTxt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		' The text is assigned to FastAvgift as typed, without the TryParse check that
+		' FastAvgiftGasTxt uses.
+		FastAvgift = FastAvgiftTxt.Text
+	End Sub
+	Private Sub FlodesavgiftM10Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM10Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			' Enter steps through the flow-fee months in order, so month 10 moves to month 11.
+			FlodesavgiftM11Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		' The month tables are zero-based, so month n is stored at index n minus 1. Box M10
+		' therefore goes to index 9.
+		FlodesavgiftM(9) = FlodesavgiftM10Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM11Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM11Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FlodesavgiftM12Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		FlodesavgiftM(10) = FlodesavgiftM11Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM12Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM12Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			' Month 12 of the flow fees ends the chain and sends focus to EffektAvgiftTxt.
+			EffektAvgiftTxt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		FlodesavgiftM(11) = FlodesavgiftM12Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM1Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM1Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FlodesavgiftM2Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		' Month 1 is stored at index 0.
+		FlodesavgiftM(0) = FlodesavgiftM1Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM2Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM2Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FlodesavgiftM3Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		FlodesavgiftM(1) = FlodesavgiftM2Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM3Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM3Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FlodesavgiftM4Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		FlodesavgiftM(2) = FlodesavgiftM3Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM4Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM4Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FlodesavgiftM5Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		FlodesavgiftM(3) = FlodesavgiftM4Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM5Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM5Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FlodesavgiftM6Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		FlodesavgiftM(4) = FlodesavgiftM5Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM6Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM6Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FlodesavgiftM7Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		FlodesavgiftM(5) = FlodesavgiftM6Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM7Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM7Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FlodesavgiftM8Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		FlodesavgiftM(6) = FlodesavgiftM7Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM8Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+
+		
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM8Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FlodesavgiftM9Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		FlodesavgiftM(7) = FlodesavgiftM8Txt.Text
+	End Sub
+	
+	Private Sub FlodesavgiftM9Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub FlodesavgiftM9Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			FlodesavgiftM10Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub FlodesavgiftM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		FlodesavgiftM(8) = FlodesavgiftM9Txt.Text
+	End Sub
+	''' <summary>
+	''' Sets every energy-fee month box, and FJVEnergiTxtbox, back to the normal window colour. Only
+	''' the background changes. The text and the stored values stay as they are.
+	''' </summary>
+	Public Sub VisaEnergiAvgift()
+		
+        EnergiavgiftM1Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM2Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM3Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM4Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM5Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM6Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM7Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM8Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM9Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM10Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM11Txt.BackColor = System.Drawing.SystemColors.Window
+        EnergiavgiftM12Txt.BackColor = System.Drawing.SystemColors.Window
+        FJVEnergiTxtbox.BackColor = System.Drawing.SystemColors.Window
+
+	End Sub
+	''' <summary>
+	''' Sets the twelve flow-fee month boxes back to the normal window colour, changing the
+	''' background only.
+	''' </summary>
+	Public Sub VisaFlodesavgift()
+		
+        FlodesavgiftM1Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM2Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM3Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM4Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM5Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM6Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM7Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM8Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM9Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM10Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM11Txt.BackColor = System.Drawing.SystemColors.Window
+        FlodesavgiftM12Txt.BackColor = System.Drawing.SystemColors.Window
+		
+	End Sub
+	''' <summary>
+	''' Sets ElHogavgiftM1Txt to ElHogavgiftM12Txt back to the normal window colour, changing the
+	''' background only.
+	''' </summary>
+	Public Sub VisaCOP()
+        ElHogavgiftM1Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM2Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM3Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM4Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM5Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM6Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM7Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM8Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM9Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM10Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM11Txt.BackColor = System.Drawing.SystemColors.Window
+        ElHogavgiftM12Txt.BackColor = System.Drawing.SystemColors.Window
+		
+	End Sub
+	''' <summary>
+	''' Greys out the energy-fee months in stripes. Odd months get Silver and even months get the
+	''' lighter RGB 224,224,224, so neighbouring months stay easy to tell apart. Like
+	''' VisaEnergiAvgift, this changes colour only.
+	''' </summary>
+	Public Sub DoljEnergiAvgift()
+		
+		EnergiavgiftM1Txt.BackColor = System.Drawing.Color.Silver
+		EnergiavgiftM2Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		EnergiavgiftM3Txt.BackColor = System.Drawing.Color.Silver
+		EnergiavgiftM4Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		EnergiavgiftM5Txt.BackColor = System.Drawing.Color.Silver
+		EnergiavgiftM6Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		EnergiavgiftM7Txt.BackColor = System.Drawing.Color.Silver
+		EnergiavgiftM8Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		EnergiavgiftM9Txt.BackColor = System.Drawing.Color.Silver
+		EnergiavgiftM10Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		EnergiavgiftM11Txt.BackColor = System.Drawing.Color.Silver
+		EnergiavgiftM12Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		' FJVEnergiTxtbox is greyed and shown together with the energy-fee months, so it must stay
+		' in both this method and VisaEnergiAvgift.
+		FJVEnergiTxtbox.BackColor = System.Drawing.Color.Silver
+		
+		EnergiavgiftM12Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+	End Sub
+	''' <summary>
+	''' Uses the same Silver and light-grey striping as DoljEnergiAvgift, applied to the flow-fee
+	''' months.
+	''' </summary>
+	Public Sub DoljFlodesavgift()
+		
+		FlodesavgiftM1Txt.BackColor = System.Drawing.Color.Silver
+		FlodesavgiftM2Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		FlodesavgiftM3Txt.BackColor = System.Drawing.Color.Silver
+		FlodesavgiftM4Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		FlodesavgiftM5Txt.BackColor = System.Drawing.Color.Silver
+		FlodesavgiftM6Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		FlodesavgiftM7Txt.BackColor = System.Drawing.Color.Silver
+		FlodesavgiftM8Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		FlodesavgiftM9Txt.BackColor = System.Drawing.Color.Silver
+		FlodesavgiftM10Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		FlodesavgiftM11Txt.BackColor = System.Drawing.Color.Silver
+		FlodesavgiftM12Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		
+	End Sub
+	''' <summary>
+	''' Uses the same striping on ElHogavgiftM1Txt to ElHogavgiftM12Txt, the boxes that VisaCOP
+	''' restores.
+	''' </summary>
+	Public Sub DoljCOP()
+		
+		ElHogavgiftM1Txt.BackColor = System.Drawing.Color.Silver
+		ElHogavgiftM2Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		ElHogavgiftM3Txt.BackColor = System.Drawing.Color.Silver
+		ElHogavgiftM4Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		ElHogavgiftM5Txt.BackColor = System.Drawing.Color.Silver
+		ElHogavgiftM6Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		ElHogavgiftM7Txt.BackColor = System.Drawing.Color.Silver
+		ElHogavgiftM8Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		ElHogavgiftM9Txt.BackColor = System.Drawing.Color.Silver
+		ElHogavgiftM10Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		ElHogavgiftM11Txt.BackColor = System.Drawing.Color.Silver
+		ElHogavgiftM12Txt.BackColor = System.Drawing.Color.FromArgb((CInt(224)), (CInt(224)), (CInt(224)))
+		
+	End Sub
+	
+	''' <summary>
+	''' The energy-fee month handlers below work like the flow-fee ones, with Enter moving to the
+	''' next month.
+	''' </summary>
+	Private Sub EnergiavgiftM10Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub EnergiavgiftM10Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			EnergiavgiftM11Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub EnergiavgiftM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		' Month 10 is stored at index 9 of EnergiavgiftM.
+		EnergiavgiftM(9) = EnergiavgiftM10Txt.Text
+	End Sub
+	
+	Private Sub EnergiavgiftM11Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub EnergiavgiftM11Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			EnergiavgiftM12Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub EnergiavgiftM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		EnergiavgiftM(10) = EnergiavgiftM11Txt.Text
+	End Sub
+	
+	Private Sub EnergiavgiftM12Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+	Private Sub EnergiavgiftM12Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
+		
+		If KeyAscii = 13 Then
+			KeyAscii = 0
+			' After the last energy-fee month, Enter moves on to the first flow-fee month. This
+			' links the two monthly rows into one entry order.
+			FlodesavgiftM1Txt.Focus()
+		End If
+		
+		If KeyAscii = 46 Then
+			KeyAscii = 44
+		End If
+		
+		If (KeyAscii > 57 Or (KeyAscii < 44 And Not KeyAscii = 8) Or KeyAscii = 47) And Not KeyAscii = 0 Then
+			KeyAscii = 0
+			MessageBox.Show("Använd endast siffror.", "Siffror", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		End If
+		
+		If KeyAscii = 45 Then
+			KeyAscii = 0
+		End If
+		
+		If KeyAscii = 0 Then
+            eventArgs.Handled = True
+		End If
+		
+		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
+	End Sub
+	
+	Private Sub EnergiavgiftM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		EnergiavgiftM(11) = EnergiavgiftM12Txt.Text
+	End Sub
+	
+	''' <summary>
+	''' Selects all the text on entry, like the other boxes, so the first month's value is replaced
+	''' by typing.
+	''' </summary>
+	Private Sub EnergiavgiftM1Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		
+		SendKeys.Send("{Home}")
+		SendKeys.Send("+({end})")
+	End Sub
+	
+End Class
+#End If
