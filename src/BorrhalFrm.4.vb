@@ -5,6 +5,44 @@ Partial Public Class BorrhalFrm
     Dim BhKBKinVis As Double
     Dim BhKBRorDim As Double
     Dim BhKBFlodeHast As Double
+    Dim BhKBtempMedel As Double
+    Dim BhKBCp As Double
+    Dim BhKBRorDimRY As Double
+    Dim BhDiameter As Double
+    Dim BhTrTransient As Double
+    Dim BhKBRtotborrhal As Double
+    Dim BhRadie As Double
+    Dim BhQ2arMedel As Double
+    Dim BhKBRe As Double
+    Dim BhKBPrandtls As Double
+    Dim BhKBDensitet As Double
+    Dim BhKBVled As Double
+    Dim BhKBRorRHalvatten As Double
+    Dim BhKBKoncVol As Double
+    Dim BhKBRorDimRi As Double
+    Dim BhKBFriktion As Double
+    Dim BhKBPumpEffekt As Double
+    Dim BhKBNusselts As Double
+    Dim BhQ2EffektHalMSum As Double
+    Dim BhKBTryckfallSlang As Double
+    Dim BhKBReGem As Double
+    Dim BhKBFlodeHastGem As Double
+    Dim BhKBTryckfallGem As Double
+    Dim BhKBTryckfall As Double
+    Dim BhKBRorVarmeoverforSlang As Double
+    Dim BhKBRorRfluid As Double
+    Dim BhKBRorRRorvagg As Double
+    Dim BhKBFriktionGem As Double
+    Dim BhTrTransientTerm As Double
+    Dim BhTrStat As Double
+    Dim BhKBMangdslangar As Double
+    Dim BhKBMangdgem As Double
+    Dim BhVarmeledRatio As Double
+    Dim BhQ2EffektM(12) As Double
+    Dim BhQ2MedelDiffM(12) As Double
+    Dim BhTempM(13) As Double
+    Dim BhKollektor As Integer
+    Dim MinuteCount As Integer
 
     Friend WithEvents BhBorrhalCBox As System.Windows.Forms.ComboBox
 

@@ -7,6 +7,9 @@ Imports Artinsoft.VB6.Utils
 Partial Friend Class Energiberakningar
     Inherits System.Windows.Forms.Form
 #Region "Printareoption"
+    ' Page counter of the print job, kept between PrintPage calls.
+    Private a As Integer
+
     ''' <summary>
     ''' Handles one PrintPage event and draws exactly one page: the first of the four pages whose
     ''' SkrivutSida flag is still set, which it then clears. Successive calls in one job therefore

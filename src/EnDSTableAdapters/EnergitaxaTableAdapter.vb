@@ -8,7 +8,8 @@ Namespace EnDSTableAdapters
         
         ''' <summary>
         ''' Writes one settings row by filling the 83 parameters of InsertCommand (indexes 0 to 82)
-        ''' and running the command once. Each parameter is matched to the SQL by its position, not
+        ''' and running the command once. Index 83, Postindex, is set to null so that the database
+        ''' gives the new row its key. Each parameter is matched to the SQL by its position, not
         ''' by its name. The argument order, the indexes below and the placeholders in the command
         ''' text must therefore change together. Adding a column in the middle shifts every later
         ''' index by one. Errors from opening the connection or running the command reach the caller
@@ -525,6 +526,7 @@ Namespace EnDSTableAdapters
             Else
                 Me.Adapter.InsertCommand.Parameters(82).Value = Global.System.DBNull.Value
             End If
+            Me.Adapter.InsertCommand.Parameters(83).Value = Global.System.DBNull.Value
             ' The state is read before any Open so the Finally block can restore it. A connection
             ' the caller opened stays open, and a connection this method opened is closed again.
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State

@@ -472,6 +472,7 @@ Namespace EnDSTableAdapters
             Else
                 Me.Adapter.InsertCommand.Parameters(87).Value = Global.System.DBNull.Value
             End If
+            Me.Adapter.InsertCommand.Parameters(88).Value = Global.System.DBNull.Value
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then

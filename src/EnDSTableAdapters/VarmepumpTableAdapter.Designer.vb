@@ -3,22 +3,23 @@ Namespace EnDSTableAdapters
     Partial Public Class VarmepumpTableAdapter
         Inherits Global.System.ComponentModel.Component
         
-        Private _connection As Global.System.Data.OleDb.OleDbConnection
+        Private _connection As Global.Mono.Data.Sqlite.SqliteConnection
         
-        Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
+        Private _commandCollection() As Global.Mono.Data.Sqlite.SqliteCommand
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
         Private Sub InitConnection()
-            Me._connection = New Global.System.Data.OleDb.OleDbConnection()
-            Me._connection.ConnectionString = My.MySettings.Default.EnergiDB2003ConnectionString
+            Me._connection = New Global.Mono.Data.Sqlite.SqliteConnection()
+            Me._connection.ConnectionString = EnDSDatabas.Anslutningstext(My.MySettings.Default.EnergiDB2003ConnectionString)
+            EnDSDatabas.SkapaTabeller(Me._connection)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
-            Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection = New Global.Mono.Data.Sqlite.SqliteCommand(0) {}
+            Me._commandCollection(0) = New Global.Mono.Data.Sqlite.SqliteCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Postindex, FlaggaAvanceratBooleanDB1, EgnavardenFlaggaBooleanDB1, Komptyp" & _
                 "ScOptDB, KomptypSeOptDB, KomptypHeOptDB, Q1CkbDB, Q2CkbDB, ElCkbDB, COPCkbDB, VP" & _

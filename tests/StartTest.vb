@@ -1,0 +1,25 @@
+Public Class StartTest
+
+    <Fact>
+    Public Sub Start_visar_notiserna_och_sedan_huvudfonstret()
+        Dim meny As String = ""
+        Gui.Kor(Sub()
+                    Gui.Meddelanden.Clear()
+                    Dim stangIgen As New System.Windows.Forms.Timer With {.Interval = 200}
+                    AddHandler stangIgen.Tick, Sub()
+                                                   Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) TypeOf x Is Energiberakningar AndAlso x.Visible)
+                                                   If f Is Nothing OrElse Application.OpenForms.Cast(Of Form)().Any(Function(x) x.Modal) Then Exit Sub
+                                                   stangIgen.Stop()
+                                                   meny = String.Join(",", CType(f, Energiberakningar).MainMenu1.Items.Cast(Of ToolStripItem)().Select(Function(m) m.Text))
+                                                   f.Close()
+                                               End Sub
+                    stangIgen.Start()
+                    Energiberakningar.Main()
+                End Sub)
+        Assert.Equal(2, Gui.Meddelanden.Count)
+        Assert.Contains("betaversion", Gui.Meddelanden(0))
+        Assert.Contains("ANVÄNDAREN ENSAMT ANSVARAR", Gui.Meddelanden(1))
+        Assert.Equal("Arkiv,Visa,Om", meny)
+    End Sub
+
+End Class
