@@ -49,7 +49,7 @@ Partial Friend Class Energiberakningar
 
 	End Sub
 
-	Private Sub UppvStartTempTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub UppvStartTempTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles UppvStartTempTxt.KeyPress
 		Dim KeyAscii As Integer = Asc(e.KeyChar) 
 		
 		' Enter is swallowed and moves focus to datum1.
@@ -81,7 +81,7 @@ Partial Friend Class Energiberakningar
 		e.KeyChar = Convert.ToChar(KeyAscii) 
 	End Sub
 
-	Private Sub UppvStartTempTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub UppvStartTempTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles UppvStartTempTxt.Leave
 		Dim Msg1 As String = "" 
 		
 		If UppvStartTempTxt.Text = "" Then 
@@ -95,10 +95,80 @@ Partial Friend Class Energiberakningar
 		End If 
 	End Sub
 
-	Private Sub UppvStartTempTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub UppvStartTempTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UppvStartTempTxt.TextChanged
 		' Clearing the box keeps the previous Innetemperatur.
 		If UppvStartTempTxt.Text = "" Then Exit Sub 
 		Innetemperatur = CDbl(UppvStartTempTxt.Text) 
 		MaxeffektPrd() 
+	End Sub
+
+	''' <summary>
+	''' Two valid reading dates set Dat1, Dat2, the days and the hours of the period. TidTxt then
+	''' recalculates hot water and power through its own handler.
+	''' </summary>
+	Private Sub datum_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles datum1.TextChanged, datum2.TextChanged
+		If isInitializingComponent Then Exit Sub
+		If IsDate(datum1.Text) And IsDate(datum2.Text) Then
+			Dat1 = CDate(datum1.Text)
+			Dat2 = CDate(datum2.Text)
+			antaldagar = Math.Abs(DateDiff(DateInterval.Day, Dat1, Dat2))
+			tid = antaldagar * 24
+			DagTxt.Text = antaldagar
+			TidTxt.Text = tid
+		End If
+	End Sub
+
+	Private Sub Energi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Energi1.TextChanged, Energi2.TextChanged
+		If isInitializingComponent Then Exit Sub
+		Energimangd()
+	End Sub
+
+	''' <summary>
+	''' Two water meter readings give the flow of the period, in either order as for energy.
+	''' </summary>
+	Private Sub Flode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Flode1.TextChanged, Flode2.TextChanged
+		Dim bFlode1N As Double
+		Dim bFlode2N As Double
+		If isInitializingComponent Then Exit Sub
+		If Double.TryParse(Flode1.Text, System.Globalization.NumberStyles.Number, System.Globalization.NumberFormatInfo.CurrentInfo, bFlode1N) And Double.TryParse(Flode2.Text, System.Globalization.NumberStyles.Number, System.Globalization.NumberFormatInfo.CurrentInfo, bFlode2N) Then
+			Flode1N = Flode1.Text
+			Flode2N = Flode2.Text
+			Flode = Math.Abs(Flode2N - Flode1N)
+			FlodeTxt.Text = Format(Flode, "# ##0.###")
+			vveffektPrd()
+		End If
+	End Sub
+
+	Private Sub EnergiCP_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnergiCP.SelectedIndexChanged
+		If isInitializingComponent Then Exit Sub
+		EnergitypPrd()
+	End Sub
+
+	''' <summary>
+	''' The items read "-26°C" to "-14°C", so Val gives the design outdoor temperature.
+	''' </summary>
+	Private Sub DimuteValj_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DimuteValj.SelectedIndexChanged
+		If isInitializingComponent Then Exit Sub
+		Utedim = Val(DimuteValj.Text)
+		DimUteInfo = DimuteValj.Text
+		MaxeffektPrd()
+	End Sub
+
+	Private Sub DTVVTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DTVVTxt.TextChanged
+		Dim bDTVV As Double
+		If isInitializingComponent Then Exit Sub
+		If Double.TryParse(DTVVTxt.Text, System.Globalization.NumberStyles.Number, System.Globalization.NumberFormatInfo.CurrentInfo, bDTVV) Then
+			DTVV = DTVVTxt.Text
+			vveffektPrd()
+		End If
+	End Sub
+
+	Private Sub Avsluta_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Avsluta.Click, Command5.Click
+		' Closing the main window ends the program's message loop.
+		Me.Close()
+	End Sub
+
+	Private Sub EnergitaxorMnu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnergitaxorMnu.Click, Command4.Click
+		Energtaxor.ShowDialog()
 	End Sub
 End Class

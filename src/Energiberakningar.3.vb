@@ -38,7 +38,7 @@ Partial Friend Class Energiberakningar
         eventArgs.KeyChar = Chr(KeyAscii)
     End Sub
 
-    Public Sub VarmepumpMnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VarmepumpMnu.Click
+    Public Sub VarmepumpMnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VarmepumpMnu.Click, Command3.Click
         Dim felmeddtxt As String
         felmeddtxt = ""
         ' Both energy and time are required before the heat-pump dialog opens.
@@ -57,13 +57,13 @@ Partial Friend Class Energiberakningar
         Resultatfrm.ShowDialog()
     End Sub
 
-    Public Sub VisatabellFJVVPMnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VisatabellFJVVPMnu.Click
+    Public Sub VisatabellFJVVPMnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VisatabellFJVVPMnu.Click, Command1.Click
         ' Runs before the yearly table is shown.
         Energtaxor.Elkost1Prd()
         Arstabell.ShowDialog()
     End Sub
 
-    Public Sub VisatabellVSVPMnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VisatabellVSVPMnu.Click
+    Public Sub VisatabellVSVPMnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VisatabellVSVPMnu.Click, Command2.Click
         VSVVtabell.ShowDialog()
     End Sub
 

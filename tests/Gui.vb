@@ -51,6 +51,13 @@ Friend Module Gui
         If fel IsNot Nothing Then Throw New Exception(fel.Message, fel)
     End Sub
 
+    ''' <summary>The program's default form instances (My.Forms) of the forms' thread.</summary>
+    Public ReadOnly Property Fonster As Global.energibehov10B.My.MyProject.MyForms
+        Get
+            Return Global.energibehov10B.My.MyProject.Forms
+        End Get
+    End Property
+
     ''' <summary>The main window as the program shows it, its two notices answered.</summary>
     Public Function Huvudfonster() As Energiberakningar
         Dim f As Energiberakningar = Global.energibehov10B.My.MyProject.Forms.Energiberakningar

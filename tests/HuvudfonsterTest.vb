@@ -1,0 +1,73 @@
+Public Class HuvudfonsterTest
+
+    ''' <summary>Readings of January 2013 typed into the main window, as a user types them.</summary>
+    Private Shared Sub SkrivAvlasningar(ByVal f As Energiberakningar, ByVal energi2 As String)
+        f.OrtValjare.SelectedIndex = 3
+        f.EnergiCP.SelectedIndex = 0
+        f.datum1.Text = "2013-01-01"
+        f.datum2.Text = "2013-01-31"
+        f.Energi1.Text = "1000"
+        f.Energi2.Text = energi2
+        f.Flode1.Text = "100"
+        f.Flode2.Text = "130"
+    End Sub
+
+    <Fact>
+    Public Sub Avlasningar_ger_energi_effekt_och_arstabell()
+        Gui.Kor(Sub()
+                    Dim f As Energiberakningar = Gui.Huvudfonster()
+                    SkrivAvlasningar(f, "1036")
+                    ' 30 days = 720 h; 36 MWh of district heating.
+                    Assert.Equal("30", f.DagTxt.Text)
+                    Assert.Equal("720", f.TidTxt.Text)
+                    Assert.Equal("36 MWh", f.EnergiPerlbl.Text)
+                    ' Hot water: 25 % of 30 m³ heated 45 K over 720 h = 7.5 × 1000 × 45 × 4.18 / 2 592 000 = 0.54 kW.
+                    Assert.Equal("0,5 kW", f.EffektVVlbl.Text)
+                    ' Space heating: 36 MWh / 720 h − 0.54 kW = 49.46 kW; peak × (17 + 18) / (17 − 0) = 101.8 kW.
+                    Assert.Equal("49,5 kW", f.Medeleffektlbl.Text)
+                    Assert.Equal("101,8 kW", f.MaxeffektVSlbl.Text)
+                    Assert.Equal(f.Medeleffektlbl.Text, Gui.Fonster.Resultatfrm.Medeleffektlbl.Text)
+                    ' Hot water a year: 0.25 × 30 × 8.333 / 10.5 (January's share) / 720 h × 8760 h = 72.4 m³.
+                    Assert.Equal("72,4", Gui.Fonster.VSVVtabell.TotVVMangdTxt.Text)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub En_felaktig_avlasning_lamnar_resultaten()
+        Gui.Kor(Sub()
+                    Dim f As Energiberakningar = Gui.Huvudfonster()
+                    SkrivAvlasningar(f, "1036")
+                    f.Energi2.Text = "10x6"
+                    Assert.Equal("36 MWh", f.EnergiPerlbl.Text)
+                    f.Energi2.Text = ""
+                    Assert.Equal("49,5 kW", f.Medeleffektlbl.Text)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Knappar_och_menyer_oppnar_sina_fonster()
+        Dim oppnade As New List(Of String)
+        Gui.Kor(Sub()
+                    Dim f As Energiberakningar = Gui.Huvudfonster()
+                    SkrivAvlasningar(f, "1036")
+                    For i As Integer = 1 To 7
+                        Gui.Dialoger.Enqueue(Sub(d)
+                                                 oppnade.Add(d.GetType().Name)
+                                                 d.Close()
+                                             End Sub)
+                    Next
+                    f.Command4.PerformClick()
+                    f.Command1.PerformClick()
+                    f.Command2.PerformClick()
+                    f.Command3.PerformClick()
+                    f.Installningarmnu.PerformClick()
+                    f.ProjektMnu.PerformClick()
+                    f.Visaresultatmnu.PerformClick()
+                    f.Om.PerformClick()
+                    Assert.True(Gui.Fonster.omenergi.Visible)
+                    Gui.Fonster.omenergi.Close()
+                End Sub)
+        Assert.Equal({"Energtaxor", "Arstabell", "VSVVtabell", "VarmepumpIntro", "Panna", "ProjektFrm", "Resultatfrm"}, oppnade)
+    End Sub
+
+End Class
