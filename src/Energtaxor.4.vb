@@ -79,16 +79,14 @@ Partial Friend Class Energtaxor
 
     ''' <summary>
     ''' This handler and the FastAvgiftTxt handlers below work like the FastAvgiftGasTxt ones above.
-    ''' They carry no Handles clause, so they run only where they are attached to the control's
-    ''' events.
     ''' </summary>
-    Private Sub FastAvgiftTxt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub FastAvgiftTxt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FastAvgiftTxt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FastAvgiftTxt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FastAvgiftTxt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FastAvgiftTxt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -117,18 +115,18 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FastAvgiftTxt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FastAvgiftTxt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FastAvgiftTxt.Leave
 		' The text is assigned to FastAvgift as typed, without the TryParse check that
 		' FastAvgiftGasTxt uses.
 		FastAvgift = FastAvgiftTxt.Text
 	End Sub
-	Private Sub FlodesavgiftM10Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM10Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM10Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM10Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM10Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM10Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -157,19 +155,19 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM10Txt.Leave
 		' The month tables are zero-based, so month n is stored at index n minus 1. Box M10
 		' therefore goes to index 9.
 		FlodesavgiftM(9) = FlodesavgiftM10Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM11Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM11Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM11Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM11Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM11Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM11Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -197,17 +195,17 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM11Txt.Leave
 		FlodesavgiftM(10) = FlodesavgiftM11Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM12Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM12Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM12Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM12Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM12Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM12Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -236,17 +234,17 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM12Txt.Leave
 		FlodesavgiftM(11) = FlodesavgiftM12Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM1Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM1Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM1Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM1Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM1Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM1Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -274,18 +272,18 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM1Txt.Leave
 		' Month 1 is stored at index 0.
 		FlodesavgiftM(0) = FlodesavgiftM1Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM2Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM2Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM2Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM2Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM2Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM2Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -313,17 +311,17 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM2Txt.Leave
 		FlodesavgiftM(1) = FlodesavgiftM2Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM3Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM3Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM3Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM3Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM3Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM3Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -351,17 +349,17 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM3Txt.Leave
 		FlodesavgiftM(2) = FlodesavgiftM3Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM4Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM4Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM4Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM4Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM4Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM4Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -389,17 +387,17 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM4Txt.Leave
 		FlodesavgiftM(3) = FlodesavgiftM4Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM5Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM5Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM5Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM5Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM5Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM5Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -427,17 +425,17 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM5Txt.Leave
 		FlodesavgiftM(4) = FlodesavgiftM5Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM6Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM6Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM6Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM6Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM6Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM6Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -465,17 +463,17 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM6Txt.Leave
 		FlodesavgiftM(5) = FlodesavgiftM6Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM7Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM7Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM7Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM7Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM7Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM7Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -503,11 +501,11 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM7Txt.Leave
 		FlodesavgiftM(6) = FlodesavgiftM7Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM8Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM8Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM8Txt.Enter
 
 		
 		
@@ -515,7 +513,7 @@ Partial Friend Class Energtaxor
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM8Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM8Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM8Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -543,17 +541,17 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM8Txt.Leave
 		FlodesavgiftM(7) = FlodesavgiftM8Txt.Text
 	End Sub
 	
-	Private Sub FlodesavgiftM9Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM9Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM9Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub FlodesavgiftM9Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FlodesavgiftM9Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FlodesavgiftM9Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -581,7 +579,7 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub FlodesavgiftM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub FlodesavgiftM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM9Txt.Leave
 		FlodesavgiftM(8) = FlodesavgiftM9Txt.Text
 	End Sub
 	''' <summary>
@@ -714,13 +712,13 @@ Partial Friend Class Energtaxor
 	''' The energy-fee month handlers below work like the flow-fee ones, with Enter moving to the
 	''' next month.
 	''' </summary>
-	Private Sub EnergiavgiftM10Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM10Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM10Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub EnergiavgiftM10Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM10Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM10Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -748,19 +746,19 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub EnergiavgiftM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM10Txt.Leave
 		
 		' Month 10 is stored at index 9 of EnergiavgiftM.
 		EnergiavgiftM(9) = EnergiavgiftM10Txt.Text
 	End Sub
 	
-	Private Sub EnergiavgiftM11Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM11Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM11Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub EnergiavgiftM11Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM11Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM11Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -788,17 +786,17 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub EnergiavgiftM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM11Txt.Leave
 		EnergiavgiftM(10) = EnergiavgiftM11Txt.Text
 	End Sub
 	
-	Private Sub EnergiavgiftM12Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM12Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM12Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	
-	Private Sub EnergiavgiftM12Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM12Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM12Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		
 		If KeyAscii = 13 Then
@@ -828,7 +826,7 @@ Partial Friend Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	
-	Private Sub EnergiavgiftM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM12Txt.Leave
 		EnergiavgiftM(11) = EnergiavgiftM12Txt.Text
 	End Sub
 	
@@ -836,7 +834,7 @@ Partial Friend Class Energtaxor
 	''' Selects all the text on entry, like the other boxes, so the first month's value is replaced
 	''' by typing.
 	''' </summary>
-	Private Sub EnergiavgiftM1Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM1Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM1Txt.Enter
 		
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")

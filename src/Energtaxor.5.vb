@@ -8,7 +8,7 @@ Partial Class Energtaxor
 	''' 0-9, the comma and backspace can reach the box. A period arrives as a comma, and every other
 	''' key is dropped.
 	''' </summary>
-	Private Sub EnergiavgiftM1Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM1Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM1Txt.KeyPress
 		' The key is handled as its character code so the tests below can compare ranges. Setting
 		' the code to 0 means the key is dropped.
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
@@ -44,7 +44,7 @@ Partial Class Energtaxor
 	''' Stores the raw text, with no range check or number conversion, in EnergiavgiftM(0). Field Mn
 	''' always writes index n-1. Nothing is recalculated here.
 	''' </summary>
-	Private Sub EnergiavgiftM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM1Txt.Leave
 		EnergiavgiftM(0) = EnergiavgiftM1Txt.Text
 	End Sub
 
@@ -52,7 +52,7 @@ Partial Class Energtaxor
 	''' Selects the whole current text on entry, so the first typed digit replaces the old value
 	''' instead of being appended.
 	''' </summary>
-	Private Sub EnergiavgiftM2Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM2Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM2Txt.Enter
 		' Home must come first to put the caret at the start. The shifted End then extends the
 		' selection to the end. In the other order only part of the text, or nothing, would be
 		' selected.
@@ -62,7 +62,7 @@ Partial Class Energtaxor
 	''' <summary>
 	''' Same filter as the first month. Enter moves on to month 3.
 	''' </summary>
-	Private Sub EnergiavgiftM2Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM2Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM2Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		If KeyAscii = 13 Then
 			KeyAscii = 0
@@ -82,21 +82,21 @@ Partial Class Energtaxor
 	''' <summary>
 	''' Month 2 goes to index 1, stored as text.
 	''' </summary>
-	Private Sub EnergiavgiftM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM2Txt.Leave
 		EnergiavgiftM(1) = EnergiavgiftM2Txt.Text
 	End Sub
 
 	''' <summary>
 	''' Same select-all on entry as month 2.
 	''' </summary>
-	Private Sub EnergiavgiftM3Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM3Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM3Txt.Enter
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	''' <summary>
 	''' Same filter. Enter moves on to month 4.
 	''' </summary>
-	Private Sub EnergiavgiftM3Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM3Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM3Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		If KeyAscii = 13 Then
 			KeyAscii = 0
@@ -116,18 +116,18 @@ Partial Class Energtaxor
 	''' <summary>
 	''' Month 3 goes to index 2.
 	''' </summary>
-	Private Sub EnergiavgiftM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM3Txt.Leave
 		EnergiavgiftM(2) = EnergiavgiftM3Txt.Text
 	End Sub
 
-	Private Sub EnergiavgiftM4Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM4Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM4Txt.Enter
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	''' <summary>
 	''' Same filter. Enter moves on to month 5.
 	''' </summary>
-	Private Sub EnergiavgiftM4Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM4Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM4Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		If KeyAscii = 13 Then
 			KeyAscii = 0
@@ -147,18 +147,18 @@ Partial Class Energtaxor
 	''' <summary>
 	''' Month 4 goes to index 3.
 	''' </summary>
-	Private Sub EnergiavgiftM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM4Txt.Leave
 		EnergiavgiftM(3) = EnergiavgiftM4Txt.Text
 	End Sub
 
-	Private Sub EnergiavgiftM5Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM5Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM5Txt.Enter
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	''' <summary>
 	''' Same filter. Enter moves on to month 6.
 	''' </summary>
-	Private Sub EnergiavgiftM5Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM5Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM5Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		If KeyAscii = 13 Then
 			KeyAscii = 0
@@ -178,18 +178,18 @@ Partial Class Energtaxor
 	''' <summary>
 	''' Month 5 goes to index 4.
 	''' </summary>
-	Private Sub EnergiavgiftM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM5Txt.Leave
 		EnergiavgiftM(4) = EnergiavgiftM5Txt.Text
 	End Sub
 
-	Private Sub EnergiavgiftM6Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM6Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM6Txt.Enter
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	''' <summary>
 	''' Same filter. Enter moves on to month 7.
 	''' </summary>
-	Private Sub EnergiavgiftM6Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM6Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM6Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		If KeyAscii = 13 Then
 			KeyAscii = 0
@@ -209,18 +209,18 @@ Partial Class Energtaxor
 	''' <summary>
 	''' Month 6 goes to index 5.
 	''' </summary>
-	Private Sub EnergiavgiftM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM6Txt.Leave
 		EnergiavgiftM(5) = EnergiavgiftM6Txt.Text
 	End Sub
 
-	Private Sub EnergiavgiftM7Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM7Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM7Txt.Enter
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	''' <summary>
 	''' Same filter. Enter moves on to month 8.
 	''' </summary>
-	Private Sub EnergiavgiftM7Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM7Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM7Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		If KeyAscii = 13 Then
 			KeyAscii = 0
@@ -240,18 +240,18 @@ Partial Class Energtaxor
 	''' <summary>
 	''' Month 7 goes to index 6.
 	''' </summary>
-	Private Sub EnergiavgiftM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM7Txt.Leave
 		EnergiavgiftM(6) = EnergiavgiftM7Txt.Text
 	End Sub
 
-	Private Sub EnergiavgiftM8Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM8Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM8Txt.Enter
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	''' <summary>
 	''' Same filter. Enter moves on to month 9.
 	''' </summary>
-	Private Sub EnergiavgiftM8Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM8Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM8Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		If KeyAscii = 13 Then
 			KeyAscii = 0
@@ -271,18 +271,18 @@ Partial Class Energtaxor
 	''' <summary>
 	''' Month 8 goes to index 7.
 	''' </summary>
-	Private Sub EnergiavgiftM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM8Txt.Leave
 		EnergiavgiftM(7) = EnergiavgiftM8Txt.Text
 	End Sub
 
-	Private Sub EnergiavgiftM9Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM9Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM9Txt.Enter
 		SendKeys.Send("{Home}")
 		SendKeys.Send("+({end})")
 	End Sub
 	''' <summary>
 	''' Same filter. Enter moves on to EnergiavgiftM10Txt.
 	''' </summary>
-	Private Sub EnergiavgiftM9Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub EnergiavgiftM9Txt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles EnergiavgiftM9Txt.KeyPress
 		Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 		If KeyAscii = 13 Then
 			KeyAscii = 0
@@ -302,7 +302,7 @@ Partial Class Energtaxor
 	''' <summary>
 	''' Month 9 goes to index 8.
 	''' </summary>
-	Private Sub EnergiavgiftM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub EnergiavgiftM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM9Txt.Leave
 		EnergiavgiftM(8) = EnergiavgiftM9Txt.Text
 	End Sub
 
