@@ -55,7 +55,7 @@ Partial Class Energiberakningar
 			' FJVenergiM 30240 with FJVPrimarDTM 2 gives 30240 / 30240 = 1.
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1))
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				' For electric heating, the fixed fee is spread as a twelfth per month on top of
@@ -97,7 +97,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1))
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
@@ -123,7 +123,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1))
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
@@ -149,7 +149,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1))
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
@@ -175,7 +175,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1)) '6,3m/s, diameter 100 och 100 grader
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
@@ -201,7 +201,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1))
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
@@ -227,7 +227,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1))
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
@@ -253,7 +253,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1))
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
@@ -279,7 +279,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1))
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
@@ -305,7 +305,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1))
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
@@ -331,7 +331,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1))
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
@@ -357,7 +357,7 @@ Partial Class Energiberakningar
 		If VB6.GetItemData(EnergiCP, EnergiCP.SelectedIndex) = 1 Then
 			FJVFlodeM(mandil - 1) = FJVenergiM(mandil - 1) / (15120 * FJVPrimarDTM(mandil - 1)) '6,3m/s, diameter 100 och 100 grader
 			FlodesKostnadM(mandil - 1) = FlodesavgiftM(mandil - 1) * FJVFlodeM(mandil - 1)
-			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
+			FJVKostM(mandil - 1) = FlodesKostnadM(mandil - 1) + EffektavgiftFJVM(mandil - 1) + effektavgiftComp + FJVenergiM(mandil - 1) * EnergiavgiftM(mandil - 1)
 		Else
 			If Energityp = 2 Then 'el energityp
 				FJVKostM(mandil - 1) = FJVenergiM(mandil - 1) * ElkostM(mandil - 1) * 1000 + FastAvgiftEl / 12
