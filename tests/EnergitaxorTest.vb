@@ -6,6 +6,16 @@ Imports energibehov10B.energimodul
 ''' "Återgå" runs KostnaderPrd, which writes the costs to Arstabell.
 ''' </summary>
 Public Class EnergitaxorTest
+    Implements IDisposable
+
+    ''' <summary>Closes the main window and the tariff form, so the next test gets them as started.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Gui.Kor(Sub()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        If TypeOf f Is Energiberakningar OrElse TypeOf f Is Energtaxor Then f.Close()
+                    Next
+                End Sub)
+    End Sub
 
     ''' <summary>
     ''' The main window with the energy type at the given list index, 20 MWh in January and no
