@@ -169,6 +169,8 @@ Partial Friend Class Energiberakningar
 	End Sub
 
 	Private Sub EnergitaxorMnu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnergitaxorMnu.Click, Command4.Click
+		' The tariff boxes show the current monthly values.
+		VisaResultatKostnader()
 		Energtaxor.ShowDialog()
 	End Sub
 End Class

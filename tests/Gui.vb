@@ -60,6 +60,12 @@ Friend Module Gui
 
     ''' <summary>The main window as the program shows it, its two notices answered.</summary>
     Public Function Huvudfonster() As Energiberakningar
+        If Application.OpenForms.OfType(Of Energiberakningar)().Count = 0 Then
+            ' A new main window starts as the program does, with no results yet (its Load sets the
+            ' design temperature before the location, and a result left by an earlier test would
+            ' be recalculated before the location is chosen).
+            energimodul.Medeleffekt = 0
+        End If
         Dim f As Energiberakningar = Global.energibehov10B.My.MyProject.Forms.Energiberakningar
         If Not f.Visible Then f.Show()
         Return f

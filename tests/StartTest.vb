@@ -8,7 +8,7 @@ Public Class StartTest
                     For Each gammalt As Energiberakningar In Application.OpenForms.OfType(Of Energiberakningar)().ToList()
                         gammalt.Close()
                     Next
-                    Medeleffekt = 0
+                    energimodul.Medeleffekt = 0
                     Gui.Meddelanden.Clear()
                     Dim stangIgen As New System.Windows.Forms.Timer With {.Interval = 200}
                     AddHandler stangIgen.Tick, Sub()
