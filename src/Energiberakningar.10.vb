@@ -12,7 +12,7 @@ Partial Friend Class Energiberakningar
 	''' <summary>
 	''' Page 1 prints portrait, all other pages landscape.
 	''' </summary>
-	Private Sub PrintDocument1_QueryPageSettings(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs)
+	Private Sub PrintDocument1_QueryPageSettings(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs) Handles PrintDocument1.QueryPageSettings
 		' _Forms! Utskriftskontroll 
 		If ((SkrivutSida1)) Then 
 			' Portrait 

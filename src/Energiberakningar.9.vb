@@ -17,7 +17,7 @@ Partial Friend Class Energiberakningar
     ''' ends when the counter a reaches ToPrintNum, so ToPrintNum has to equal the number of flags
     ''' set before printing starts.
     ''' </summary>
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         ' Set before any MeasureString call, so measured widths and drawn text use the same
         ' rendering.
