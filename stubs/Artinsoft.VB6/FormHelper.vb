@@ -15,7 +15,13 @@ Namespace Artinsoft.VB6.Gui
 
         Public Shared Sub PrintForm(ByVal form As Form)
             Dim bild As New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
-            form.DrawToBitmap(bild, New Rectangle(0, 0, bild.Width, bild.Height))
+            ' Mono's DrawToBitmap draws no child controls and clips the form to its screen position,
+            ' so the image is taken from the screen, where the form is shown, once it has painted.
+            form.Refresh()
+            Application.DoEvents()
+            Using g As Graphics = Graphics.FromImage(bild)
+                g.CopyFromScreen(form.PointToScreen(Point.Empty), Point.Empty, bild.Size)
+            End Using
             Using dokument As New PrintDocument()
                 dokument.DocumentName = form.Text
                 AddHandler dokument.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)

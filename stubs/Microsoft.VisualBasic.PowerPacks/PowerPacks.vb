@@ -81,7 +81,13 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
 
         Public Sub Print(ByVal printForm As Form, ByVal printFlags As PrintOption)
             Dim bild As New Bitmap(printForm.ClientSize.Width, printForm.ClientSize.Height)
-            printForm.DrawToBitmap(bild, New Rectangle(0, 0, bild.Width, bild.Height))
+            ' Mono's DrawToBitmap draws no child controls and clips the form to its screen position,
+            ' so the image is taken from the screen, where the form is shown, once it has painted.
+            printForm.Refresh()
+            Application.DoEvents()
+            Using g As Graphics = Graphics.FromImage(bild)
+                g.CopyFromScreen(printForm.PointToScreen(Point.Empty), Point.Empty, bild.Size)
+            End Using
             Using dokument As New PrintDocument()
                 dokument.DocumentName = DocumentName
                 If PrinterSettings IsNot Nothing Then dokument.PrinterSettings = PrinterSettings
