@@ -10,8 +10,6 @@ Public Class StartTest
                     Next
                     energimodul.Medeleffekt = 0
                     Gui.Meddelanden.Clear()
-                    ' A main window left by a test run before this one goes, so that Main starts anew.
-                    Global.energibehov10B.My.MyProject.Forms.Energiberakningar = Nothing
                     Dim stangIgen As New System.Windows.Forms.Timer With {.Interval = 200}
                     AddHandler stangIgen.Tick, Sub()
                                                    Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) TypeOf x Is Energiberakningar AndAlso x.Visible)
