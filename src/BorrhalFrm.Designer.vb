@@ -1644,7 +1644,7 @@ Partial Class BorrhalFrm
         Me.Label173.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Label173.Location = New System.Drawing.Point(634, 29)
         Me.Label173.Name = "Label173"
-        Me.Label173.Size = New System.Drawing.Size(46, 13)
+        Me.Label173.Size = New System.Drawing.Size(46, 16)
         Me.Label173.TabIndex = 87
         Me.Label173.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1671,7 +1671,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagArTxt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagArTxt.Location = New System.Drawing.Point(576, 29)
         Me.BhQ2EnergiuttagArTxt.Name = "BhQ2EnergiuttagArTxt"
-        Me.BhQ2EnergiuttagArTxt.Size = New System.Drawing.Size(46, 13)
+        Me.BhQ2EnergiuttagArTxt.Size = New System.Drawing.Size(46, 16)
         Me.BhQ2EnergiuttagArTxt.TabIndex = 85
         Me.BhQ2EnergiuttagArTxt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1680,7 +1680,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM12Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM12Txt.Location = New System.Drawing.Point(527, 29)
         Me.BhQ2EnergiuttagM12Txt.Name = "BhQ2EnergiuttagM12Txt"
-        Me.BhQ2EnergiuttagM12Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM12Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM12Txt.TabIndex = 84
         Me.BhQ2EnergiuttagM12Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1689,7 +1689,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM11Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM11Txt.Location = New System.Drawing.Point(491, 29)
         Me.BhQ2EnergiuttagM11Txt.Name = "BhQ2EnergiuttagM11Txt"
-        Me.BhQ2EnergiuttagM11Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM11Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM11Txt.TabIndex = 83
         Me.BhQ2EnergiuttagM11Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1698,7 +1698,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM10Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM10Txt.Location = New System.Drawing.Point(455, 29)
         Me.BhQ2EnergiuttagM10Txt.Name = "BhQ2EnergiuttagM10Txt"
-        Me.BhQ2EnergiuttagM10Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM10Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM10Txt.TabIndex = 82
         Me.BhQ2EnergiuttagM10Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1707,7 +1707,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM9Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM9Txt.Location = New System.Drawing.Point(419, 29)
         Me.BhQ2EnergiuttagM9Txt.Name = "BhQ2EnergiuttagM9Txt"
-        Me.BhQ2EnergiuttagM9Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM9Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM9Txt.TabIndex = 81
         Me.BhQ2EnergiuttagM9Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1716,7 +1716,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM8Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM8Txt.Location = New System.Drawing.Point(383, 29)
         Me.BhQ2EnergiuttagM8Txt.Name = "BhQ2EnergiuttagM8Txt"
-        Me.BhQ2EnergiuttagM8Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM8Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM8Txt.TabIndex = 80
         Me.BhQ2EnergiuttagM8Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1725,7 +1725,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM7Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM7Txt.Location = New System.Drawing.Point(347, 29)
         Me.BhQ2EnergiuttagM7Txt.Name = "BhQ2EnergiuttagM7Txt"
-        Me.BhQ2EnergiuttagM7Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM7Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM7Txt.TabIndex = 79
         Me.BhQ2EnergiuttagM7Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1734,7 +1734,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM6Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM6Txt.Location = New System.Drawing.Point(311, 29)
         Me.BhQ2EnergiuttagM6Txt.Name = "BhQ2EnergiuttagM6Txt"
-        Me.BhQ2EnergiuttagM6Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM6Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM6Txt.TabIndex = 78
         Me.BhQ2EnergiuttagM6Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1743,7 +1743,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM5Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM5Txt.Location = New System.Drawing.Point(275, 29)
         Me.BhQ2EnergiuttagM5Txt.Name = "BhQ2EnergiuttagM5Txt"
-        Me.BhQ2EnergiuttagM5Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM5Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM5Txt.TabIndex = 77
         Me.BhQ2EnergiuttagM5Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1752,7 +1752,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM4Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM4Txt.Location = New System.Drawing.Point(235, 29)
         Me.BhQ2EnergiuttagM4Txt.Name = "BhQ2EnergiuttagM4Txt"
-        Me.BhQ2EnergiuttagM4Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM4Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM4Txt.TabIndex = 76
         Me.BhQ2EnergiuttagM4Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1761,7 +1761,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM3Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM3Txt.Location = New System.Drawing.Point(199, 29)
         Me.BhQ2EnergiuttagM3Txt.Name = "BhQ2EnergiuttagM3Txt"
-        Me.BhQ2EnergiuttagM3Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM3Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM3Txt.TabIndex = 75
         Me.BhQ2EnergiuttagM3Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1770,7 +1770,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM2Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM2Txt.Location = New System.Drawing.Point(163, 29)
         Me.BhQ2EnergiuttagM2Txt.Name = "BhQ2EnergiuttagM2Txt"
-        Me.BhQ2EnergiuttagM2Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM2Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM2Txt.TabIndex = 74
         Me.BhQ2EnergiuttagM2Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1779,7 +1779,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EnergiuttagM1Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EnergiuttagM1Txt.Location = New System.Drawing.Point(127, 29)
         Me.BhQ2EnergiuttagM1Txt.Name = "BhQ2EnergiuttagM1Txt"
-        Me.BhQ2EnergiuttagM1Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EnergiuttagM1Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EnergiuttagM1Txt.TabIndex = 73
         Me.BhQ2EnergiuttagM1Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1797,7 +1797,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterAr.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterAr.Location = New System.Drawing.Point(576, 48)
         Me.BhQ2EffektMeterAr.Name = "BhQ2EffektMeterAr"
-        Me.BhQ2EffektMeterAr.Size = New System.Drawing.Size(46, 13)
+        Me.BhQ2EffektMeterAr.Size = New System.Drawing.Size(46, 16)
         Me.BhQ2EffektMeterAr.TabIndex = 71
         Me.BhQ2EffektMeterAr.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1806,7 +1806,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM12.Location = New System.Drawing.Point(527, 48)
         Me.BhQ2EffektMeterM12.Name = "BhQ2EffektMeterM12"
-        Me.BhQ2EffektMeterM12.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM12.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM12.TabIndex = 70
         Me.BhQ2EffektMeterM12.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1815,7 +1815,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM11.Location = New System.Drawing.Point(491, 48)
         Me.BhQ2EffektMeterM11.Name = "BhQ2EffektMeterM11"
-        Me.BhQ2EffektMeterM11.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM11.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM11.TabIndex = 69
         Me.BhQ2EffektMeterM11.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1824,7 +1824,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM10.Location = New System.Drawing.Point(455, 48)
         Me.BhQ2EffektMeterM10.Name = "BhQ2EffektMeterM10"
-        Me.BhQ2EffektMeterM10.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM10.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM10.TabIndex = 68
         Me.BhQ2EffektMeterM10.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1833,7 +1833,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM9.Location = New System.Drawing.Point(419, 48)
         Me.BhQ2EffektMeterM9.Name = "BhQ2EffektMeterM9"
-        Me.BhQ2EffektMeterM9.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM9.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM9.TabIndex = 67
         Me.BhQ2EffektMeterM9.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1842,7 +1842,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM8.Location = New System.Drawing.Point(383, 48)
         Me.BhQ2EffektMeterM8.Name = "BhQ2EffektMeterM8"
-        Me.BhQ2EffektMeterM8.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM8.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM8.TabIndex = 66
         Me.BhQ2EffektMeterM8.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1851,7 +1851,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM7.Location = New System.Drawing.Point(347, 48)
         Me.BhQ2EffektMeterM7.Name = "BhQ2EffektMeterM7"
-        Me.BhQ2EffektMeterM7.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM7.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM7.TabIndex = 65
         Me.BhQ2EffektMeterM7.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1860,7 +1860,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM6.Location = New System.Drawing.Point(311, 48)
         Me.BhQ2EffektMeterM6.Name = "BhQ2EffektMeterM6"
-        Me.BhQ2EffektMeterM6.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM6.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM6.TabIndex = 64
         Me.BhQ2EffektMeterM6.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1869,7 +1869,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM5.Location = New System.Drawing.Point(275, 48)
         Me.BhQ2EffektMeterM5.Name = "BhQ2EffektMeterM5"
-        Me.BhQ2EffektMeterM5.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM5.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM5.TabIndex = 63
         Me.BhQ2EffektMeterM5.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1878,7 +1878,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM4.Location = New System.Drawing.Point(235, 48)
         Me.BhQ2EffektMeterM4.Name = "BhQ2EffektMeterM4"
-        Me.BhQ2EffektMeterM4.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM4.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM4.TabIndex = 62
         Me.BhQ2EffektMeterM4.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1887,7 +1887,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM3.Location = New System.Drawing.Point(199, 48)
         Me.BhQ2EffektMeterM3.Name = "BhQ2EffektMeterM3"
-        Me.BhQ2EffektMeterM3.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM3.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM3.TabIndex = 61
         Me.BhQ2EffektMeterM3.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1896,7 +1896,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM2.Location = New System.Drawing.Point(163, 48)
         Me.BhQ2EffektMeterM2.Name = "BhQ2EffektMeterM2"
-        Me.BhQ2EffektMeterM2.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM2.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM2.TabIndex = 60
         Me.BhQ2EffektMeterM2.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1905,7 +1905,7 @@ Partial Class BorrhalFrm
         Me.BhQ2EffektMeterM1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhQ2EffektMeterM1.Location = New System.Drawing.Point(127, 48)
         Me.BhQ2EffektMeterM1.Name = "BhQ2EffektMeterM1"
-        Me.BhQ2EffektMeterM1.Size = New System.Drawing.Size(30, 13)
+        Me.BhQ2EffektMeterM1.Size = New System.Drawing.Size(30, 16)
         Me.BhQ2EffektMeterM1.TabIndex = 59
         Me.BhQ2EffektMeterM1.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1923,7 +1923,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppArTxt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppArTxt.Location = New System.Drawing.Point(576, 112)
         Me.BhKBuppArTxt.Name = "BhKBuppArTxt"
-        Me.BhKBuppArTxt.Size = New System.Drawing.Size(46, 13)
+        Me.BhKBuppArTxt.Size = New System.Drawing.Size(46, 16)
         Me.BhKBuppArTxt.TabIndex = 57
         Me.BhKBuppArTxt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1932,7 +1932,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM12Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM12Txt.Location = New System.Drawing.Point(527, 112)
         Me.BhKBuppM12Txt.Name = "BhKBuppM12Txt"
-        Me.BhKBuppM12Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM12Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM12Txt.TabIndex = 56
         Me.BhKBuppM12Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1941,7 +1941,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM11Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM11Txt.Location = New System.Drawing.Point(491, 112)
         Me.BhKBuppM11Txt.Name = "BhKBuppM11Txt"
-        Me.BhKBuppM11Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM11Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM11Txt.TabIndex = 55
         Me.BhKBuppM11Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1950,7 +1950,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM10Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM10Txt.Location = New System.Drawing.Point(455, 112)
         Me.BhKBuppM10Txt.Name = "BhKBuppM10Txt"
-        Me.BhKBuppM10Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM10Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM10Txt.TabIndex = 54
         Me.BhKBuppM10Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1959,7 +1959,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM9Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM9Txt.Location = New System.Drawing.Point(419, 112)
         Me.BhKBuppM9Txt.Name = "BhKBuppM9Txt"
-        Me.BhKBuppM9Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM9Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM9Txt.TabIndex = 53
         Me.BhKBuppM9Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1968,7 +1968,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM8Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM8Txt.Location = New System.Drawing.Point(383, 112)
         Me.BhKBuppM8Txt.Name = "BhKBuppM8Txt"
-        Me.BhKBuppM8Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM8Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM8Txt.TabIndex = 52
         Me.BhKBuppM8Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1977,7 +1977,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM7Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM7Txt.Location = New System.Drawing.Point(347, 112)
         Me.BhKBuppM7Txt.Name = "BhKBuppM7Txt"
-        Me.BhKBuppM7Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM7Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM7Txt.TabIndex = 51
         Me.BhKBuppM7Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1986,7 +1986,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM6Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM6Txt.Location = New System.Drawing.Point(311, 112)
         Me.BhKBuppM6Txt.Name = "BhKBuppM6Txt"
-        Me.BhKBuppM6Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM6Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM6Txt.TabIndex = 50
         Me.BhKBuppM6Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1995,7 +1995,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM5Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM5Txt.Location = New System.Drawing.Point(275, 112)
         Me.BhKBuppM5Txt.Name = "BhKBuppM5Txt"
-        Me.BhKBuppM5Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM5Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM5Txt.TabIndex = 49
         Me.BhKBuppM5Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2004,7 +2004,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM4Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM4Txt.Location = New System.Drawing.Point(235, 112)
         Me.BhKBuppM4Txt.Name = "BhKBuppM4Txt"
-        Me.BhKBuppM4Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM4Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM4Txt.TabIndex = 48
         Me.BhKBuppM4Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2013,7 +2013,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM3Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM3Txt.Location = New System.Drawing.Point(199, 112)
         Me.BhKBuppM3Txt.Name = "BhKBuppM3Txt"
-        Me.BhKBuppM3Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM3Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM3Txt.TabIndex = 47
         Me.BhKBuppM3Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2022,7 +2022,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM2Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM2Txt.Location = New System.Drawing.Point(163, 112)
         Me.BhKBuppM2Txt.Name = "BhKBuppM2Txt"
-        Me.BhKBuppM2Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM2Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM2Txt.TabIndex = 46
         Me.BhKBuppM2Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2031,7 +2031,7 @@ Partial Class BorrhalFrm
         Me.BhKBuppM1Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBuppM1Txt.Location = New System.Drawing.Point(127, 112)
         Me.BhKBuppM1Txt.Name = "BhKBuppM1Txt"
-        Me.BhKBuppM1Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBuppM1Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBuppM1Txt.TabIndex = 45
         Me.BhKBuppM1Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2049,7 +2049,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerArTxt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerArTxt.Location = New System.Drawing.Point(576, 90)
         Me.BhKBnerArTxt.Name = "BhKBnerArTxt"
-        Me.BhKBnerArTxt.Size = New System.Drawing.Size(46, 13)
+        Me.BhKBnerArTxt.Size = New System.Drawing.Size(46, 16)
         Me.BhKBnerArTxt.TabIndex = 43
         Me.BhKBnerArTxt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2058,7 +2058,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM12Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM12Txt.Location = New System.Drawing.Point(527, 90)
         Me.BhKBnerM12Txt.Name = "BhKBnerM12Txt"
-        Me.BhKBnerM12Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM12Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM12Txt.TabIndex = 42
         Me.BhKBnerM12Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2067,7 +2067,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM11Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM11Txt.Location = New System.Drawing.Point(491, 90)
         Me.BhKBnerM11Txt.Name = "BhKBnerM11Txt"
-        Me.BhKBnerM11Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM11Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM11Txt.TabIndex = 41
         Me.BhKBnerM11Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2076,7 +2076,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM10Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM10Txt.Location = New System.Drawing.Point(455, 90)
         Me.BhKBnerM10Txt.Name = "BhKBnerM10Txt"
-        Me.BhKBnerM10Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM10Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM10Txt.TabIndex = 40
         Me.BhKBnerM10Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2085,7 +2085,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM9Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM9Txt.Location = New System.Drawing.Point(419, 90)
         Me.BhKBnerM9Txt.Name = "BhKBnerM9Txt"
-        Me.BhKBnerM9Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM9Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM9Txt.TabIndex = 39
         Me.BhKBnerM9Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2094,7 +2094,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM8Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM8Txt.Location = New System.Drawing.Point(383, 90)
         Me.BhKBnerM8Txt.Name = "BhKBnerM8Txt"
-        Me.BhKBnerM8Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM8Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM8Txt.TabIndex = 38
         Me.BhKBnerM8Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2103,7 +2103,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM7Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM7Txt.Location = New System.Drawing.Point(347, 90)
         Me.BhKBnerM7Txt.Name = "BhKBnerM7Txt"
-        Me.BhKBnerM7Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM7Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM7Txt.TabIndex = 37
         Me.BhKBnerM7Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2112,7 +2112,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM6Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM6Txt.Location = New System.Drawing.Point(311, 90)
         Me.BhKBnerM6Txt.Name = "BhKBnerM6Txt"
-        Me.BhKBnerM6Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM6Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM6Txt.TabIndex = 36
         Me.BhKBnerM6Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2121,7 +2121,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM5Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM5Txt.Location = New System.Drawing.Point(275, 90)
         Me.BhKBnerM5Txt.Name = "BhKBnerM5Txt"
-        Me.BhKBnerM5Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM5Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM5Txt.TabIndex = 35
         Me.BhKBnerM5Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2130,7 +2130,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM4Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM4Txt.Location = New System.Drawing.Point(235, 90)
         Me.BhKBnerM4Txt.Name = "BhKBnerM4Txt"
-        Me.BhKBnerM4Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM4Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM4Txt.TabIndex = 34
         Me.BhKBnerM4Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2139,7 +2139,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM3Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM3Txt.Location = New System.Drawing.Point(199, 90)
         Me.BhKBnerM3Txt.Name = "BhKBnerM3Txt"
-        Me.BhKBnerM3Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM3Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM3Txt.TabIndex = 33
         Me.BhKBnerM3Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2148,7 +2148,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM2Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM2Txt.Location = New System.Drawing.Point(163, 90)
         Me.BhKBnerM2Txt.Name = "BhKBnerM2Txt"
-        Me.BhKBnerM2Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM2Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM2Txt.TabIndex = 32
         Me.BhKBnerM2Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2157,7 +2157,7 @@ Partial Class BorrhalFrm
         Me.BhKBnerM1Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhKBnerM1Txt.Location = New System.Drawing.Point(127, 90)
         Me.BhKBnerM1Txt.Name = "BhKBnerM1Txt"
-        Me.BhKBnerM1Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhKBnerM1Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhKBnerM1Txt.TabIndex = 31
         Me.BhKBnerM1Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2184,7 +2184,7 @@ Partial Class BorrhalFrm
         Me.BhMArTxt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhMArTxt.Location = New System.Drawing.Point(576, 68)
         Me.BhMArTxt.Name = "BhMArTxt"
-        Me.BhMArTxt.Size = New System.Drawing.Size(46, 13)
+        Me.BhMArTxt.Size = New System.Drawing.Size(46, 16)
         Me.BhMArTxt.TabIndex = 27
         Me.BhMArTxt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2193,7 +2193,7 @@ Partial Class BorrhalFrm
         Me.BhM12Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM12Txt.Location = New System.Drawing.Point(527, 68)
         Me.BhM12Txt.Name = "BhM12Txt"
-        Me.BhM12Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM12Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM12Txt.TabIndex = 26
         Me.BhM12Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2202,7 +2202,7 @@ Partial Class BorrhalFrm
         Me.BhM11Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM11Txt.Location = New System.Drawing.Point(491, 68)
         Me.BhM11Txt.Name = "BhM11Txt"
-        Me.BhM11Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM11Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM11Txt.TabIndex = 25
         Me.BhM11Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2211,7 +2211,7 @@ Partial Class BorrhalFrm
         Me.BhM10Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM10Txt.Location = New System.Drawing.Point(455, 68)
         Me.BhM10Txt.Name = "BhM10Txt"
-        Me.BhM10Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM10Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM10Txt.TabIndex = 24
         Me.BhM10Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2220,7 +2220,7 @@ Partial Class BorrhalFrm
         Me.BhM9Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM9Txt.Location = New System.Drawing.Point(419, 68)
         Me.BhM9Txt.Name = "BhM9Txt"
-        Me.BhM9Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM9Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM9Txt.TabIndex = 23
         Me.BhM9Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2229,7 +2229,7 @@ Partial Class BorrhalFrm
         Me.BhM8Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM8Txt.Location = New System.Drawing.Point(383, 68)
         Me.BhM8Txt.Name = "BhM8Txt"
-        Me.BhM8Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM8Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM8Txt.TabIndex = 22
         Me.BhM8Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2238,7 +2238,7 @@ Partial Class BorrhalFrm
         Me.BhM7Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM7Txt.Location = New System.Drawing.Point(347, 68)
         Me.BhM7Txt.Name = "BhM7Txt"
-        Me.BhM7Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM7Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM7Txt.TabIndex = 21
         Me.BhM7Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2247,7 +2247,7 @@ Partial Class BorrhalFrm
         Me.BhM6Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM6Txt.Location = New System.Drawing.Point(311, 68)
         Me.BhM6Txt.Name = "BhM6Txt"
-        Me.BhM6Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM6Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM6Txt.TabIndex = 20
         Me.BhM6Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2256,7 +2256,7 @@ Partial Class BorrhalFrm
         Me.BhM5Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM5Txt.Location = New System.Drawing.Point(275, 68)
         Me.BhM5Txt.Name = "BhM5Txt"
-        Me.BhM5Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM5Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM5Txt.TabIndex = 19
         Me.BhM5Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2265,7 +2265,7 @@ Partial Class BorrhalFrm
         Me.BhM4Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM4Txt.Location = New System.Drawing.Point(235, 68)
         Me.BhM4Txt.Name = "BhM4Txt"
-        Me.BhM4Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM4Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM4Txt.TabIndex = 18
         Me.BhM4Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2274,7 +2274,7 @@ Partial Class BorrhalFrm
         Me.BhM3Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM3Txt.Location = New System.Drawing.Point(199, 68)
         Me.BhM3Txt.Name = "BhM3Txt"
-        Me.BhM3Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM3Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM3Txt.TabIndex = 17
         Me.BhM3Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2283,7 +2283,7 @@ Partial Class BorrhalFrm
         Me.BhM2Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM2Txt.Location = New System.Drawing.Point(163, 68)
         Me.BhM2Txt.Name = "BhM2Txt"
-        Me.BhM2Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM2Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM2Txt.TabIndex = 16
         Me.BhM2Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -2292,7 +2292,7 @@ Partial Class BorrhalFrm
         Me.BhM1Txt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BhM1Txt.Location = New System.Drawing.Point(127, 68)
         Me.BhM1Txt.Name = "BhM1Txt"
-        Me.BhM1Txt.Size = New System.Drawing.Size(30, 13)
+        Me.BhM1Txt.Size = New System.Drawing.Size(30, 16)
         Me.BhM1Txt.TabIndex = 15
         Me.BhM1Txt.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
