@@ -609,6 +609,8 @@ Partial Public Class BorrhalFrm
             BhKBAvstRor = BhDiameter - BhKBRorDimRY * 2
         End If
 
+        BhKBAvstRor = BhKBAvstRorTxt.Text / 1000
+
         BhBerakning()
 
     End Sub
