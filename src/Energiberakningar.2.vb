@@ -395,7 +395,7 @@ Partial Class Energiberakningar
         'Startvärden för borrhålsberäkningen som sätts vid uppstart
         BorrhalFrm.BergartCBox.SelectedIndex = 1
         BorrhalFrm.BhKollektorCBox.SelectedIndex = 1
-        BorrhalFrm.BhKBCBox.SelectedIndex = 0
+        BorrhalFrm.BhKBCBox.SelectedIndex = 1
         BorrhalFrm.BhBorrhalCBox.SelectedIndex = 1
         BorrhalFrm.BhTidCBox.SelectedIndex = 4
         ' This is 48 × BhSekManad (48 × 2635200 s), which means 48 months of 30.5 days each.
