@@ -49,7 +49,8 @@ Partial Friend Class Energiberakningar
             felmeddtxt = "Du måste ange två tider (eller två datum)"
             MessageBox.Show(felmeddtxt, "Glömt ange tider?", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Else
-            VarmepumpIntro.ShowDialog()
+            ' Visas icke-modalt: Avancerad visar Varmepump och KB5 borrhålsformuläret härifrån.
+            VarmepumpIntro.Show()
         End If
     End Sub
 
