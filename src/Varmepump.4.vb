@@ -384,9 +384,10 @@ Partial Friend Class Varmepump
         VisaResultat()
         ' The results are shown before the energy calculation is updated from the new values.
         Energiberakningar.UAPrd()
-        ' The wait form is only hidden when Forstagangen is exactly 2.
+        ' The wait form is only closed when Forstagangen is exactly 2. Close, not Hide: under Mono
+        ' only closing a modal form enables the forms its ShowDialog disabled.
         If Forstagangen = 2 Then
-            BeraknaVanta.Hide()
+            BeraknaVanta.Close()
             Me.BringToFront()
         End If
     End Sub
