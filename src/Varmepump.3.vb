@@ -668,6 +668,8 @@ Partial Friend Class Varmepump
 	
 	Private Sub Varmepump_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Forstagangen = 0
+		' Falsk igen om formuläret laddas på nytt (efter stängning), se slutet av Load.
+		mFormVarmepumpLoaded = False
 		
 		' Reversibel. VS, KB, VV.
 		Korrfaktor(0, 0) = 4.6 ' 35/50
