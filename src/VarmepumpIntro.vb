@@ -110,6 +110,7 @@ Partial Friend Class VarmepumpIntro
             ' VisaDriftpunkt is current because every input change ends in IndataKompr.
             Varmepump.VisaDriftpunktLabel.Text = energimodul.VisaDriftpunkt
             Varmepump.Visible = True
+            Varmepump.BringToFront()
 
         End If
 
