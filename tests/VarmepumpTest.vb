@@ -6,6 +6,15 @@ Imports System.Reflection
 ''' på 720 h i januari 2013 och -3 °C ute; driftpunkt Q1 10 kW, COPv 4.
 ''' </summary>
 Public Class VarmepumpTest
+    Implements IClassFixture(Of VarmepumpTest.Stang)
+
+    ''' <summary>Stänger huvudfönstret efter klassen, så att nästa test startar programmet på nytt.</summary>
+    Public Class Stang
+        Implements IDisposable
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Gui.Kor(Sub() Global.energibehov10B.My.MyProject.Forms.Energiberakningar.Close())
+        End Sub
+    End Class
 
     Private Shared ReadOnly Intro As Func(Of VarmepumpIntro) = Function() Global.energibehov10B.My.MyProject.Forms.VarmepumpIntro
     Private Shared ReadOnly VP As Func(Of Varmepump) = Function() Global.energibehov10B.My.MyProject.Forms.Varmepump
