@@ -133,7 +133,7 @@ Public Class VarmepumpTest
     Public Sub Avancerad_koldmedium_och_varmesanka_raknar_om_manaderna_och_huvudfonstrets_VP_energi()
         Dim aktiv As Boolean, etikett As String = ""
         Dim cop134 As Double, cop22 As Double, copKB1 As Double, ruta As String = "", summa As Double
-        Dim vpEnergi134 As String = "", vpEnergi22 As String = "", borrhal As Boolean
+        Dim vpEnergi134 As String = "", vpEnergi22 As String = "", borrhal As Boolean, tillbaka As Boolean
         Gui.Kor(Sub()
                     Dim v As Varmepump = OppnaAvancerad()
                     aktiv = v.Visible And v.Enabled
@@ -151,6 +151,7 @@ Public Class VarmepumpTest
                     borrhal = Global.energibehov10B.My.MyProject.Forms.BorrhalFrm.Visible And energimodul.KBX = 5
                     Global.energibehov10B.My.MyProject.Forms.BorrhalFrm.Hide()
                     v.Command1.PerformClick()
+                    tillbaka = Not v.Visible And Intro().Visible
                     Intro().Hide()
                 End Sub)
         Assert.True(aktiv)
@@ -162,6 +163,8 @@ Public Class VarmepumpTest
         ' Q1 = Q2 + El varje månad.
         Assert.Equal(0, summa, 9)
         Assert.True(borrhal)
+        ' Återgå döljer Varmepump och visar introfönstret igen.
+        Assert.True(tillbaka)
     End Sub
 
     <Fact>
