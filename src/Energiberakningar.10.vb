@@ -43,6 +43,20 @@ Partial Friend Class Energiberakningar
 		Varmepump.Hide()
 		BorrhalFrm.Show()
 		BorrhalFrm.Hide()
+		RemoveHandler Application.Idle, AddressOf AterstallFonster
+		AddHandler Application.Idle, AddressOf AterstallFonster
+	End Sub
+
+	''' <summary>
+	''' Under Mono a modal form that closes itself with Hide, as the forms' Återgå buttons do,
+	''' leaves the windows that its ShowDialog disabled still disabled. Once no modal form is
+	''' shown, they are enabled again.
+	''' </summary>
+	Private Shared Sub AterstallFonster(ByVal sender As Object, ByVal e As System.EventArgs)
+		If Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal AndAlso f.Visible) Then Exit Sub
+		For Each f As Form In Application.OpenForms
+			If Not f.Enabled Then f.Enabled = True
+		Next
 	End Sub
 
 	Private Sub EnergiVSArlbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnergiVSArlbl.Click

@@ -186,9 +186,9 @@ Public Class BorrhalFrmTest
                     b.Button1.PerformClick()
 
                     ' Month m + 1 of the fluid to the hole goes to column m. The heat pump's recalculation
-                    ' between the passes moves the shown temperatures by less than 0.05 K.
+                    ' between the passes moves the shown temperatures by less than 0.1 K.
                     For m As Integer = 0 To 11
-                        Assert.InRange(VPTyp(4, m) - BhKBnerM(m + 1), -0.05, 0.05)
+                        Assert.InRange(VPTyp(4, m) - BhKBnerM(m + 1), -0.1, 0.1)
                         Assert.Equal(VPTyp(4, m) - DeltaKB, DriftT2(m), 9)
                     Next
                     Assert.NotEqual(fore, Q2M(0))

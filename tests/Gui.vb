@@ -14,7 +14,7 @@ Friend Module Gui
     Public ReadOnly Meddelanden As New List(Of String)
 
     Private ReadOnly Arbete As New BlockingCollection(Of Action)
-    Private ReadOnly Hanterade As New HashSet(Of Form)
+    Private ReadOnly Hanterade As New Dictionary(Of Form, Date)
     Private Vakt As System.Windows.Forms.Timer
 
     Sub New()
@@ -47,7 +47,9 @@ Friend Module Gui
                            klar.Set()
                        End Try
                    End Sub)
-        klar.Wait()
+        If Not klar.Wait(TimeSpan.FromSeconds(60)) Then
+            Throw New TimeoutException("Öppna fönster: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & If(f.Modal, " (modal)", "") & If(f.Visible, "", " (dold)"))))
+        End If
         If fel IsNot Nothing Then Throw New Exception(fel.Message, fel)
     End Sub
 
@@ -72,9 +74,15 @@ Friend Module Gui
     End Function
 
     Private Sub Bevaka(ByVal sender As Object, ByVal e As EventArgs)
+        ' A form hidden again may be shown once more (the program keeps its default instances).
+        ' A dialog that is still up a second after it was answered (Mono may drop a Close that
+        ' comes while the dialog is still being shown) is answered again.
+        For Each f As Form In Hanterade.Keys.Where(Function(x) x.IsDisposed OrElse Not x.Visible OrElse Hanterade(x) < Date.Now.AddSeconds(-1)).ToList()
+            Hanterade.Remove(f)
+        Next
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Visible OrElse Not f.Modal OrElse Hanterade.Contains(f) Then Continue For
-            Hanterade.Add(f)
+            If Not f.Visible OrElse Not f.Modal OrElse Hanterade.ContainsKey(f) Then Continue For
+            Hanterade(f) = Date.Now
             Vakt.Stop()
             Try
                 Dim typ As Type = f.GetType()
@@ -88,6 +96,8 @@ Friend Module Gui
                 Else
                     f.Close()
                 End If
+            Catch ex As Exception
+                Console.WriteLine("BEVAKA " & f.GetType().Name & ": " & ex.ToString())
             Finally
                 Vakt.Start()
             End Try

@@ -50,7 +50,7 @@ Public Class HuvudfonsterTest
         Gui.Kor(Sub()
                     Dim f As Energiberakningar = Gui.Huvudfonster()
                     SkrivAvlasningar(f, "1036")
-                    For i As Integer = 1 To 7
+                    For i As Integer = 1 To 6
                         Gui.Dialoger.Enqueue(Sub(d)
                                                  oppnade.Add(d.GetType().Name)
                                                  d.Close()
@@ -60,6 +60,8 @@ Public Class HuvudfonsterTest
                     f.Command1.PerformClick()
                     f.Command2.PerformClick()
                     f.Command3.PerformClick()
+                    Assert.True(Gui.Fonster.VarmepumpIntro.Visible)
+                    Gui.Fonster.VarmepumpIntro.Hide()
                     f.Installningarmnu.PerformClick()
                     f.ProjektMnu.PerformClick()
                     f.Visaresultatmnu.PerformClick()
@@ -67,7 +69,7 @@ Public Class HuvudfonsterTest
                     Assert.True(Gui.Fonster.omenergi.Visible)
                     Gui.Fonster.omenergi.Close()
                 End Sub)
-        Assert.Equal({"Energtaxor", "Arstabell", "VSVVtabell", "VarmepumpIntro", "Panna", "ProjektFrm", "Resultatfrm"}, oppnade)
+        Assert.Equal({"Energtaxor", "Arstabell", "VSVVtabell", "Panna", "ProjektFrm", "Resultatfrm"}, oppnade)
     End Sub
 
 End Class

@@ -19,8 +19,11 @@ Namespace Artinsoft.VB6.Gui
             ' so the image is taken from the screen, where the form is shown, once it has painted.
             form.Refresh()
             Application.DoEvents()
+            ' Only the part of the form that lies on the screen can be copied.
+            Dim ruta As New Rectangle(form.PointToScreen(Point.Empty), bild.Size)
+            Dim synlig As Rectangle = Rectangle.Intersect(ruta, Screen.PrimaryScreen.Bounds)
             Using g As Graphics = Graphics.FromImage(bild)
-                g.CopyFromScreen(form.PointToScreen(Point.Empty), Point.Empty, bild.Size)
+                If Not synlig.IsEmpty Then g.CopyFromScreen(synlig.Location, New Point(synlig.X - ruta.X, synlig.Y - ruta.Y), synlig.Size)
             End Using
             Using dokument As New PrintDocument()
                 dokument.DocumentName = form.Text

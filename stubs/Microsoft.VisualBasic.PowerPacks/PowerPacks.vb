@@ -85,8 +85,11 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
             ' so the image is taken from the screen, where the form is shown, once it has painted.
             printForm.Refresh()
             Application.DoEvents()
+            ' Only the part of the form that lies on the screen can be copied.
+            Dim ruta As New Rectangle(printForm.PointToScreen(Point.Empty), bild.Size)
+            Dim synlig As Rectangle = Rectangle.Intersect(ruta, Screen.PrimaryScreen.Bounds)
             Using g As Graphics = Graphics.FromImage(bild)
-                g.CopyFromScreen(printForm.PointToScreen(Point.Empty), Point.Empty, bild.Size)
+                If Not synlig.IsEmpty Then g.CopyFromScreen(synlig.Location, New Point(synlig.X - ruta.X, synlig.Y - ruta.Y), synlig.Size)
             End Using
             Using dokument As New PrintDocument()
                 dokument.DocumentName = DocumentName
