@@ -31,8 +31,8 @@ Public Class Oppnabort
     ''' <summary>
     ''' Writes the current globals and control states to the database. When SparaSomFlagga is set,
     ''' new rows are built in all three tables. Otherwise the fields are written into ProjDataRad,
-    ''' EnergitaxaRad and VarmepumpRad, which only Oppnaprojekt_Click and btnDelete_Click set. So in
-    ''' that mode a project must have been opened first, or those rows are Nothing.
+    ''' EnergitaxaRad and VarmepumpRad, which Oppnaprojekt_Click, btnDelete_Click and a Spara som
+    ''' set. So in that mode a project must have been opened or saved first, or those rows are Nothing.
     ''' </summary>
     Public Sub Spara()
         'Sparar
@@ -548,12 +548,19 @@ Public Class Oppnabort
         If SparaSomFlagga Then
             DSny.Projdata.Rows.Add(NewProjDataRow)
             ProjdataTableAdapter.Update(DSny.Projdata)
+            ' The new Projdata row now holds the Postindex that the database gave it.
+            NewEnergitaxaRow.Postindex = NewProjDataRow.Postindex
+            NewVarmepumpRow.Postindex = NewProjDataRow.Postindex
             DSny.Energitaxa.Rows.Add(NewEnergitaxaRow)
             EnergitaxaTableAdapter.Update(DSny.Energitaxa)
             DSny.Varmepump.Rows.Add(NewVarmepumpRow)
             VarmepumpTableAdapter.Update(DSny.Varmepump)
+            ' A later plain Spara writes into the project just saved.
+            ProjDataRad = NewProjDataRow
+            EnergitaxaRad = NewEnergitaxaRow
+            VarmepumpRad = NewVarmepumpRow
         Else
-            ProjdataTableAdapter.Update(NewProjDataRow)
+            ProjdataTableAdapter.Update(ProjDataRad)
             EnergitaxaTableAdapter.Update(EnergitaxaRad)
             VarmepumpTableAdapter.Update(VarmepumpRad)
             ' Each table is sent in its own Try, so a failure in one still lets the other two be
