@@ -62,6 +62,7 @@ Friend Module Gui
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse Not f.Modal OrElse Hanterade.Contains(f) Then Continue For
             Hanterade.Add(f)
+            AddHandler f.VisibleChanged, AddressOf Dold
             Vakt.Stop()
             Try
                 Dim typ As Type = f.GetType()
@@ -69,7 +70,8 @@ Friend Module Gui
                     Meddelanden.Add(CStr(typ.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                     Dim knappar As Button() = typ.GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                     Dim onskat As DialogResult = If(Svar.Count > 0, Svar.Dequeue(), knappar(0).DialogResult)
-                    knappar.First(Function(k) k IsNot Nothing AndAlso k.DialogResult = onskat).PerformClick()
+                    ' Mono's buttons carry no DialogResult but its name as their text.
+                    knappar.First(Function(k) k IsNot Nothing AndAlso (k.DialogResult = onskat OrElse k.Text = onskat.ToString())).PerformClick()
                 ElseIf Dialoger.Count > 0 Then
                     Dialoger.Dequeue()(f)
                 Else
@@ -79,6 +81,14 @@ Friend Module Gui
                 Vakt.Start()
             End Try
         Next
+    End Sub
+
+    ''' <summary>A default instance shown again is a new dialog, so a hidden form is forgotten.</summary>
+    Private Sub Dold(ByVal sender As Object, ByVal e As EventArgs)
+        Dim f As Form = sender
+        If f.Visible Then Exit Sub
+        Hanterade.Remove(f)
+        RemoveHandler f.VisibleChanged, AddressOf Dold
     End Sub
 
 End Module
