@@ -41,6 +41,7 @@ Friend Module Gui
                            End If
                            uppgift()
                            Application.DoEvents()
+                           Application.RaiseIdle(EventArgs.Empty)
                        Catch ex As Exception
                            fel = ex
                        Finally
@@ -48,7 +49,7 @@ Friend Module Gui
                        End Try
                    End Sub)
         If Not klar.Wait(TimeSpan.FromSeconds(60)) Then
-            Throw New TimeoutException("Öppna fönster: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & If(f.Modal, " (modal)", "") & If(f.Visible, "", " (dold)"))))
+            Throw New TimeoutException("Öppna fönster: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & If(f.Modal, " (modal)", "") & If(f.IsDisposed, " (disposed)", "") & If(f.Visible, "", " (dold)"))))
         End If
         If fel IsNot Nothing Then Throw New Exception(fel.Message, fel)
     End Sub
@@ -90,14 +91,13 @@ Friend Module Gui
                     Meddelanden.Add(CStr(typ.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                     Dim knappar As Button() = typ.GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                     Dim onskat As DialogResult = If(Svar.Count > 0, Svar.Dequeue(), knappar(0).DialogResult)
-                    knappar.First(Function(k) k IsNot Nothing AndAlso k.DialogResult = onskat).PerformClick()
+                    ' Mono's buttons carry no DialogResult but its name as their text.
+                    knappar.First(Function(k) k IsNot Nothing AndAlso (k.DialogResult = onskat OrElse k.Text = onskat.ToString())).PerformClick()
                 ElseIf Dialoger.Count > 0 Then
                     Dialoger.Dequeue()(f)
                 Else
                     f.Close()
                 End If
-            Catch ex As Exception
-                Console.WriteLine("BEVAKA " & f.GetType().Name & ": " & ex.ToString())
             Finally
                 Vakt.Start()
             End Try

@@ -44,6 +44,12 @@ Public Class HuvudfonsterTest
                 End Sub)
     End Sub
 
+    ''' <summary>A click, then the idle moment that the message loop has before the next one.</summary>
+    Private Shared Sub Klicka(ByVal knapp As Object)
+        knapp.PerformClick()
+        Application.RaiseIdle(EventArgs.Empty)
+    End Sub
+
     <Fact>
     Public Sub Knappar_och_menyer_oppnar_sina_fonster()
         Dim oppnade As New List(Of String)
@@ -53,19 +59,19 @@ Public Class HuvudfonsterTest
                     For i As Integer = 1 To 6
                         Gui.Dialoger.Enqueue(Sub(d)
                                                  oppnade.Add(d.GetType().Name)
-                                                 d.Close()
+                                                 d.Hide()
                                              End Sub)
                     Next
-                    f.Command4.PerformClick()
-                    f.Command1.PerformClick()
-                    f.Command2.PerformClick()
-                    f.Command3.PerformClick()
+                    Klicka(f.Command4)
+                    Klicka(f.Command1)
+                    Klicka(f.Command2)
+                    Klicka(f.Command3)
                     Assert.True(Gui.Fonster.VarmepumpIntro.Visible)
                     Gui.Fonster.VarmepumpIntro.Hide()
-                    f.Installningarmnu.PerformClick()
-                    f.ProjektMnu.PerformClick()
-                    f.Visaresultatmnu.PerformClick()
-                    f.Om.PerformClick()
+                    Klicka(f.Installningarmnu)
+                    Klicka(f.ProjektMnu)
+                    Klicka(f.Visaresultatmnu)
+                    Klicka(f.Om)
                     Assert.True(Gui.Fonster.omenergi.Visible)
                     Gui.Fonster.omenergi.Close()
                 End Sub)
