@@ -668,7 +668,7 @@ Partial Friend Class Varmepump
 	
 	Private Sub Varmepump_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Forstagangen = 0
-		' Falsk igen om formuläret laddas på nytt (efter stängning), se slutet av Load.
+		' False again when the form loads anew after being closed; see the end of Load.
 		mFormVarmepumpLoaded = False
 		
 		' Reversibel. VS, KB, VV.

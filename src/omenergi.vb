@@ -3,18 +3,14 @@ Option Explicit On
 
 ''' <summary>
 ''' About window, opened without a wait by the Om menu (Om_Click calls Show). Program name and
-''' version come from the assembly information; the designer texts are the fall-back when the
-''' assembly has no title. The author and contact text follow the information notice that
+''' version come from the assembly information. The author and contact text follow the information notice that
 ''' Energiberakningar_Load shows at start-up.
 ''' </summary>
 Partial Friend Class omenergi
 
     Private Sub omenergi_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        ' Info.Title is empty when the assembly carries no AssemblyTitle attribute.
-        If My.Application.Info.Title <> "" Then
-            TitelLbl.Text = My.Application.Info.Title
-            Me.Text = "Om " & My.Application.Info.Title
-        End If
+        TitelLbl.Text = My.Application.Info.Title
+        Me.Text = "Om " & My.Application.Info.Title
         VersionLbl.Text = "Version " & My.Application.Info.Version.ToString()
     End Sub
 

@@ -15,7 +15,7 @@ Public Class BorrhalFrmTest
     ''' 5 years, 8 °C ground, 0.5 l/s in one 150 m hole, manifold PE 40 of 10 m.</summary>
     Private Shared Function Borrhal() As BorrhalFrm
         Gui.Huvudfonster()
-        Dim b As BorrhalFrm = Global.energibehov10B.My.MyProject.Forms.BorrhalFrm
+        Dim b As BorrhalFrm = Gui.Fonster.BorrhalFrm
         b.Show()
         BhMarkTemp = 8 : BhBorrhalAntal = 1 : BhLangd = 150 : BhLangdEjAkt = 6
         BhRorLangdGem = 10 : BhRorGemDNDi = 0.0352 : BhKBTryckfallOvrigt = 0 : BhKBPumpVerkn = 30
@@ -36,7 +36,7 @@ Public Class BorrhalFrmTest
     ''' <summary>The heat pump form shown and computed for the normal ground collector (KB4).</summary>
     Private Shared Function Varmepumpen() As Varmepump
         Gui.Huvudfonster()
-        Dim vp As Varmepump = Global.energibehov10B.My.MyProject.Forms.Varmepump
+        Dim vp As Varmepump = Gui.Fonster.Varmepump
         Medeleffekt = 5 : Maxeffekt = 10 : Utemedel = 0 : VPQ2 = 6 : VPE = 2
         vp.Show()
         vp.KB4Opt.Checked = True
@@ -74,7 +74,7 @@ Public Class BorrhalFrmTest
     Public Sub Bergvarme_berakna_oppnar_formen_dimensionerar_och_uppdaterar_efter_StartDelay()
         Gui.Kor(Sub()
                     Dim vp As Varmepump = Varmepumpen()
-                    Dim b As BorrhalFrm = Global.energibehov10B.My.MyProject.Forms.BorrhalFrm
+                    Dim b As BorrhalFrm = Gui.Fonster.BorrhalFrm
                     b.Hide()
                     b.BhKollektorCBox.SelectedIndex = 1
                     b.BhKBCBox.SelectedIndex = 1
@@ -143,10 +143,10 @@ Public Class BorrhalFrmTest
     Public Sub Vid_start_raknar_formen_med_den_KB_vatska_som_visas()
         Gui.Kor(Sub()
                     StangHuvudfonstret()
-                    Global.energibehov10B.My.MyProject.Forms.BorrhalFrm = Nothing
+                    Gui.Fonster.BorrhalFrm = Nothing
                     Gui.Huvudfonster()
                     Application.DoEvents()
-                    Dim b As BorrhalFrm = Global.energibehov10B.My.MyProject.Forms.BorrhalFrm
+                    Dim b As BorrhalFrm = Gui.Fonster.BorrhalFrm
                     b.Show()
                     BhBorrhalAntal = 1
                     b.OptimeraFlode.PerformClick()

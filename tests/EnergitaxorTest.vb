@@ -34,7 +34,7 @@ Public Class EnergitaxorTest
                     FJVenergiM(0) = 20
                     VPQ1 = 0
                     Gui.Meddelanden.Clear()
-                    t = Global.energibehov10B.My.MyProject.Forms.Energtaxor
+                    t = Gui.Fonster.Energtaxor
                     t.Show()
                 End Sub)
         Return t
@@ -55,7 +55,7 @@ Public Class EnergitaxorTest
     End Function
 
     Private Shared Function Arstabell() As Arstabell
-        Return Global.energibehov10B.My.MyProject.Forms.Arstabell
+        Return Gui.Fonster.Arstabell
     End Function
 
     <Fact>

@@ -9,8 +9,8 @@ Public Class ProjektTest
     Public Sub Dispose() Implements IDisposable.Dispose
         Gui.Kor(Sub()
                     ' Mono leaves it disabled after Öppna/Ta bort (the dialog hides itself).
-                    Global.energibehov10B.My.MyProject.Forms.Energiberakningar.Enabled = True
-                    Global.energibehov10B.My.MyProject.Forms.Energiberakningar.Close()
+                    Gui.Fonster.Energiberakningar.Enabled = True
+                    Gui.Fonster.Energiberakningar.Close()
                 End Sub)
     End Sub
 
@@ -96,7 +96,7 @@ Public Class ProjektTest
         Assert.Equal(" 419,75", f.EnergiTxt.Text)
         Assert.Equal("Skola", energimodul.proj)
         Assert.EndsWith("   Projekt: Skola, Hus Skola", f.Text)
-        Assert.False(Global.energibehov10B.My.MyProject.Forms.Oppnabort.Visible)
+        Assert.False(Gui.Fonster.Oppnabort.Visible)
         Assert.Empty(Gui.Meddelanden.Where(Function(m) Not m.StartsWith(VarmepumpensIndata)))
     End Sub
 
@@ -151,7 +151,7 @@ Public Class ProjektTest
     Private Shared Function NyDatabas() As Energiberakningar
         Dim f As Energiberakningar = Gui.Huvudfonster()
         AppDomain.CurrentDomain.SetData("DataDirectory", IO.Path.Combine(IO.Path.GetTempPath(), "energi-" & Guid.NewGuid().ToString("N")))
-        Global.energibehov10B.My.MyProject.Forms.Oppnabort = Nothing
+        Gui.Fonster.Oppnabort = Nothing
         Gui.Meddelanden.Clear()
         ' The reading dates of the projects saved, as Öppna puts them back into datum1 and datum2.
         energimodul.Dat1 = #1/1/2020#

@@ -43,9 +43,9 @@ Public Class UtskriftTest
                     Dim f As Energiberakningar = Gui.Huvudfonster()
                     energimodul.ToPrintNum = 0
                     energimodul.Maxeffekt = 12.34
-                    Global.energibehov10B.My.MyProject.Forms.Arstabell.ToteneArTxt.Text = "123,4"
-                    Global.energibehov10B.My.MyProject.Forms.VSVVtabell.TotkostArTxt.Text = "5 678"
-                    Global.energibehov10B.My.MyProject.Forms.VPtabell.MedelutetempTotTxt.Text = "6,5"
+                    Gui.Fonster.Arstabell.ToteneArTxt.Text = "123,4"
+                    Gui.Fonster.VSVVtabell.TotkostArTxt.Text = "5 678"
+                    Gui.Fonster.VPtabell.MedelutetempTotTxt.Text = "6,5"
                     Dim sida As PrintPageEventHandler = Sub(s, e)
                                                             If liggande.Count = 0 Then raknade = energimodul.ToPrintNum
                                                             liggande.Add(e.PageSettings.Landscape)
@@ -86,7 +86,7 @@ Public Class UtskriftTest
         Dim bakgrund As Color
         Gui.Kor(Sub()
                     Gui.Huvudfonster()
-                    Dim r As Resultatfrm = Global.energibehov10B.My.MyProject.Forms.Resultatfrm
+                    Dim r As Resultatfrm = Gui.Fonster.Resultatfrm
                     r.Show()
                     bakgrund = r.BackColor
                     Gui.Dialoger.Enqueue(Sub(d)
@@ -108,7 +108,7 @@ Public Class UtskriftTest
         IO.File.Delete(fil)
         Gui.Kor(Sub()
                     Gui.Huvudfonster()
-                    Dim b As BorrhalFrm = Global.energibehov10B.My.MyProject.Forms.BorrhalFrm
+                    Dim b As BorrhalFrm = Gui.Fonster.BorrhalFrm
                     b.Show()
                     b.PrintFormBorr.PrintAction = PrintAction.PrintToFile
                     b.PrintFormBorr.PrintFileName = fil

@@ -12,12 +12,12 @@ Public Class VarmepumpTest
     Public Class Stang
         Implements IDisposable
         Public Sub Dispose() Implements IDisposable.Dispose
-            Gui.Kor(Sub() Global.energibehov10B.My.MyProject.Forms.Energiberakningar.Close())
+            Gui.Kor(Sub() Gui.Fonster.Energiberakningar.Close())
         End Sub
     End Class
 
-    Private Shared ReadOnly Intro As Func(Of VarmepumpIntro) = Function() Global.energibehov10B.My.MyProject.Forms.VarmepumpIntro
-    Private Shared ReadOnly VP As Func(Of Varmepump) = Function() Global.energibehov10B.My.MyProject.Forms.Varmepump
+    Private Shared ReadOnly Intro As Func(Of VarmepumpIntro) = Function() Gui.Fonster.VarmepumpIntro
+    Private Shared ReadOnly VP As Func(Of Varmepump) = Function() Gui.Fonster.Varmepump
 
     ''' <summary>Huvudfönstret med avläsningarna ifyllda och värmepumpens introfönster öppnat.</summary>
     Private Shared Function OppnaIntro() As VarmepumpIntro
@@ -76,10 +76,10 @@ Public Class VarmepumpTest
                     el = vi.IndataETxt.Text.Trim()
                     q1m = energimodul.Q1M(6)
                     driftpunkt = energimodul.VisaDriftpunkt
-                    fel = Global.energibehov10B.My.MyProject.Forms.Energiberakningar.VPElPeriod.Text
+                    fel = Gui.Fonster.Energiberakningar.VPElPeriod.Text
                     vi.Command1.PerformClick()
                     synlig = vi.Visible
-                    medel = Global.energibehov10B.My.MyProject.Forms.Energiberakningar.Medeleffektlbl.Text
+                    medel = Gui.Fonster.Energiberakningar.Medeleffektlbl.Text
                 End Sub)
         ' Q2 = Q1 - Q1 / COPv = 10 - 2,5; El = 10 / 4.
         Assert.Equal("7,5", q2)
@@ -139,17 +139,17 @@ Public Class VarmepumpTest
                     aktiv = v.Visible And v.Enabled
                     etikett = v.VisaDriftpunktLabel.Text
                     cop134 = energimodul.COPM(0)
-                    vpEnergi134 = Global.energibehov10B.My.MyProject.Forms.Arstabell.VPenergiArTxt.Text
+                    vpEnergi134 = Gui.Fonster.Arstabell.VPenergiArTxt.Text
                     v.R22Opt.Checked = True
                     cop22 = energimodul.COPM(0)
-                    vpEnergi22 = Global.energibehov10B.My.MyProject.Forms.Arstabell.VPenergiArTxt.Text
+                    vpEnergi22 = Gui.Fonster.Arstabell.VPenergiArTxt.Text
                     v.KB1Opt.Checked = True
                     copKB1 = energimodul.COPM(0)
                     ruta = v.COPM1Txt.Text
                     summa = energimodul.Q1M(0) - energimodul.Q2M(0) - energimodul.EM(0)
                     v.KB5Opt.PerformClick()
-                    borrhal = Global.energibehov10B.My.MyProject.Forms.BorrhalFrm.Visible And energimodul.KBX = 5
-                    Global.energibehov10B.My.MyProject.Forms.BorrhalFrm.Hide()
+                    borrhal = Gui.Fonster.BorrhalFrm.Visible And energimodul.KBX = 5
+                    Gui.Fonster.BorrhalFrm.Hide()
                     v.Command1.PerformClick()
                     tillbaka = Not v.Visible And Intro().Visible
                     Intro().Hide()
@@ -223,8 +223,8 @@ Public Class VarmepumpTest
                                              v.KB1Opt.Checked = True
                                          End Sub)
                     Utlos(v, "OnActivated")
-                    kvar = Global.energibehov10B.My.MyProject.Forms.BeraknaVanta.Visible
-                    aktiv = v.Enabled And Global.energibehov10B.My.MyProject.Forms.Energiberakningar.Enabled
+                    kvar = Gui.Fonster.BeraknaVanta.Visible
+                    aktiv = v.Enabled And Gui.Fonster.Energiberakningar.Enabled
                     v.Command1.PerformClick()
                     Intro().Hide()
                 End Sub)

@@ -8,7 +8,6 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
     Public MustInherit Class Shape
 
         Public Property Name As String
-        Public Property BorderColor As Color = SystemColors.WindowText
 
         Public MustOverride Sub Rita(ByVal g As Graphics)
 
@@ -23,7 +22,7 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
         Public Property Y2 As Integer
 
         Public Overrides Sub Rita(ByVal g As Graphics)
-            Using penna As New Pen(BorderColor)
+            Using penna As New Pen(SystemColors.WindowText)
                 g.DrawLine(penna, X1, Y1, X2, Y2)
             End Using
         End Sub
@@ -63,10 +62,7 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
         Inherits System.ComponentModel.Component
 
         Public Enum PrintOption
-            ClientAreaOnly
-            FullWindow
             CompatibleModeClientAreaOnly
-            CompatibleModeFullWindow
         End Enum
 
         Public Property DocumentName As String = "document"
