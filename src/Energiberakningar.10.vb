@@ -185,6 +185,7 @@ Partial Friend Class Energiberakningar
 	Private Sub EnergitaxorMnu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnergitaxorMnu.Click, Command4.Click
 		' The tariff boxes show the current monthly values.
 		VisaResultatKostnader()
+		Energtaxor.DialogResult = DialogResult.None
 		Energtaxor.ShowDialog()
 	End Sub
 End Class

@@ -505,6 +505,10 @@ Partial Class Energiberakningar
         ' dialog shows the current values.
         VisaVVkorrPrd()
         VisaPannaVerkn()
+        ' Mono's ShowDialog keeps the DialogResult that the last showing left, and a form hidden
+        ' with one already set is closed, and so disposed by ReleaseResources, when its modal loop
+        ' ends. It is set back to None first, as .NET's ShowDialog does.
+        Panna.DialogResult = DialogResult.None
         Panna.ShowDialog()
 
     End Sub
@@ -528,6 +532,7 @@ Partial Class Energiberakningar
 
         VisaPannaVerkn()
         VisaVVkorrPrd()
+        Panna.DialogResult = DialogResult.None
         Panna.ShowDialog()
 
     End Sub
@@ -652,12 +657,14 @@ Partial Class Energiberakningar
 
     Public Sub ProjektMnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ProjektMnu.Click
 
+        ProjektFrm.DialogResult = DialogResult.None
         ProjektFrm.ShowDialog()
 
     End Sub
 
     Public Sub Skrivut_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Skrivut.Click
 
+        SkrivutFrm.DialogResult = DialogResult.None
         SkrivutFrm.ShowDialog()
 
     End Sub

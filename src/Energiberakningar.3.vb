@@ -55,6 +55,7 @@ Partial Friend Class Energiberakningar
     End Sub
 
     Public Sub Visaresultatmnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Visaresultatmnu.Click
+        Resultatfrm.DialogResult = DialogResult.None
         Resultatfrm.ShowDialog()
     End Sub
 

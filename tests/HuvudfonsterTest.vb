@@ -78,4 +78,46 @@ Public Class HuvudfonsterTest
         Assert.Equal({"Energtaxor", "Arstabell", "VSVVtabell", "Panna", "ProjektFrm", "Resultatfrm"}, oppnade)
     End Sub
 
+    ''' <summary>
+    ''' Projekt (OK) and Energitaxor (Återgå) hide themselves and are shown again by their menus:
+    ''' Projekt still holds the building decades that the main window's Load put in, and
+    ''' Energitaxor the basis and value chosen for the effect fee.
+    ''' </summary>
+    <Fact>
+    Public Sub Dialoger_som_doljer_sig_behaller_sitt_innehall()
+        Dim decennier As New List(Of Integer)
+        Dim effektavgift As New List(Of String)
+        Gui.Kor(Sub()
+                    Dim f As Energiberakningar = Gui.Huvudfonster()
+                    For i As Integer = 1 To 4
+                        Gui.Dialoger.Enqueue(Sub(d)
+                                                 Dim projekt As ProjektFrm = d
+                                                 ' Each main window that a test starts adds the decades again.
+                                                 decennier.Add(projekt.ByggnadArValj.Items.Cast(Of String)().Distinct().Count())
+                                                 projekt.Command1.PerformClick()
+                                             End Sub)
+                        Klicka(f.ProjektMnu)
+                    Next
+                    Gui.Dialoger.Enqueue(Sub(d)
+                                             Dim taxor As Energtaxor = d
+                                             taxor.EavgiftEgetOpt.Checked = True
+                                             taxor.EavgiftEgetTxt.Text = "150"
+                                             taxor.Command1.PerformClick()
+                                         End Sub)
+                    Klicka(f.EnergitaxorMnu)
+                    For i As Integer = 1 To 2
+                        Gui.Dialoger.Enqueue(Sub(d)
+                                                 Dim taxor As Energtaxor = d
+                                                 effektavgift.Add(taxor.EavgiftEgetOpt.Checked & " " & taxor.EavgiftEgetTxt.Text)
+                                                 taxor.Command1.PerformClick()
+                                             End Sub)
+                        Klicka(f.EnergitaxorMnu)
+                    Next
+                    ' The next test gets the tariff form as designed.
+                    Gui.Fonster.Energtaxor = Nothing
+                End Sub)
+        Assert.Equal({7, 7, 7, 7}, decennier)
+        Assert.Equal({"True 150", "True 150"}, effektavgift)
+    End Sub
+
 End Class
