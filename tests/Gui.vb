@@ -26,6 +26,20 @@ Friend Module Gui
         trad.IsBackground = True
         trad.SetApartmentState(ApartmentState.STA)
         trad.Start()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub(s, e) Kor(AddressOf SlappFonstren)
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the program's default form instances, the main window last, before the test domain
+    ''' unloads: Mono finalizes the forms that are left, and a form finalized after the form that
+    ''' owns it fails in the drawing library and ends the run before its summary.
+    ''' </summary>
+    Private Sub SlappFonstren()
+        Dim falt As FieldInfo() = GetType(Global.energibehov10B.My.MyProject.MyForms).GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        Dim formular As IEnumerable(Of Form) = falt.Select(Function(f) TryCast(f.GetValue(Fonster), Form)).Where(Function(f) f IsNot Nothing AndAlso Not f.IsDisposed)
+        For Each f As Form In formular.OrderBy(Function(x) TypeOf x Is Energiberakningar).ToList()
+            f.Dispose()
+        Next
     End Sub
 
     ''' <summary>Runs the action on the forms' thread and hands on what it throws.</summary>
@@ -71,6 +85,10 @@ Friend Module Gui
         End If
         Dim f As Energiberakningar = Global.energibehov10B.My.MyProject.Forms.Energiberakningar
         If Not f.Visible Then f.Show()
+        ' The heat-pump form recalculates through the main window every ten seconds, also just after
+        ' a test has closed it, when that makes a main window that never loaded; the tests
+        ' recalculate by their own steps.
+        Fonster.Varmepump.Timer1.Stop()
         Return f
     End Function
 
