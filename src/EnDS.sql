@@ -257,3 +257,76 @@ CREATE TABLE IF NOT EXISTS Varmepump (
     EM11SDB DOUBLE,
     EM12SDB DOUBLE
 );
+
+-- A new database holds one project, as Öppna/Ta bort expects (it shows the first project, and
+-- Ta bort keeps the last one): what Spara som stores right after the program has started with
+-- nothing typed, named Projekt, Objekt. It goes in only while Projdata is empty, so an existing
+-- database is left as it is. Both reading dates are the one that the main window shows at start,
+-- 2013-01-01: such a save stores the empty Date, which Öppna shows as 00:00:00 and cannot count
+-- weeks from.
+
+INSERT INTO Energitaxa (
+    EavgiftBerOptDB, EavgiftEgetOptDB, EavgiftEne21OptDB, EavgiftEne22OptDB, Postindex,
+    EffektAvgiftSDB, FastAvgiftSDB, FastAvgiftGasSDB, FastAvgiftElSDB, EavgiftEgetSDB,
+    OljekostSDB, EnergiavgiftM1SDB, EnergiavgiftM2SDB, EnergiavgiftM3SDB, EnergiavgiftM4SDB,
+    EnergiavgiftM5SDB, EnergiavgiftM6SDB, EnergiavgiftM7SDB, EnergiavgiftM8SDB,
+    EnergiavgiftM9SDB, EnergiavgiftM10SDB, EnergiavgiftM11SDB, EnergiavgiftM12SDB,
+    FlodesavgiftM1SDB, FlodesavgiftM2SDB, FlodesavgiftM3SDB, FlodesavgiftM4SDB,
+    FlodesavgiftM5SDB, FlodesavgiftM6SDB, FlodesavgiftM7SDB, FlodesavgiftM8SDB,
+    FlodesavgiftM9SDB, FlodesavgiftM10SDB, FlodesavgiftM11SDB, FlodesavgiftM12SDB,
+    ElLogTidM1SDB, ElLogTidM2SDB, ElLogTidM3SDB, ElLogTidM4SDB, ElLogTidM5SDB, ElLogTidM6SDB,
+    ElLogTidM7SDB, ElLogTidM8SDB, ElLogTidM9SDB, ElLogTidM10SDB, ElLogTidM11SDB, ElLogTidM12SDB,
+    ElLogAvgiftM1SDB, ElLogAvgiftM2SDB, ElLogAvgiftM3SDB, ElLogAvgiftM4SDB, ElLogAvgiftM5SDB,
+    ElLogAvgiftM6SDB, ElLogAvgiftM7SDB, ElLogAvgiftM8SDB, ElLogAvgiftM9SDB, ElLogAvgiftM10SDB,
+    ElLogAvgiftM11SDB, ElLogAvgiftM12SDB, ElHogAvgiftM1SDB, ElHogAvgiftM2SDB, ElHogAvgiftM3SDB,
+    ElHogAvgiftM4SDB, ElHogAvgiftM5SDB, ElHogAvgiftM6SDB, ElHogAvgiftM7SDB, ElHogAvgiftM8SDB,
+    ElHogAvgiftM9SDB, ElHogAvgiftM10SDB, ElHogAvgiftM11SDB, ElHogAvgiftM12SDB,
+    EffektavgiftFJVM1SDB, EffektavgiftFJVM2SDB, EffektavgiftFJVM3SDB, EffektavgiftFJVM4SDB,
+    EffektavgiftFJVM5SDB, EffektavgiftFJVM6SDB, EffektavgiftFJVM7SDB, EffektavgiftFJVM8SDB,
+    EffektavgiftFJVM9SDB, EffektavgiftFJVM10SDB, EffektavgiftFJVM11SDB, EffektavgiftFJVM12SDB
+) SELECT
+    1, 0, 0, 0, 1, 545.0, 5625.0, 500.0, 3000.0, 0.0, 12000.0, 750.0, 750.0, 750.0, 750.0,
+    750.0, 750.0, 750.0, 750.0, 750.0, 750.0, 750.0, 750.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0,
+    0.0, 0.0, 0.0, 0.0, 0.0, 6.0, 6.0, 6.0, 6.0, 24.0, 24.0, 24.0, 24.0, 24.0, 6.0, 6.0, 6.0,
+    1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.2, 1.2, 1.2, 1.2, 1.2, 1.2,
+    1.2, 1.2, 1.2, 1.2, 1.2, 1.2, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0
+WHERE NOT EXISTS (SELECT * FROM Projdata);
+
+INSERT INTO Varmepump (
+    Postindex, EgnavardenFlaggaBooleanDB1, KomptypScOptDB, KomptypSeOptDB, KomptypHeOptDB,
+    Q1CkbDB, Q2CkbDB, ElCkbDB, COPCkbDB, VPForeOptDB, VPEfterOptDB, VPParallellOptDB,
+    R5545OptDB, R6040OptDB, R7045OptDB, R8060OptDB, KBXDB, Q2VVTxtDB, Q1VVTxtDB, EVVTxtDB,
+    COPVVTxtDB, VPRTypDB, VPCOPSDB1, VPESDB, VPQ2SDB, VPQ1SDB, KondenseringSDB, ForangningSDB,
+    VPtimKorr1SDB, VPtimKorr2SDB, VPtimKorr3SDB, VPtimKorr4SDB, VPtimKorr5SDB, VPtimKorr6SDB,
+    VPtimKorr7SDB, VPtimKorr8SDB, VPtimKorr9SDB, VPtimKorr10SDB, VPtimKorr11SDB, VPtimKorr12SDB,
+    COPM1SDB, COPM2SDB, COPM3SDB, COPM4SDB, COPM5SDB, COPM6SDB, COPM7SDB, COPM8SDB, COPM9SDB,
+    COPM10SDB, COPM11SDB, COPM12SDB, Q1M1SDB, Q1M2SDB, Q1M3SDB, Q1M4SDB, Q1M5SDB, Q1M6SDB,
+    Q1M7SDB, Q1M8SDB, Q1M9SDB, Q1M10SDB, Q1M11SDB, Q1M12SDB, Q2M1SDB, Q2M2SDB, Q2M3SDB, Q2M4SDB,
+    Q2M5SDB, Q2M6SDB, Q2M7SDB, Q2M8SDB, Q2M9SDB, Q2M10SDB, Q2M11SDB, Q2M12SDB, EM1SDB, EM2SDB,
+    EM3SDB, EM4SDB, EM5SDB, EM6SDB, EM7SDB, EM8SDB, EM9SDB, EM10SDB, EM11SDB, EM12SDB
+) SELECT
+    1, 0, 1, 0, 0, 1, 1, 0, 0, 1, 0, 0, 0, 1, 0, 0, 4, '0,0', '0,0', '0,0', '0,0', 1, 0.0, 0.0,
+    0.0, 0.0, 47.0, -3.0, 0.94, 0.94, 0.95, 0.97, 0.97, 0.97, 0.97, 0.97, 0.97, 0.97, 0.96,
+    0.95, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0,
+    0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0,
+    0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0, 0.0
+WHERE NOT EXISTS (SELECT * FROM Projdata);
+
+INSERT INTO Projdata (
+    Postindex, FlaggaAvanceratBooleanDB, Dat1DateDB, Dat2DateDB, EnergitypDB, OrtDB, UtedimSDB,
+    ByggnadArValjSDB, UtemedelSDB, InnetemperaturSDB, VVAndelSDB, DTVVSDB, VVOptDB, KVOptDB,
+    PannaVSDB, Flode2NSDB, Flode1NSDB, Energi2NSDB, Energi1NSDB, BhBergartValjDB, BhVarmeledSDB,
+    BhMarkTempSDB, BhKBFlodeSDB, BhLangdSDB, BhLangdEjAktSDB, BhKollektorValjDB, BhKBValjDB,
+    BhKBMangdSDB, BhBorrhalValjDB, BhKBAvstRorSDB, BhVarmeledVattenSDB, BhTidValjSDB,
+    BhBorrhalAntalSDB, BhKBPumpVerknSDB, BhKBTryckfallOvrigtSDB, BhRorGemDNValjDB,
+    BhRorLangdGemSDB, BOASDB, projSDB, objektSDB, PannaVerknM1SDB, PannaVerknM2SDB,
+    PannaVerknM3SDB, PannaVerknM4SDB, PannaVerknM5SDB, PannaVerknM6SDB, PannaVerknM7SDB,
+    PannaVerknM8SDB, PannaVerknM9SDB, PannaVerknM10SDB, PannaVerknM11SDB, PannaVerknM12SDB, VV1,
+    VV2, VV3, VV4, VV5, VV6, VV7, VV8, VV9, VV10, VV11, VV12, VPQ1PerDB
+) SELECT
+    1, 1, '2013-01-01 00:00:00', '2013-01-01 00:00:00', 0, 3, 4, 3, 0.0, 17.0, 25.0, 45.0, 0, 1,
+    100.0, 0.0, 0.0, 0.0, 0.0, 1, 3.4, 6.6, 0.0, 0.0, 6.0, 1, 1, 0.0, 1, 0.0575, 0.6, 4, 1,
+    30.0, 0.0, -1, 0.0, 0.0, 'Projekt', 'Objekt', 90.0, 91.0, 90.0, 88.0, 83.0, 82.0, 77.0,
+    78.0, 82.0, 83.0, 88.0, 89.0, 10.5, 10.1, 10.4, 9.2, 7.5, 6.7, 5.0, 5.8, 6.7, 8.4, 9.2,
+    10.5, 0.0
+WHERE NOT EXISTS (SELECT * FROM Projdata);

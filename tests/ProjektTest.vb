@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Projects saved (Arkiv, Spara som / Spara), stepped through, opened and deleted (Arkiv,
-''' Öppna/Ta bort projekt), each test on an empty database of its own in a temporary folder.
+''' Öppna/Ta bort projekt), each test on a new database of its own in a temporary folder, which
+''' holds the one project that EnDS.sql puts in (Postindex 1, Projekt).
 ''' </summary>
 Public Class ProjektTest
     Implements IDisposable
@@ -24,10 +25,10 @@ Public Class ProjektTest
                     SparaSom(f, "Skola", 420)
                 End Sub)
         Dim projekt As EnDS.ProjdataDataTable = New EnDSTableAdapters.ProjdataTableAdapter().GetData()
-        Assert.Equal({"1 Villa Hus Villa 100 350,5", "2 Skola Hus Skola 100 420"},
+        Assert.Equal({"1 Projekt Objekt 0 0", "2 Villa Hus Villa 100 350,5", "3 Skola Hus Skola 100 420"},
                      projekt.Select(Function(r) r.Postindex & " " & r.projSDB & " " & r.objektSDB & " " & r.Energi1NSDB & " " & r.Energi2NSDB))
-        Assert.Equal({"1 1200", "2 1200"}, New EnDSTableAdapters.EnergitaxaTableAdapter().GetData().Select(Function(r) r.Postindex & " " & r.FastAvgiftSDB))
-        Assert.Equal({1, 2}, New EnDSTableAdapters.VarmepumpTableAdapter().GetData().Select(Function(r) r.Postindex))
+        Assert.Equal({"1 5625", "2 1200", "3 1200"}, New EnDSTableAdapters.EnergitaxaTableAdapter().GetData().Select(Function(r) r.Postindex & " " & r.FastAvgiftSDB))
+        Assert.Equal({1, 2, 3}, New EnDSTableAdapters.VarmepumpTableAdapter().GetData().Select(Function(r) r.Postindex))
         Assert.Empty(Gui.Meddelanden.Where(Function(m) Not m.StartsWith(VarmepumpensIndata)))
     End Sub
 
@@ -40,14 +41,17 @@ Public Class ProjektTest
                     energimodul.Energi2N = 430
                     energimodul.FastAvgift = 900
                     Spara(f)
-                    OppnaBort(f, Sub(d) d.Oppnaprojekt.PerformClick())
+                    OppnaBort(f, Sub(d)
+                                     d.btnNext.PerformClick()
+                                     d.Oppnaprojekt.PerformClick()
+                                 End Sub)
                     energimodul.Energi2N = 360
                     Spara(f)
                 End Sub)
-        Assert.Equal({"Villa 360", "Skola 430"}, New EnDSTableAdapters.ProjdataTableAdapter().GetData().Select(Function(r) r.projSDB & " " & r.Energi2NSDB))
+        Assert.Equal({"Projekt 0", "Villa 360", "Skola 430"}, New EnDSTableAdapters.ProjdataTableAdapter().GetData().Select(Function(r) r.projSDB & " " & r.Energi2NSDB))
         Dim taxor As EnDS.EnergitaxaDataTable = New EnDSTableAdapters.EnergitaxaTableAdapter().GetData()
-        Assert.Equal(2, taxor.Count)
-        Assert.Equal(900.0, taxor.FindByPostindex(2).FastAvgiftSDB)
+        Assert.Equal(3, taxor.Count)
+        Assert.Equal(900.0, taxor.FindByPostindex(3).FastAvgiftSDB)
         Assert.Empty(Gui.Meddelanden.Where(Function(m) Not m.StartsWith(VarmepumpensIndata)))
     End Sub
 
@@ -67,7 +71,7 @@ Public Class ProjektTest
                                      Next
                                  End Sub)
                 End Sub)
-        Assert.Equal({"Villa/Hus Villa/", "Villa/Hus Villa/Första post", "Skola/Hus Skola/", "Kontor/Hus Kontor/", "Kontor/Hus Kontor/Sista post", "Villa/Hus Villa/"}, visat)
+        Assert.Equal({"Projekt/Objekt/", "Projekt/Objekt/Första post", "Villa/Hus Villa/", "Kontor/Hus Kontor/", "Kontor/Hus Kontor/Sista post", "Projekt/Objekt/"}, visat)
     End Sub
 
     <Fact>
@@ -84,6 +88,7 @@ Public Class ProjektTest
                     f.Energi1.Text = "7"
                     f.Energi2.Text = "8"
                     OppnaBort(f, Sub(d)
+                                     d.btnNext.PerformClick()
                                      d.btnNext.PerformClick()
                                      d.Oppnaprojekt.PerformClick()
                                  End Sub)
@@ -116,30 +121,46 @@ Public Class ProjektTest
                                  End Sub)
                 End Sub)
         Assert.Equal({"Ta bort projektet?"}, Gui.Meddelanden)
-        Assert.Equal({"1 Villa", "3 Kontor"}, New EnDSTableAdapters.ProjdataTableAdapter().GetData().Select(Function(r) r.Postindex & " " & r.projSDB))
-        Assert.Equal({1, 3}, New EnDSTableAdapters.EnergitaxaTableAdapter().GetData().Select(Function(r) r.Postindex))
-        Assert.Equal({1, 3}, New EnDSTableAdapters.VarmepumpTableAdapter().GetData().Select(Function(r) r.Postindex))
-        Assert.Equal("Villa", visat)
+        Assert.Equal({"1 Projekt", "3 Skola", "4 Kontor"}, New EnDSTableAdapters.ProjdataTableAdapter().GetData().Select(Function(r) r.Postindex & " " & r.projSDB))
+        Assert.Equal({1, 3, 4}, New EnDSTableAdapters.EnergitaxaTableAdapter().GetData().Select(Function(r) r.Postindex))
+        Assert.Equal({1, 3, 4}, New EnDSTableAdapters.VarmepumpTableAdapter().GetData().Select(Function(r) r.Postindex))
+        Assert.Equal("Projekt", visat)
     End Sub
 
     <Fact>
-    Public Sub Ta_bort_vagrar_sista_projektet_och_Nej_behaller_projektet()
+    Public Sub Ta_bort_med_Nej_behaller_projektet()
         Gui.Kor(Sub()
                     Dim f As Energiberakningar = NyDatabas()
                     SparaSom(f, "Villa", 1)
-                    OppnaBort(f, Sub(d) d.btnDelete.PerformClick())
-                    SparaSom(f, "Skola", 2)
                     Gui.Svar.Enqueue(DialogResult.No)
                     OppnaBort(f, Sub(d) d.btnDelete.PerformClick())
                 End Sub)
-        Assert.Equal({"Det går inte att ta bort sista posten", "Ta bort projektet?"}, Gui.Meddelanden)
-        Assert.Equal({"Villa", "Skola"}, New EnDSTableAdapters.ProjdataTableAdapter().GetData().Select(Function(r) r.projSDB))
+        Assert.Equal({"Ta bort projektet?"}, Gui.Meddelanden)
+        Assert.Equal({"Projekt", "Villa"}, New EnDSTableAdapters.ProjdataTableAdapter().GetData().Select(Function(r) r.projSDB))
         Assert.Equal(2, New EnDSTableAdapters.EnergitaxaTableAdapter().GetData().Count)
         Assert.Equal(2, New EnDSTableAdapters.VarmepumpTableAdapter().GetData().Count)
     End Sub
 
+    <Fact>
+    Public Sub En_ny_databas_har_ett_projekt_som_oppnas_men_inte_tas_bort()
+        Dim visat As String = ""
+        Dim f As Energiberakningar = Nothing
+        Gui.Kor(Sub()
+                    f = NyDatabas()
+                    OppnaBort(f, Sub(d)
+                                     visat = d.ProjektTxt.Text & "/" & d.ObjektTxt.Text
+                                     d.btnDelete.PerformClick()
+                                     d.Oppnaprojekt.PerformClick()
+                                 End Sub)
+                End Sub)
+        Assert.Equal("Projekt/Objekt", visat)
+        Assert.Equal({"Det går inte att ta bort sista posten"}, Gui.Meddelanden.Where(Function(m) Not m.StartsWith(VarmepumpensIndata)))
+        Assert.EndsWith("   Projekt: Projekt, Objekt", f.Text)
+        Assert.Single(New EnDSTableAdapters.ProjdataTableAdapter().GetData())
+    End Sub
+
     ''' <summary>
-    ''' The main window as shown, then an empty database in a new folder: DataDirectory points there
+    ''' The main window as shown, then a new database in a new folder: DataDirectory points there
     ''' and Oppnabort is made anew, so its adapters create the database on first use.
     ''' </summary>
     ''' <summary>
