@@ -775,8 +775,8 @@ Partial Public Class BorrhalFrm
         Label33.Text = CStr(BhSekManad)
         Label55.Text = CStr(BhQ2arMedel)
 
-        ' This box shows BhTrTransient, the starting temperature, and not BhTrTransientTerm.
-        BhTrTransientTermTxt.Text = CStr(BhTrTransient)
+        ' This box shows BhTrTransientTerm, the transient temperature drop.
+        BhTrTransientTermTxt.Text = CStr(BhTrTransientTerm)
     End Sub
 
 End Class
