@@ -83,6 +83,7 @@ Partial Public Class BorrhalFrm
     End Sub
 
     Private Sub BhKBTryckfallOvrigtTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BhKBTryckfallOvrigtTxt.Leave
+        If Not IsNumeric(BhKBTryckfallOvrigtTxt.Text) Then Exit Sub
         ' The text is converted to a number for the comparison. An out-of-range value only warns,
         ' and the value is still stored below.
         If BhKBTryckfallOvrigtTxt.Text > 400 Or BhKBTryckfallOvrigtTxt.Text < 0 Then
@@ -117,9 +118,9 @@ Partial Public Class BorrhalFrm
     End Sub
 
     Private Sub BhBorrhalAntalTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BhBorrhalAntalTxt.Leave
-        ' An empty box is skipped entirely, so the stored count and the results keep their
-        ' previous values.
-        If BhBorrhalAntalTxt.Text <> "" Then
+        ' An empty or non-numeric box or a zero count is skipped entirely, so the stored count and
+        ' the results keep their previous values.
+        If IsNumeric(BhBorrhalAntalTxt.Text) AndAlso BhBorrhalAntalTxt.Text <> 0 Then
             If BhBorrhalAntalTxt.Text > 150 Or BhBorrhalAntalTxt.Text < 0 Then
                 MessageBox.Show("Kontrollera om värdet är rimlig", "Orimligt värde?", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
@@ -300,6 +301,7 @@ Partial Public Class BorrhalFrm
     End Sub
 
     Private Sub BhRorLangdGemTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BhRorLangdGemTxt.Leave
+        If Not IsNumeric(BhRorLangdGemTxt.Text) Then Exit Sub
         If BhRorLangdGemTxt.Text > 400 Or BhRorLangdGemTxt.Text < 0 Then
             MessageBox.Show("Kontrollera om värdet är rimlig", "Orimligt värde?", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
