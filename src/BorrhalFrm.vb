@@ -76,7 +76,7 @@ Partial Public Class BorrhalFrm
         BhKBFlodeHastGem = BhKBFlode * 0.001 * 4 / Math.PI / BhRorGemDNDi / BhRorGemDNDi
         BhKBReGem = BhKBFlodeHastGem * BhRorGemDNDi / BhKBKinVis
         If BhKBReGem > 2300 Then
-            BhKBFriktionGem = (-1.8 * Math.Log(6.9 / BhKBReGem + (BhKBYtrahet / (BhKBRorDim * 1000) / 3.7) ^ 1.11, 10)) ^ -2
+            BhKBFriktionGem = (-1.8 * Math.Log(6.9 / BhKBReGem + (BhKBYtrahet / (BhRorGemDNDi * 1000) / 3.7) ^ 1.11, 10)) ^ -2
         Else
             BhKBFriktionGem = 64 / BhKBReGem
         End If
