@@ -102,7 +102,7 @@ Partial Friend Class Energiberakningar
 			' Empty input falls back to 17. Values outside 5–22 only warn and are kept.
 			UppvStartTempTxt.Text = 17 
 		Else 
-			If CDbl(UppvStartTempTxt.Text) > 22 Or CDbl(UppvStartTempTxt.Text) < 5 Then 
+			If Not IsNumeric(UppvStartTempTxt.Text) OrElse CDbl(UppvStartTempTxt.Text) > 22 OrElse CDbl(UppvStartTempTxt.Text) < 5 Then 
 				Msg1 = "Kontrollera om angivet värde stämmer " 
 				MessageBox.Show(Msg1, "Orimligt värde?", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) 
 			End If 
@@ -111,7 +111,7 @@ Partial Friend Class Energiberakningar
 
 	Private Sub UppvStartTempTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UppvStartTempTxt.TextChanged
 		' Clearing the box keeps the previous Innetemperatur.
-		If UppvStartTempTxt.Text = "" Then Exit Sub 
+		If UppvStartTempTxt.Text = "" OrElse Not IsNumeric(UppvStartTempTxt.Text) Then Exit Sub 
 		Innetemperatur = CDbl(UppvStartTempTxt.Text) 
 		MaxeffektPrd() 
 	End Sub
