@@ -201,7 +201,7 @@ Partial Friend Class Energiberakningar
             Arstabell.VPtimM2Txt.Text = StringsHelper.Format(VPtimM(i - 1), "# ##0")
             Arstabell.VPenergiM2Txt.Text = StringsHelper.Format(VPenergiM(i - 1), "# ##0.0#")
             Arstabell.VPElenergiM2Txt.Text = StringsHelper.Format(VPElenergiM(i - 1), "# ##0.0#")
-            Arstabell.FJVenergiM2Txt.Text = StringsHelper.Format(FJVenergiM(i - 1), "# #0.0#")
+            Arstabell.FJVenergiM2Txt.Text = StringsHelper.Format(FJVenergiM(i - 1), "# ##0.0#")
             VSVVtabell.EnergiVVM2Txt.Text = StringsHelper.Format(EnergiVVM(i - 1), "# ##0.0#")
             VSVVtabell.EnergiVSM2Txt.Text = StringsHelper.Format(EnergiVSM(i - 1), "# ##0.0#")
             VSVVtabell.totene2Txt.Text = StringsHelper.Format(Totene(i - 1), "# ##0.0#")
@@ -706,7 +706,7 @@ Partial Friend Class Energiberakningar
             Arstabell.VPtimM11Txt.Text = StringsHelper.Format(VPtimM(i - 1), "# ##0")
             Arstabell.VPenergiM11Txt.Text = StringsHelper.Format(VPenergiM(i - 1), "# ##0.0#")
             Arstabell.VPElenergiM11Txt.Text = StringsHelper.Format(VPElenergiM(i - 1), "# ##0.0#")
-            Arstabell.FJVenergiM11Txt.Text = StringsHelper.Format(FJVenergiM(i - 1), "# #0.0#")
+            Arstabell.FJVenergiM11Txt.Text = StringsHelper.Format(FJVenergiM(i - 1), "# ##0.0#")
             VSVVtabell.EnergiVVM11Txt.Text = StringsHelper.Format(EnergiVVM(i - 1), "# ##0.0#")
             VSVVtabell.EnergiVSM11Txt.Text = StringsHelper.Format(EnergiVSM(i - 1), "# ##0.0#")
             VSVVtabell.totene11Txt.Text = StringsHelper.Format(Totene(i - 1), "# ##0.0#")
@@ -834,11 +834,12 @@ Partial Friend Class Energiberakningar
         KostnaderPrd()
 		'Beräkning av "energitäckning"
         If VPenergiAr = 0 And Double.TryParse(CStr(VPenergiAr), NumberStyles.Number, CultureInfo.CurrentCulture.NumberFormat, Grhst) Then
+            Energitackning = 0
         Else
             ' This is the share of delivered heat that the pump covers, in percent: 30 MWh from
             ' the pump and 10 MWh bought give 75. When VPenergiAr is 0 this line is skipped, which
-            ' also avoids 0 / 0 when both totals are zero, and Energitackning is not assigned in
-            ' this run.
+            ' also avoids 0 / 0 when both totals are zero, and Energitackning is set to 0
+            ' instead.
             Energitackning = (VPenergiAr / (FJVenergiAr + VPenergiAr)) * 100
         End If
         EnergitackningTxt = StringsHelper.Format(Energitackning, "# ##0.#")
