@@ -258,6 +258,7 @@ Partial Friend Class Energiberakningar
 				My.Forms.Energtaxor.Frame8.Text = "Elavgift/Gaskostnader"
 				Energiinneh = 1
 				PannaV = 80
+				PannaVTxT.Text = 80
 		End Select
 
 		' This runs once after whichever case matched, after Energityp, Energiinneh and PannaV
@@ -289,6 +290,7 @@ Partial Friend Class Energiberakningar
     Public Sub NyckeltalPrd()
         ' Types 3 to 6 are the four oil grades. Gas (7) falls outside this range, so it gets no
         ' base value here.
+        NyckEneMed = 0
         If Energityp > 2 And Energityp < 7 Then 'Olja
             If Ort = 1 Then
                 NyckEneMed = 21.9 'olja och gas Göteborg 2009-07-13
@@ -350,9 +352,8 @@ Partial Friend Class Energiberakningar
             End If
         End If
         
-        ' This is skipped only while NyckEneMed is still zero. NyckEneMed is not reset on entry,
-        ' so for gas, or for an Ort outside 1 to 6, it keeps the value from an earlier call, and
-        ' the ByggAr term is added onto that value.
+        ' This is skipped only while NyckEneMed is still zero. NyckEneMed is reset on entry,
+        ' so for gas, or for an Ort outside 1 to 6, it stays zero and no ByggAr term is added.
         If NyckEneMed <> 0 Then
             If Energityp > 2 And Energityp < 7 Then 'Olja
                 ' Oil types 3 to 6 add 0.74 per unit of ByggAr, and every other type reaching here
