@@ -106,6 +106,7 @@ Partial Friend Class Energiberakningar
             ' centred only as far as both strings have the same width in this font.
             P = e.Graphics.MeasureString("Energiberäkningar ver 3.0", Font).Width / 2
             e.Graphics.DrawString(energimodul.Msg, Font, Brushes.Black, pageWidth - P, Mctm)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             energimodul.Msg = "Copyright 2000, Anna Exempel  Tel 08-0000000."
             P = e.Graphics.MeasureString(energimodul.Msg, Font).Width / 2
@@ -118,6 +119,7 @@ Partial Friend Class Energiberakningar
             ' Right-aligned by subtracting the measured width from xR, so a longer date string
             ' grows to the left and never past the right margin.
             e.Graphics.DrawString("Datum: " + M, Font, Brushes.Black, xR - IntStrla, Mctm + 90)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14, FontStyle.Bold)
             e.Graphics.DrawString("indata", Font, Brushes.Black, Mclm, Mctm + 130)
             Dim Strla, halvStrlh As Integer
@@ -127,6 +129,7 @@ Partial Friend Class Energiberakningar
             Strla = e.Graphics.MeasureString("indata ", Font).Width
             halvStrlh = e.Graphics.MeasureString("indata ", Font).Height / 2
             e.Graphics.DrawLine(Pens.Black, Mclm + Strla, Mctm + 130 + halvStrlh, xR, Mctm + 130 + halvStrlh)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             ' Label4.Text is reused below as a column header and a row label, so the printout
             ' follows whatever caption the form shows.
@@ -134,11 +137,13 @@ Partial Friend Class Energiberakningar
             e.Graphics.DrawString("Ort = " + energimodul.OrtInfo, Font, Brushes.Black, x120 + 105, Mctm + 160)
             e.Graphics.DrawString("Dim ute = " + energimodul.DimUteInfo, Font, Brushes.Black, x250 + 130, Mctm + 160)
             e.Graphics.DrawString("Bryttemp. = " & energimodul.Innetemperatur & "°C", Font, Brushes.Black, x475 + 55, Mctm + 160)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14, FontStyle.Bold)
             e.Graphics.DrawString("Avläsningsvärden", Font, Brushes.Black, Mclm, Mctm + 200)
             Strla = e.Graphics.MeasureString("Avläsningsvärden ", Font).Width
             halvStrlh = e.Graphics.MeasureString("Avläsningsvärden ", Font).Height / 2
             e.Graphics.DrawLine(Pens.Black, Mclm + Strla, Mctm + 200 + halvStrlh, xR, Mctm + 200 + halvStrlh)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             e.Graphics.DrawString("Datum/tid", Font, Brushes.Black, x20, Mctm + 230)
             e.Graphics.DrawString(Label4.Text, Font, Brushes.Black, x250, Mctm + 230)
@@ -179,11 +184,13 @@ Partial Friend Class Energiberakningar
             If energimodul.Energityp > 2 And energimodul.Energityp < 7 And energimodul.VPQ1 = 0 Then
                 e.Graphics.DrawString("Värmepannans verkningsgrad under avläsningsperioden: " + StringsHelper.Format(energimodul.PannaV, "# ##0.#") + " % ", Font, Brushes.Black, x20, Mctm + 310 + 60)
             End If
+            Font.Dispose()
             Font = New Font("Times New Roman", 14, FontStyle.Bold)
             e.Graphics.DrawString("Resultat", Font, Brushes.Black, Mclm, Mctm + 435)
             Strla = e.Graphics.MeasureString("Resultat ", Font).Width
             halvStrlh = e.Graphics.MeasureString("Resultat ", Font).Height / 2
             e.Graphics.DrawLine(Pens.Black, Mclm + Strla, Mctm + 435 + halvStrlh, xR, Mctm + 435 + halvStrlh)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             e.Graphics.DrawString("Effekt", Font, Brushes.Black, x250, Mctm + 465)
             e.Graphics.DrawString("Energi", Font, Brushes.Black, x575, Mctm + 465)
@@ -226,11 +233,13 @@ Partial Friend Class Energiberakningar
             Else
                 e.Graphics.DrawString(StringsHelper.Format((energimodul.ToteneAr), "# ##0.#") + " MWh", Font, Brushes.Black, x575, Mctm + 570)
             End If
+            Font.Dispose()
             Font = New Font("Times New Roman", 14, FontStyle.Bold)
             e.Graphics.DrawString("Energiproduktion", Font, Brushes.Black, Mclm, Mctm + 610)
             Strla = e.Graphics.MeasureString("Energiproduktion ", Font).Width
             halvStrlh = e.Graphics.MeasureString("Energiproduktion ", Font).Height / 2
             e.Graphics.DrawLine(Pens.Black, Mclm + Strla, Mctm + 610 + halvStrlh, xR, Mctm + 610 + halvStrlh)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             ' The production table takes its energy and cost figures from the Arstabell form
             ' fields as text. It shows whatever that form last computed and is not affected by the
@@ -279,11 +288,13 @@ Partial Friend Class Energiberakningar
                 e.Graphics.DrawString(energimodul.Msg, Font, Brushes.Black, Mclm, Mctm + 755)
             End If
             '
+            Font.Dispose()
             Font = New Font("Times New Roman", 14, FontStyle.Bold)
             e.Graphics.DrawString("Nyckeltal", Font, Brushes.Black, Mclm, Mctm + 795)
             Strla = e.Graphics.MeasureString("Nyckeltal ", Font).Width
             halvStrlh = e.Graphics.MeasureString("Nyckeltal ", Font).Height / 2
             e.Graphics.DrawLine(Pens.Black, Mclm + Strla, Mctm + 795 + halvStrlh, xR, Mctm + 795 + halvStrlh)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             e.Graphics.DrawString("Boarea ", Font, Brushes.Black, Mclm, Mctm + 825)
             ' BOA is joined with & and printed unformatted, unlike the figures next to it.
@@ -347,6 +358,7 @@ Partial Friend Class Energiberakningar
 
             ' Clearing the flag is what moves the next PrintPage call on to the following page.
             ' Without it page 1 would print on every call.
+            Font.Dispose()
             energimodul.SkrivutSida1 = False
         ElseIf SkrivutSida2 = True Then
             Dim Font As New Font("Times New Roman", 32, FontStyle.Bold)
@@ -354,6 +366,7 @@ Partial Friend Class Energiberakningar
             x025 = ((sY - Mclm - Mcrm) / 2)
             P = e.Graphics.MeasureString("Energiberäkningar ver 3.0", Font).Width / 2
             e.Graphics.DrawString(energimodul.Msg, Font, Brushes.Black, Mclm + x025 - P, Mctm)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             energimodul.Msg = "Copyright 2000, Anna Exempel  Tel 08-0000000."
             P = e.Graphics.MeasureString(energimodul.Msg, Font).Width / 2
@@ -364,6 +377,7 @@ Partial Friend Class Energiberakningar
             Dim IntStrla As Integer
             IntStrla = e.Graphics.MeasureString("Datum: " + M, Font).Width
             e.Graphics.DrawString("Datum: " + M, Font, Brushes.Black, xR - IntStrla, Mctm + 90)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14, FontStyle.Bold)
             ' Pages 2 to 4 share one layout: a bold heading, then a full-width rule at +155. Two
             ' or three header lines follow, taken from the labels of the matching form, then a
@@ -376,6 +390,7 @@ Partial Friend Class Energiberakningar
             e.Graphics.DrawString(Arstabell.Label15.Text, Font, Brushes.Black, xM155, Mctm + 180)
             e.Graphics.DrawString(Arstabell.Label14.Text, Font, Brushes.Black, xM425, Mctm + 180)
             e.Graphics.DrawString(Arstabell.Label24.Text, Font, Brushes.Black, xM770, Mctm + 180)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             e.Graphics.DrawString(Arstabell.Label16.Text, Font, Brushes.Black, xM125, Mctm + 205)
             e.Graphics.DrawString(Arstabell.Label25.Text, Font, Brushes.Black, xM220, Mctm + 205)
@@ -543,6 +558,7 @@ Partial Friend Class Energiberakningar
             e.Graphics.DrawString(Arstabell.VPtimArTxt.Text, Font, Brushes.Black, xM955, Mctm + 610)
             e.Graphics.DrawString("Användaren ansvarar ensam för resultatet.", Font, Brushes.Black, Mclm, Mctm + 650)
             ' Clears page 2 so the next call moves on to page 3 or 4.
+            Font.Dispose()
             SkrivutSida2 = False
         ElseIf SkrivutSida3 = True Then
             Dim Font As New Font("Times New Roman", 32, FontStyle.Bold)
@@ -550,6 +566,7 @@ Partial Friend Class Energiberakningar
             x025 = ((sY - Mclm - Mcrm) / 2)
             P = e.Graphics.MeasureString("Energiberäkningar ver 3.0", Font).Width / 2
             e.Graphics.DrawString(energimodul.Msg, Font, Brushes.Black, Mclm + x025 - P, Mctm)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             energimodul.Msg = "Copyright 2000, Anna Exempel  Tel 08-0000000."
             P = e.Graphics.MeasureString(energimodul.Msg, Font).Width / 2
@@ -560,6 +577,7 @@ Partial Friend Class Energiberakningar
             Dim IntStrla As Integer
             IntStrla = e.Graphics.MeasureString("Datum: " + M, Font).Width
             e.Graphics.DrawString("Datum: " + M, Font, Brushes.Black, xR - IntStrla, Mctm + 90)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14, FontStyle.Bold)
             ' Same grid as page 2 but without the xM660 column. The hot-water block of energy,
             ' quantity and cost is followed directly by space heating at xM760.
@@ -568,6 +586,7 @@ Partial Friend Class Energiberakningar
             e.Graphics.DrawString(VSVVtabell.Label15.Text, Font, Brushes.Black, xM155, Mctm + 180)
             e.Graphics.DrawString(VSVVtabell.Label14.Text, Font, Brushes.Black, xM425, Mctm + 180)
             e.Graphics.DrawString(VSVVtabell.Label24.Text, Font, Brushes.Black, xM770, Mctm + 180)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             e.Graphics.DrawString(VSVVtabell.Label16.Text, Font, Brushes.Black, xM125, Mctm + 205)
             e.Graphics.DrawString(VSVVtabell.Label25.Text, Font, Brushes.Black, xM220, Mctm + 205)
@@ -707,6 +726,7 @@ Partial Friend Class Energiberakningar
             '
             e.Graphics.DrawString("Användaren ansvarar ensam för resultatet.", Font, Brushes.Black, Mclm, Mctm + 650)
             ' Clears page 3 so the next call moves on to page 4.
+            Font.Dispose()
             SkrivutSida3 = False
 
         ElseIf SkrivutSida4 = True Then
@@ -715,6 +735,7 @@ Partial Friend Class Energiberakningar
             x025 = ((sY - Mclm - Mcrm) / 2)
             P = e.Graphics.MeasureString("Energiberäkningar ver 3.0", Font).Width / 2
             e.Graphics.DrawString(energimodul.Msg, Font, Brushes.Black, Mclm + x025 - P, Mctm)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             energimodul.Msg = "Copyright 2000, Anna Exempel  Tel 08-0000000."
             P = e.Graphics.MeasureString(energimodul.Msg, Font).Width / 2
@@ -725,6 +746,7 @@ Partial Friend Class Energiberakningar
             Dim IntStrla As Integer
             IntStrla = e.Graphics.MeasureString("Datum: " + M, Font).Width
             e.Graphics.DrawString("Datum: " + M, Font, Brushes.Black, xR - IntStrla, Mctm + 90)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14, FontStyle.Bold)
             ' Temperature table from VPtabell. Its header offsets differ from pages 2 and 3, while
             ' the month rows keep the xM columns, with running times at xM710 and xM845.
@@ -733,6 +755,7 @@ Partial Friend Class Energiberakningar
             e.Graphics.DrawString(VPtabell.Label15.Text, Font, Brushes.Black, xM155 - 35, Mctm + 180)
             e.Graphics.DrawString(VPtabell.Label14.Text, Font, Brushes.Black, xM350 - 30, Mctm + 180)
             e.Graphics.DrawString(VPtabell.Label24.Text, Font, Brushes.Black, xM770, Mctm + 180)
+            Font.Dispose()
             Font = New Font("Times New Roman", 14)
             e.Graphics.DrawString(VPtabell.Label16.Text, Font, Brushes.Black, xM155, Mctm + 205)
             e.Graphics.DrawString(VPtabell.Label26.Text, Font, Brushes.Black, xM350 - 40, Mctm + 205)
@@ -854,6 +877,7 @@ Partial Friend Class Energiberakningar
             e.Graphics.DrawString("Användaren ansvarar ensam för resultatet.", Font, Brushes.Black, Mclm, Mctm + 650)
             ' Last page of the chain. With no flag left set, any further calls in this job draw
             ' nothing.
+            Font.Dispose()
             SkrivutSida4 = False
         End If
         ' a counts the pages already printed in this job and keeps its value between calls. If
