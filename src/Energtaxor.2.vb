@@ -52,7 +52,7 @@ Partial Friend Class Energtaxor
     ''' in the control name.
     ''' </summary>
     Private Sub EffektavgiftM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM1Txt.Leave
-        EffektavgiftFJVM(0) = CDbl(EffektavgiftM1Txt.Text)
+        EffektavgiftFJVM(0) = StringsHelper.ToDoubleSafe(EffektavgiftM1Txt.Text)
     End Sub
 
     ''' <summary>
@@ -90,7 +90,7 @@ Partial Friend Class Energtaxor
 
     Private Sub EffektavgiftM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM2Txt.Leave
         ' The second month writes slot 1 of EffektavgiftFJVM. Nothing is recalculated here.
-        EffektavgiftFJVM(1) = CDbl(EffektavgiftM2Txt.Text)
+        EffektavgiftFJVM(1) = StringsHelper.ToDoubleSafe(EffektavgiftM2Txt.Text)
     End Sub
 
     Private Sub EffektavgiftM3Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM3Txt.Enter
@@ -121,7 +121,7 @@ Partial Friend Class Energtaxor
     End Sub
 
     Private Sub EffektavgiftM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM3Txt.Leave
-        EffektavgiftFJVM(2) = CDbl(EffektavgiftM3Txt.Text)
+        EffektavgiftFJVM(2) = StringsHelper.ToDoubleSafe(EffektavgiftM3Txt.Text)
     End Sub
 
     Private Sub EffektavgiftM4Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM4Txt.Enter
@@ -152,7 +152,7 @@ Partial Friend Class Energtaxor
     End Sub
 
     Private Sub EffektavgiftM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM4Txt.Leave
-        EffektavgiftFJVM(3) = CDbl(EffektavgiftM4Txt.Text)
+        EffektavgiftFJVM(3) = StringsHelper.ToDoubleSafe(EffektavgiftM4Txt.Text)
     End Sub
 
     Private Sub EffektavgiftM5Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM5Txt.Enter
@@ -183,7 +183,7 @@ Partial Friend Class Energtaxor
     End Sub
 
     Private Sub EffektavgiftM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM5Txt.Leave
-        EffektavgiftFJVM(4) = CDbl(EffektavgiftM5Txt.Text)
+        EffektavgiftFJVM(4) = StringsHelper.ToDoubleSafe(EffektavgiftM5Txt.Text)
     End Sub
 
     Private Sub EffektavgiftM6Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM6Txt.Enter
@@ -216,7 +216,7 @@ Partial Friend Class Energtaxor
     Private Sub EffektavgiftM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM6Txt.Leave
         ' The sixth month writes slot 5. Like the other EffektavgiftFJVM fields, it has no upper
         ' limit.
-        EffektavgiftFJVM(5) = CDbl(EffektavgiftM6Txt.Text)
+        EffektavgiftFJVM(5) = StringsHelper.ToDoubleSafe(EffektavgiftM6Txt.Text)
     End Sub
 
     Private Sub EffektavgiftM7Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM7Txt.Enter
@@ -247,7 +247,7 @@ Partial Friend Class Energtaxor
     End Sub
 
     Private Sub EffektavgiftM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM7Txt.Leave
-        EffektavgiftFJVM(6) = CDbl(EffektavgiftM7Txt.Text)
+        EffektavgiftFJVM(6) = StringsHelper.ToDoubleSafe(EffektavgiftM7Txt.Text)
     End Sub
 
     Private Sub EffektavgiftM8Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM8Txt.Enter
@@ -278,7 +278,7 @@ Partial Friend Class Energtaxor
     End Sub
 
     Private Sub EffektavgiftM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM8Txt.Leave
-        EffektavgiftFJVM(7) = CDbl(EffektavgiftM8Txt.Text)
+        EffektavgiftFJVM(7) = StringsHelper.ToDoubleSafe(EffektavgiftM8Txt.Text)
     End Sub
 
     Private Sub EffektavgiftM9Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM9Txt.Enter
@@ -311,7 +311,7 @@ Partial Friend Class Energtaxor
 
     Private Sub EffektavgiftM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM9Txt.Leave
         ' The ninth month writes slot 8, the highest EffektavgiftFJVM slot set in this form.
-        EffektavgiftFJVM(8) = CDbl(EffektavgiftM9Txt.Text)
+        EffektavgiftFJVM(8) = StringsHelper.ToDoubleSafe(EffektavgiftM9Txt.Text)
     End Sub
 
     Private Sub EffektAvgiftTxt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektAvgiftTxt.Enter
@@ -356,7 +356,7 @@ Partial Friend Class Energtaxor
         Else
             ' The value is stored before the two calls below, so both recalculations run with the
             ' new value already in place.
-            EffektAvgift = CDbl(EffektAvgiftTxt.Text)
+            EffektAvgift = StringsHelper.ToDoubleSafe(EffektAvgiftTxt.Text)
             Call EffektAvgiftFJVPrd()
             ' Refreshes the cost totals on Energiberakningar through its default form instance,
             ' after this form's own recalculation has finished.
@@ -407,7 +407,7 @@ Partial Friend Class Energtaxor
         Else
             ' Elkost1Prd runs once for every accepted field, so stepping through all twelve months
             ' recalculates twelve times.
-            ElHogAvgiftM(9) = CDbl(ElHogavgiftM10Txt.Text)
+            ElHogAvgiftM(9) = StringsHelper.ToDoubleSafe(ElHogavgiftM10Txt.Text)
             Call Elkost1Prd()
         End If
     End Sub
@@ -444,7 +444,7 @@ Partial Friend Class Energtaxor
             Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
             ElHogavgiftM11Txt.Text = StringsHelper.Format(ElHogAvgiftM(10), "# ##0.0#")
         Else
-            ElHogAvgiftM(10) = CDbl(ElHogavgiftM11Txt.Text)
+            ElHogAvgiftM(10) = StringsHelper.ToDoubleSafe(ElHogavgiftM11Txt.Text)
             Call Elkost1Prd()
         End If
     End Sub
@@ -486,7 +486,7 @@ Partial Friend Class Energtaxor
             Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
             ElHogavgiftM12Txt.Text = StringsHelper.Format(ElHogAvgiftM(11), "# ##0.0#")
         Else
-            ElHogAvgiftM(11) = CDbl(ElHogavgiftM12Txt.Text)
+            ElHogAvgiftM(11) = StringsHelper.ToDoubleSafe(ElHogavgiftM12Txt.Text)
             Call Elkost1Prd()
         End If
     End Sub
@@ -528,7 +528,7 @@ Partial Friend Class Energtaxor
             Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
             ElHogavgiftM1Txt.Text = StringsHelper.Format(ElHogAvgiftM(0), "# ##0.0#")
         Else
-            ElHogAvgiftM(0) = CDbl(ElHogavgiftM1Txt.Text)
+            ElHogAvgiftM(0) = StringsHelper.ToDoubleSafe(ElHogavgiftM1Txt.Text)
             Call Elkost1Prd()
         End If
     End Sub
@@ -565,7 +565,7 @@ Partial Friend Class Energtaxor
             Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
             ElHogavgiftM2Txt.Text = StringsHelper.Format(ElHogAvgiftM(1), "# ##0.0#")
         Else
-            ElHogAvgiftM(1) = CDbl(ElHogavgiftM2Txt.Text)
+            ElHogAvgiftM(1) = StringsHelper.ToDoubleSafe(ElHogavgiftM2Txt.Text)
             Call Elkost1Prd()
         End If
     End Sub
@@ -602,7 +602,7 @@ Partial Friend Class Energtaxor
             Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
             ElHogavgiftM3Txt.Text = StringsHelper.Format(ElHogAvgiftM(2), "# ##0.0#")
         Else
-            ElHogAvgiftM(2) = CDbl(ElHogavgiftM3Txt.Text)
+            ElHogAvgiftM(2) = StringsHelper.ToDoubleSafe(ElHogavgiftM3Txt.Text)
             Call Elkost1Prd()
         End If
     End Sub
@@ -639,7 +639,7 @@ Partial Friend Class Energtaxor
             Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
             ElHogavgiftM4Txt.Text = StringsHelper.Format(ElHogAvgiftM(3), "# ##0.0#")
         Else
-            ElHogAvgiftM(3) = CDbl(ElHogavgiftM4Txt.Text)
+            ElHogAvgiftM(3) = StringsHelper.ToDoubleSafe(ElHogavgiftM4Txt.Text)
             Call Elkost1Prd()
         End If
     End Sub
@@ -676,7 +676,7 @@ Partial Friend Class Energtaxor
             Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
             ElHogavgiftM5Txt.Text = StringsHelper.Format(ElHogAvgiftM(4), "# ##0.0#")
         Else
-            ElHogAvgiftM(4) = CDbl(ElHogavgiftM5Txt.Text)
+            ElHogAvgiftM(4) = StringsHelper.ToDoubleSafe(ElHogavgiftM5Txt.Text)
             Call Elkost1Prd()
         End If
     End Sub
