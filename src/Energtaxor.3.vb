@@ -16,7 +16,7 @@ Partial Friend Class Energtaxor
 		Else
 			' Box MnTxt stores into index n − 1, so M6 goes to index 5. The array is updated
 			' before Elkost1Prd so the recalculation sees the new value.
-			ElHogAvgiftM(5) = CDbl(ElHogavgiftM6Txt.Text)
+			ElHogAvgiftM(5) = StringsHelper.ToDoubleSafe(ElHogavgiftM6Txt.Text)
 			Elkost1Prd()
 		End If
 	End Sub
@@ -77,7 +77,7 @@ Partial Friend Class Energtaxor
 			Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
 			ElHogavgiftM7Txt.Text = StringsHelper.Format(ElHogAvgiftM(6), "# ##0.0#")
 		Else
-			ElHogAvgiftM(6) = CDbl(ElHogavgiftM7Txt.Text)
+			ElHogAvgiftM(6) = StringsHelper.ToDoubleSafe(ElHogavgiftM7Txt.Text)
 			Elkost1Prd()
 		End If
 	End Sub
@@ -119,7 +119,7 @@ Partial Friend Class Energtaxor
 			Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
 			ElHogavgiftM8Txt.Text = StringsHelper.Format(ElHogAvgiftM(7), "# ##0.0#")
 		Else
-			ElHogAvgiftM(7) = CDbl(ElHogavgiftM8Txt.Text)
+			ElHogAvgiftM(7) = StringsHelper.ToDoubleSafe(ElHogavgiftM8Txt.Text)
 			Elkost1Prd()
 		End If
 	End Sub
@@ -161,7 +161,7 @@ Partial Friend Class Energtaxor
 			Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
 			ElHogavgiftM9Txt.Text = StringsHelper.Format(ElHogAvgiftM(8), "# ##0.0#")
 		Else
-			ElHogAvgiftM(8) = CDbl(ElHogavgiftM9Txt.Text)
+			ElHogAvgiftM(8) = StringsHelper.ToDoubleSafe(ElHogavgiftM9Txt.Text)
 			Elkost1Prd()
 		End If
 	End Sub
@@ -212,7 +212,7 @@ Partial Friend Class Energtaxor
 
 		' The value is read back from the box after clamping, so the stored value always matches
 		' what is shown. Month 10 goes to index 9.
-		ElLogTidM(9) = CDbl(ElLogTidM10Txt.Text)
+		ElLogTidM(9) = StringsHelper.ToDoubleSafe(ElLogTidM10Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -256,7 +256,7 @@ Partial Friend Class Energtaxor
 		End If
 
 		' Month 11 is stored in index 10 after the same 0–24 clamp.
-		ElLogTidM(10) = CDbl(ElLogTidM11Txt.Text)
+		ElLogTidM(10) = StringsHelper.ToDoubleSafe(ElLogTidM11Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -301,7 +301,7 @@ Partial Friend Class Energtaxor
 		End If
 
 		' Month 12 is stored in index 11 after the same 0–24 clamp.
-		ElLogTidM(11) = CDbl(ElLogTidM12Txt.Text)
+		ElLogTidM(11) = StringsHelper.ToDoubleSafe(ElLogTidM12Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -346,7 +346,7 @@ Partial Friend Class Energtaxor
 		End If
 
 		' Month 1 is stored in index 0. The clamp above keeps it within 0–24.
-		ElLogTidM(0) = CDbl(ElLogTidM1Txt.Text)
+		ElLogTidM(0) = StringsHelper.ToDoubleSafe(ElLogTidM1Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -389,7 +389,7 @@ Partial Friend Class Energtaxor
 			ElLogTidM2Txt.Text = 24
 		End If
 
-		ElLogTidM(1) = CDbl(ElLogTidM2Txt.Text)
+		ElLogTidM(1) = StringsHelper.ToDoubleSafe(ElLogTidM2Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -432,7 +432,7 @@ Partial Friend Class Energtaxor
 			ElLogTidM3Txt.Text = 24
 		End If
 
-		ElLogTidM(2) = CDbl(ElLogTidM3Txt.Text)
+		ElLogTidM(2) = StringsHelper.ToDoubleSafe(ElLogTidM3Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -475,7 +475,7 @@ Partial Friend Class Energtaxor
 			ElLogTidM4Txt.Text = 24
 		End If
 
-		ElLogTidM(3) = CDbl(ElLogTidM4Txt.Text)
+		ElLogTidM(3) = StringsHelper.ToDoubleSafe(ElLogTidM4Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -518,7 +518,7 @@ Partial Friend Class Energtaxor
 			ElLogTidM5Txt.Text = 24
 		End If
 
-		ElLogTidM(4) = CDbl(ElLogTidM5Txt.Text)
+		ElLogTidM(4) = StringsHelper.ToDoubleSafe(ElLogTidM5Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -561,7 +561,7 @@ Partial Friend Class Energtaxor
 			ElLogTidM6Txt.Text = 24
 		End If
 
-		ElLogTidM(5) = CDbl(ElLogTidM6Txt.Text)
+		ElLogTidM(5) = StringsHelper.ToDoubleSafe(ElLogTidM6Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -604,7 +604,7 @@ Partial Friend Class Energtaxor
 			ElLogTidM7Txt.Text = 24
 		End If
 
-		ElLogTidM(6) = CDbl(ElLogTidM7Txt.Text)
+		ElLogTidM(6) = StringsHelper.ToDoubleSafe(ElLogTidM7Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -647,7 +647,7 @@ Partial Friend Class Energtaxor
 			ElLogTidM8Txt.Text = 24
 		End If
 
-		ElLogTidM(7) = CDbl(ElLogTidM8Txt.Text)
+		ElLogTidM(7) = StringsHelper.ToDoubleSafe(ElLogTidM8Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -690,7 +690,7 @@ Partial Friend Class Energtaxor
 			ElLogTidM9Txt.Text = 24
 		End If
 
-		ElLogTidM(8) = CDbl(ElLogTidM9Txt.Text)
+		ElLogTidM(8) = StringsHelper.ToDoubleSafe(ElLogTidM9Txt.Text)
 		Elkost1Prd()
 	End Sub
 
@@ -740,9 +740,10 @@ Partial Friend Class Energtaxor
 			Elkost1Prd()
 		Else
 			' Text that does not parse, such as an empty box or "abc", resets the fixed fee to 0
-			' and shows "0" in the box. Elkost1Prd is called only on the success branch.
+			' and shows "0" in the box. Elkost1Prd then recalculates with the reset fee.
 			FastAvgiftEl = 0
 			FastAvgiftElTxt.Text = FastAvgiftEl
+			Elkost1Prd()
 		End If
 	End Sub
 
