@@ -17,9 +17,9 @@ Partial Friend Class Energtaxor
 			Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
 			ElLogavgiftM7Txt.Text = StringsHelper.Format(ElLogAvgiftM(6), "# ##0.00#")
 		Else
-			' CDbl parses with the current culture, which is where the decimal comma from the
-			' KeyPress filter is read.
-			ElLogAvgiftM(6) = CDbl(ElLogavgiftM7Txt.Text)
+			' ToDoubleSafe parses with the current culture, which is where the decimal comma from
+			' the KeyPress filter is read; an empty box gives 0.
+			ElLogAvgiftM(6) = StringsHelper.ToDoubleSafe(ElLogavgiftM7Txt.Text)
 			Elkost1Prd()
 		End If
 	End Sub
@@ -67,7 +67,7 @@ Partial Friend Class Energtaxor
 			Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
 			ElLogavgiftM8Txt.Text = StringsHelper.Format(ElLogAvgiftM(7), "# ##0.00#")
 		Else
-			ElLogAvgiftM(7) = CDbl(ElLogavgiftM8Txt.Text)
+			ElLogAvgiftM(7) = StringsHelper.ToDoubleSafe(ElLogavgiftM8Txt.Text)
 			Elkost1Prd()
 		End If
 	End Sub
@@ -104,7 +104,7 @@ Partial Friend Class Energtaxor
 			Msg = MessageBox.Show("Felaktigt värde angivet?", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
 			ElLogavgiftM9Txt.Text = StringsHelper.Format(ElLogAvgiftM(8), "# ##0.00#")
 		Else
-			ElLogAvgiftM(8) = CDbl(ElLogavgiftM9Txt.Text)
+			ElLogAvgiftM(8) = StringsHelper.ToDoubleSafe(ElLogavgiftM9Txt.Text)
 			Elkost1Prd()
 		End If
 	End Sub
