@@ -178,7 +178,7 @@ Partial Friend Class Energtaxor
 	
 	Private Sub EffektavgiftM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM10Txt.Leave
 		' The monthly array is zero-based, so month 10 goes to index 9.
-		EffektavgiftFJVM(9) = CDbl(EffektavgiftM10Txt.Text)
+		EffektavgiftFJVM(9) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(EffektavgiftM10Txt.Text)
 	End Sub
 	
 	Private Sub EffektavgiftM11Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM11Txt.Enter
@@ -210,7 +210,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub EffektavgiftM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM11Txt.Leave
-		EffektavgiftFJVM(10) = CDbl(EffektavgiftM11Txt.Text)
+		EffektavgiftFJVM(10) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(EffektavgiftM11Txt.Text)
 	End Sub
 	
 	Private Sub EffektavgiftM12Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM12Txt.Enter
@@ -243,7 +243,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub EffektavgiftM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM12Txt.Leave
-		EffektavgiftFJVM(11) = CDbl(EffektavgiftM12Txt.Text)
+		EffektavgiftFJVM(11) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(EffektavgiftM12Txt.Text)
 	End Sub
 	
 	Private Sub EffektavgiftM1Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektavgiftM1Txt.Enter
