@@ -146,7 +146,7 @@ Partial Friend Class Varmepump
     Private Sub COPM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM10Txt.Leave
         ' In own-values mode the text is stored. In computed mode any edit is discarded and the
         ' box is reset from the array.
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM10Txt.Text) Then
             ' The array is zero-based, so COPM10Txt writes COPM(9), just as COPM1Txt writes
             ' COPM(0). CDbl reads the text as typed, including the comma from the key filter.
             COPM(9) = CDbl(COPM10Txt.Text)
@@ -187,7 +187,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM11Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM11Txt.Text) Then
             COPM(10) = CDbl(COPM11Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -226,7 +226,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM12Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM12Txt.Text) Then
             COPM(11) = CDbl(COPM12Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -264,7 +264,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM1Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM1Txt.Text) Then
             COPM(0) = CDbl(COPM1Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -302,7 +302,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM2Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM2Txt.Text) Then
             COPM(1) = CDbl(COPM2Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -340,7 +340,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM3Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM3Txt.Text) Then
             COPM(2) = CDbl(COPM3Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -378,7 +378,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM4Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM4Txt.Text) Then
             COPM(3) = CDbl(COPM4Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -416,7 +416,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM5Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM5Txt.Text) Then
             COPM(4) = CDbl(COPM5Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -454,7 +454,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM6Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM6Txt.Text) Then
             COPM(5) = CDbl(COPM6Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -492,7 +492,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM7Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM7Txt.Text) Then
             COPM(6) = CDbl(COPM7Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -530,7 +530,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM8Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM8Txt.Text) Then
             COPM(7) = CDbl(COPM8Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -568,7 +568,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub COPM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPM9Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPM9Txt.Text) Then
             COPM(8) = CDbl(COPM9Txt.Text)
             EgnavardenFlagga = True
         Else
@@ -608,7 +608,7 @@ Partial Friend Class Varmepump
 
     Private Sub COPVVTxt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COPVVTxt.Leave
         Dim i As Integer
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(COPVVTxt.Text) Then
             ' One annual value is written into all twelve months, COPVVM(0) to COPVVM(11), and
             ' also into COPAr.
             For i = 1 To 12
@@ -669,7 +669,7 @@ Partial Friend Class Varmepump
     End Sub
 
     Private Sub EM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM10Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM10Txt.Text) Then
             ' The same zero-based mapping applies to energy: EM10Txt writes EM(9).
             EM(9) = CDbl(EM10Txt.Text)
             EgnavardenFlagga = True
