@@ -57,7 +57,7 @@ Partial Friend Class Varmepump
 	''' EMnTxt always maps to EM(n - 1), here EM(10).
 	''' </summary>
 	Private Sub EM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM11Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM11Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(10) = CDbl(EM11Txt.Text)
             ' The flag stays True from here on; in the code shown only Load clears it.
@@ -113,7 +113,7 @@ Partial Friend Class Varmepump
 	''' Same rule as EM11Txt_Leave, for EM(11).
 	''' </summary>
 	Private Sub EM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM12Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM12Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(11) = CDbl(EM12Txt.Text)
             EgnavardenFlagga = True
@@ -166,7 +166,7 @@ Partial Friend Class Varmepump
 	''' Same rule as EM11Txt_Leave, for EM(0).
 	''' </summary>
 	Private Sub EM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM1Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM1Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(0) = CDbl(EM1Txt.Text)
             EgnavardenFlagga = True
@@ -219,7 +219,7 @@ Partial Friend Class Varmepump
 	''' Same rule as EM11Txt_Leave, for EM(1).
 	''' </summary>
 	Private Sub EM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM2Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM2Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(1) = CDbl(EM2Txt.Text)
             EgnavardenFlagga = True
@@ -272,7 +272,7 @@ Partial Friend Class Varmepump
 	''' Same rule as EM11Txt_Leave, for EM(2).
 	''' </summary>
 	Private Sub EM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM3Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM3Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(2) = CDbl(EM3Txt.Text)
             EgnavardenFlagga = True
@@ -325,7 +325,7 @@ Partial Friend Class Varmepump
 	''' Same rule as EM11Txt_Leave, for EM(3).
 	''' </summary>
 	Private Sub EM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM4Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM4Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(3) = CDbl(EM4Txt.Text)
             EgnavardenFlagga = True
@@ -378,7 +378,7 @@ Partial Friend Class Varmepump
 	''' Same rule as EM11Txt_Leave, for EM(4).
 	''' </summary>
 	Private Sub EM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM5Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM5Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(4) = CDbl(EM5Txt.Text)
             EgnavardenFlagga = True
@@ -431,7 +431,7 @@ Partial Friend Class Varmepump
 	''' Same rule as EM11Txt_Leave, for EM(5).
 	''' </summary>
 	Private Sub EM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM6Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM6Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(5) = CDbl(EM6Txt.Text)
             EgnavardenFlagga = True
@@ -484,7 +484,7 @@ Partial Friend Class Varmepump
 	''' Same rule as EM11Txt_Leave, for EM(6).
 	''' </summary>
 	Private Sub EM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM7Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM7Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(6) = CDbl(EM7Txt.Text)
             EgnavardenFlagga = True
@@ -537,7 +537,7 @@ Partial Friend Class Varmepump
 	''' Same rule as EM11Txt_Leave, for EM(7).
 	''' </summary>
 	Private Sub EM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM8Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM8Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(7) = CDbl(EM8Txt.Text)
             EgnavardenFlagga = True
@@ -590,7 +590,7 @@ Partial Friend Class Varmepump
 	''' Same rule as EM11Txt_Leave, for EM(8).
 	''' </summary>
 	Private Sub EM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EM9Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EM9Txt.Text) Then
             ' Om användaren anger egna värden.
             EM(8) = CDbl(EM9Txt.Text)
             EgnavardenFlagga = True
@@ -646,7 +646,7 @@ Partial Friend Class Varmepump
 	Private Sub EVVTxt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EVVTxt.Leave
 		Dim I As Integer
 		' Ej samma som sista i array.
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(EVVTxt.Text) Then
             ' Om användaren anger egna värden.
             For I = 1 To 12
                 EVVM(I - 1) = CDbl(EVVTxt.Text)
