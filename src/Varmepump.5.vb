@@ -48,7 +48,7 @@ Partial Friend Class Varmepump
 	''' follow the same pattern.
 	''' </summary>
 	Private Sub Q1M10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M10Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M10Txt.Text) Then ' Om man har valt att mata in egna värden
 			' CDbl reads the text with the current culture, so the comma counts as the decimal
 			' separator only under a culture that uses it. Text box n maps to index n - 1 of the
 			' zero-based array, so month 10 is index 9.
@@ -93,7 +93,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M11Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M11Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q1M(10) = CDbl(Q1M11Txt.Text) 'Läs in värdet till Array(10)
 			' Setting the flag again on every Leave is harmless, since it is only ever set to True
 			' here.
@@ -124,7 +124,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M12Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M12Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q1M(11) = CDbl(Q1M12Txt.Text) 'Läs in värdet till Array(11)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -152,7 +152,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M1Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M1Txt.Text) Then ' Om man har valt att mata in egna värden
 			' Month 1 is index 0; the field numbers start at 1 but the array starts at 0.
 			energimodul.Q1M(0) = CDbl(Q1M1Txt.Text) 'Läs in värdet till Array(0)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
@@ -181,7 +181,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M2Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M2Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q1M(1) = CDbl(Q1M2Txt.Text) 'Läs in värdet till Array(1)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -209,7 +209,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M3Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M3Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q1M(2) = CDbl(Q1M3Txt.Text) 'Läs in värdet till Array(2)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -237,7 +237,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M4Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M4Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q1M(3) = CDbl(Q1M4Txt.Text) 'Läs in värdet till Array(3)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -265,7 +265,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M5Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M5Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q1M(4) = CDbl(Q1M5Txt.Text) 'Läs in värdet till Array(4)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -293,7 +293,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M6Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M6Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q1M(5) = CDbl(Q1M6Txt.Text) 'Läs in värdet till Array(5)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -321,7 +321,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M7Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M7Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q1M(6) = CDbl(Q1M7Txt.Text) 'Läs in värdet till Array(6)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -351,7 +351,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M8Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M8Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q1M(7) = CDbl(Q1M8Txt.Text) 'Läs in värdet till Array(7)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -381,7 +381,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q1M9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1M9Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1M9Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q1M(8) = CDbl(Q1M9Txt.Text) 'Läs in värdet till Array(8)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -414,7 +414,7 @@ Partial Friend Class Varmepump
 	''' and also into Q1Ar.
 	''' </summary>
 	Private Sub Q1VVTxt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q1VVTxt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q1VVTxt.Text) Then ' Om man har valt att mata in egna värden
 			Dim x As Integer
 			' x runs from 1 to 12 and writes index x - 1, so slots 0 through 11 are filled. The
 			' text is parsed again for each slot.
@@ -455,7 +455,7 @@ Partial Friend Class Varmepump
 	''' the calculated Q2M value is shown otherwise.
 	''' </summary>
 	Private Sub Q2M10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M10Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q2M10Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q2M(9) = CDbl(Q2M10Txt.Text) 'Läs in värdet till Array(9)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -485,7 +485,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q2M11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M11Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q2M11Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q2M(10) = CDbl(Q2M11Txt.Text) 'Läs in värdet till Array(10)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -514,7 +514,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q2M12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M12Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q2M12Txt.Text) Then ' Om man har valt att mata in egna värden
 			' Month 12 is index 11, the last slot.
 			energimodul.Q2M(11) = CDbl(Q2M12Txt.Text) 'Läs in värdet till Array(11)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
@@ -547,7 +547,7 @@ Partial Friend Class Varmepump
 	Private Sub Q2M1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M1Txt.Leave
 		' In own-values mode, leaving month 1 of Q2 stores into Q2M(0); outside it, the calculated
 		' Q2M(0) is shown again.
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q2M1Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q2M(0) = CDbl(Q2M1Txt.Text) 'Läs in värdet till Array(0)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -575,7 +575,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q2M2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M2Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q2M2Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q2M(1) = CDbl(Q2M2Txt.Text) 'Läs in värdet till Array(1)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -603,7 +603,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q2M3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M3Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q2M3Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q2M(2) = CDbl(Q2M3Txt.Text) 'Läs in värdet till Array(2)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
@@ -631,7 +631,7 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub Q2M4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M4Txt.Leave
-		If EgnaOpt.Checked Then ' Om man har valt att mata in egna värden
+		If EgnaOpt.Checked And IsNumeric(Q2M4Txt.Text) Then ' Om man har valt att mata in egna värden
 			energimodul.Q2M(3) = CDbl(Q2M4Txt.Text) 'Läs in värdet till Array(3)
 			energimodul.EgnavardenFlagga = True 'Sätter flaggan så att utskriften vet att 3 steg har matats in
 		Else
