@@ -46,9 +46,9 @@ Partial Class Varmepump
     ''' index 4 because the monthly array is zero-based.
     ''' </summary>
     Private Sub Q2M5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M5Txt.Leave
-        If EgnaOpt.Checked = True Then
-            ' CDbl raises an exception on empty text or on a lone comma, and the KeyPress filter
-            ' lets both through.
+        If EgnaOpt.Checked = True And IsNumeric(Q2M5Txt.Text) Then
+            ' Empty text or a lone comma, which the KeyPress filter lets through, is not numeric
+            ' and goes to the Else branch, so CDbl never sees it.
             energimodul.Q2M(4) = CDbl(Q2M5Txt.Text)
             ' This flags that the stored figures now include the user's own values.
             energimodul.EgnavardenFlagga = True
@@ -83,7 +83,7 @@ Partial Class Varmepump
     ''' This is the same pattern as M5, with box M6 mapped to index 5.
     ''' </summary>
     Private Sub Q2M6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M6Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(Q2M6Txt.Text) Then
             energimodul.Q2M(5) = CDbl(Q2M6Txt.Text)
             energimodul.EgnavardenFlagga = True
         Else
@@ -115,7 +115,7 @@ Partial Class Varmepump
     ''' This is the same pattern as M5, with box M7 mapped to index 6.
     ''' </summary>
     Private Sub Q2M7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M7Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(Q2M7Txt.Text) Then
             energimodul.Q2M(6) = CDbl(Q2M7Txt.Text)
             energimodul.EgnavardenFlagga = True
         Else
@@ -147,7 +147,7 @@ Partial Class Varmepump
     ''' This is the same pattern as M5, with box M8 mapped to index 7.
     ''' </summary>
     Private Sub Q2M8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M8Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(Q2M8Txt.Text) Then
             energimodul.Q2M(7) = CDbl(Q2M8Txt.Text)
             energimodul.EgnavardenFlagga = True
         Else
@@ -179,7 +179,7 @@ Partial Class Varmepump
     ''' This is the same pattern as M5, with box M9 mapped to index 8.
     ''' </summary>
     Private Sub Q2M9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2M9Txt.Leave
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(Q2M9Txt.Text) Then
             energimodul.Q2M(8) = CDbl(Q2M9Txt.Text)
             energimodul.EgnavardenFlagga = True
         Else
@@ -215,7 +215,7 @@ Partial Class Varmepump
     ''' </summary>
     Private Sub Q2VVTxt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q2VVTxt.Leave
         Dim i As Integer
-        If EgnaOpt.Checked = True Then
+        If EgnaOpt.Checked = True And IsNumeric(Q2VVTxt.Text) Then
             For i = 1 To 12
                 energimodul.Q2VVM(i - 1) = CDbl(Q2VVTxt.Text)
             Next i
@@ -270,8 +270,13 @@ Partial Class Varmepump
         End If
     End Sub
     Private Sub R410AOpt_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles R410AOpt.CheckedChanged
-        energimodul.VPRTyp = 6
-        VPKorr()
+        If sender.Checked Then
+            If Me.isInitializingComponent Then
+                Exit Sub
+            End If
+            energimodul.VPRTyp = 6
+            VPKorr()
+        End If
     End Sub
     ''' <summary>
     ''' Copies the twelve monthly values of each quantity into the VPtabell form. It also writes the
