@@ -96,8 +96,8 @@ Partial Friend Class Varmepump
 	End Sub
 	
 	Private Sub FramlFastTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FramlFastTxt.Leave
-		' An empty box becomes 60, so CDbl below has a number to convert.
-		If FramlFastTxt.Text = "" Then
+		' An empty or non-numeric box becomes 60, so CDbl below has a number to convert.
+		If Not IsNumeric(FramlFastTxt.Text) Then
 			FramlFastTxt.Text = 60 'Gn temperatur värme
 		End If
 		
@@ -169,8 +169,8 @@ Partial Friend Class Varmepump
     ''' text and sets EgnavardenFlagga.
     ''' </summary>
     Private Sub TidReduM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM10Txt.Leave
-        If TidReduM10Txt.Text = "" Then
-            ' An empty box is stored as 0.
+        If Not IsNumeric(TidReduM10Txt.Text) Then
+            ' An empty or non-numeric box is stored as 0.
             TidReduM10Txt.Text = 0
         End If
 
@@ -235,7 +235,7 @@ Partial Friend Class Varmepump
     ''' Stores into VPtimKorr(10). Above 1 restores the last stored value.
     ''' </summary>
     Private Sub TidReduM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM11Txt.Leave
-        If TidReduM11Txt.Text = "" Then
+        If Not IsNumeric(TidReduM11Txt.Text) Then
             TidReduM11Txt.Text = 0
         End If
 
@@ -296,7 +296,7 @@ Partial Friend Class Varmepump
     ''' Stores into VPtimKorr(11). Above 1 restores the last stored value.
     ''' </summary>
     Private Sub TidReduM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM12Txt.Leave
-        If TidReduM12Txt.Text = "" Then
+        If Not IsNumeric(TidReduM12Txt.Text) Then
             TidReduM12Txt.Text = 0
         End If
 
@@ -356,7 +356,7 @@ Partial Friend Class Varmepump
     ''' Stores into VPtimKorr(0). Empty counts as 0, and above 1 is refused.
     ''' </summary>
     Private Sub TidReduM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM1Txt.Leave
-        If TidReduM1Txt.Text = "" Then
+        If Not IsNumeric(TidReduM1Txt.Text) Then
             TidReduM1Txt.Text = 0
         End If
 
@@ -416,7 +416,7 @@ Partial Friend Class Varmepump
     ''' Stores into VPtimKorr(1).
     ''' </summary>
     Private Sub TidReduM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM2Txt.Leave
-        If TidReduM2Txt.Text = "" Then
+        If Not IsNumeric(TidReduM2Txt.Text) Then
             TidReduM2Txt.Text = 0
         End If
 
@@ -476,7 +476,7 @@ Partial Friend Class Varmepump
     ''' Stores into VPtimKorr(2).
     ''' </summary>
     Private Sub TidReduM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM3Txt.Leave
-        If TidReduM3Txt.Text = "" Then
+        If Not IsNumeric(TidReduM3Txt.Text) Then
             TidReduM3Txt.Text = 0
         End If
 
@@ -536,7 +536,7 @@ Partial Friend Class Varmepump
     ''' Stores into VPtimKorr(3).
     ''' </summary>
     Private Sub TidReduM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM4Txt.Leave
-        If TidReduM4Txt.Text = "" Then
+        If Not IsNumeric(TidReduM4Txt.Text) Then
             TidReduM4Txt.Text = 0
         End If
 
@@ -596,7 +596,7 @@ Partial Friend Class Varmepump
     ''' Stores into VPtimKorr(4).
     ''' </summary>
     Private Sub TidReduM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM5Txt.Leave
-        If TidReduM5Txt.Text = "" Then
+        If Not IsNumeric(TidReduM5Txt.Text) Then
             TidReduM5Txt.Text = 0
         End If
 
@@ -656,7 +656,7 @@ Partial Friend Class Varmepump
     ''' Stores into VPtimKorr(5).
     ''' </summary>
     Private Sub TidReduM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM6Txt.Leave
-        If TidReduM6Txt.Text = "" Then
+        If Not IsNumeric(TidReduM6Txt.Text) Then
             TidReduM6Txt.Text = 0
         End If
 
@@ -717,7 +717,7 @@ Partial Friend Class Varmepump
     ''' Stores into VPtimKorr(6). Like the other months, the value is accepted as typed up to 1.
     ''' </summary>
     Private Sub TidReduM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM7Txt.Leave
-        If TidReduM7Txt.Text = "" Then
+        If Not IsNumeric(TidReduM7Txt.Text) Then
             TidReduM7Txt.Text = 0
         End If
 
