@@ -57,8 +57,8 @@ Partial Friend Class Varmepump
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	Private Sub TidReduM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM8Txt.Leave
-		' An empty box counts as 0, which is then accepted as a valid factor.
-		If TidReduM8Txt.Text = "" Then TidReduM8Txt.Text = 0
+		' An empty or non-numeric box counts as 0, which is then accepted as a valid factor.
+		If Not IsNumeric(TidReduM8Txt.Text) Then TidReduM8Txt.Text = 0
 		
 		' Only the upper limit is tested; the key filter has already kept out minus signs.
 		If StringsHelper.ToDoubleSafe(TidReduM8Txt.Text) > 1 Then
@@ -109,7 +109,7 @@ Partial Friend Class Varmepump
 	End Sub
 	
 	Private Sub TidReduM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TidReduM9Txt.Leave
-		If TidReduM9Txt.Text = "" Then TidReduM9Txt.Text = 0
+		If Not IsNumeric(TidReduM9Txt.Text) Then TidReduM9Txt.Text = 0
 		
 		If StringsHelper.ToDoubleSafe(TidReduM9Txt.Text) > 1 Then
 			Msg = MessageBox.Show("Felaktigt värde angivet? Värdet ska vara mellan 0 och 1", "Kontrollera inslaget värde", MessageBoxButtons.OK, MessageBoxIcon.Question)
@@ -213,6 +213,9 @@ Partial Friend Class Varmepump
 			T2 = DriftT2(i - 1) - Forangning
 			If VPEfterOpt.Checked = True Then
 				DriftT1(i - 1) = FramledningM(i - 1) + DeltaVS
+				T1 = DriftT1(i - 1) - Kondensering
+				Q2M(i - 1) = VPQ2 * (Exp(KorrVPQ2T2 * T2) * Exp(KorrVPQ2T1 * T1))
+				EM(i - 1) = VPE * (Exp(KorrVPET2 * T2) * Exp(KorrVPET1 * T1))
 			Else
 				' The start point is 1 degree above return plus DeltaVS, so Q1VS starts at VPFlode
 				' × 4.2 rather than zero.
@@ -265,6 +268,7 @@ Partial Friend Class Varmepump
 		Q1Ar = 0
 		For i As Integer = 1 To 12
 			'Beräknar drifttid Q2VV och EVV ocah Q1VV
+			T2 = DriftT2(i - 1) - Forangning
 			Q2VVM(i - 1) = VPQ2 * (Exp(KorrVPQ2T2 * T2) * Exp(KorrVPQ2T1 * (VVKondensering - Kondensering)))
 			EVVM(i - 1) = VPE * (Exp(KorrVPET2 * T2) * Exp(KorrVPET1 * (VVKondensering - Kondensering)))
 			Q1VVM(i - 1) = Q2VVM(i - 1) + EVVM(i - 1)
