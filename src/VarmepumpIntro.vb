@@ -271,7 +271,7 @@ Partial Friend Class VarmepumpIntro
 
         End If
         'Ändra effektförbrukningen för värmepumpen
-        If IndataCOPTxt.Text <> "" Or IndataCOPTxt.Text = "0" Then
+        If IndataCOPTxt.Text <> "" And energimodul.VPCOP <> 0 Then
             If VPQ1PerTxt.Text <> "" Or VPQ1PerTxt.Text = "0" Or energimodul.VPCOP = 0 Or energimodul.VPQ1Per = 0 Then
                 energimodul.VPEPer = energimodul.VPQ1Per / energimodul.VPCOP
             End If
@@ -707,12 +707,12 @@ ERRHAND:
         End If 'i = 9
 
         ' From Q1 = Q2 + E and COP = Q1 / E it follows that E = Q2 / (COP - 1). Example: Q2 = 7.5,
-        ' COP = 4 gives E = 2.5 and Q1 = 10. A COP of exactly 1 makes the divisor zero; Command1
-        ' rejects COP <= 1.
+        ' COP = 4 gives E = 2.5 and Q1 = 10. A COP of exactly 1 would make the divisor zero, so it
+        ' is treated like 0 and E keeps its value; Command1 rejects COP <= 1.
         If i = 10 Then
             If Double.TryParse(IndataQ2Txt.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture.NumberFormat, resultK) And Double.TryParse(IndataCOPTxt.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture.NumberFormat, resultL) Then
                 ''Beräkna E;
-                If energimodul.VPCOP <> 0 Then
+                If energimodul.VPCOP <> 0 And energimodul.VPCOP <> 1 Then
 
                     energimodul.VPE = (energimodul.VPQ2) / ((energimodul.VPCOP) - 1)
 
@@ -794,7 +794,7 @@ ERRHAND:
         If VPQ1PerTxt.Text <> "" Or VPQ1PerTxt.Text = "0" Then
             energimodul.VPQ1Per = VPQ1PerTxt.Text
 
-            If IndataCOPTxt.Text <> "" Or IndataCOPTxt.Text = "0" Or energimodul.VPCOP = 0 Or energimodul.VPQ1Per = 0 Then
+            If IndataCOPTxt.Text <> "" And energimodul.VPCOP <> 0 Then
                 energimodul.VPEPer = energimodul.VPQ1Per / energimodul.VPCOP
             Else
                 ' Falls back to a COP of 3. Example: 6 kW / 3 = 2 kW.
