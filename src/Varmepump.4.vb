@@ -297,6 +297,11 @@ Partial Friend Class Varmepump
             'Driftstemperaturer för värmepumpens ut- resp ingående temperaturera
             If VPEfterOpt.Checked = True Then
                 DriftT1(m - 1) = FramledningM(m - 1) + DeltaVS
+                If Not EgnaOpt.Checked Then
+                    VPKT1 = DriftT1(m - 1) - Kondensering
+                    Q2M(m - 1) = VPQ2 * (Math.Exp(KorrVPQ2T2 * VPTTV1) * Math.Exp(KorrVPQ2T1 * VPKT1))
+                    EM(m - 1) = VPE * (Math.Exp(KorrVPET2 * VPTTV1) * Math.Exp(KorrVPET1 * VPKT1))
+                End If
             Else
                 ' The +1 K start makes Q1VS equal to 4.2 × VPFlode on the first pass instead of 0,
                 ' so the ratio in the loop test starts finite.
@@ -364,8 +369,8 @@ Partial Friend Class Varmepump
         Q1Ar = 0
         Dim VVVPKT1 As Double
         For m = 1 To 12
-            ' VPTTV1 still holds month 12's value and nothing here varies with m. So all twelve
-            ' entries are equal, and the /12 average equals any one of them.
+            ' The evaporator term follows each month's brine temperature, as in the loop above.
+            VPTTV1 = DriftT2(m - 1) - Forangning
             VVVPKT1 = VVKondensering - Kondensering
             'Temperaturdifferens kondensor
             Q2VVM(m - 1) = VPQ2 * (Math.Exp(KorrVPQ2T2 * VPTTV1) * Math.Exp(KorrVPQ2T1 * VVVPKT1))
