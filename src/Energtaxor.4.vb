@@ -116,9 +116,8 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FastAvgiftTxt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FastAvgiftTxt.Leave
-		' The text is assigned to FastAvgift as typed, without the TryParse check that
-		' FastAvgiftGasTxt uses.
-		FastAvgift = FastAvgiftTxt.Text
+		' Text that does not parse, such as an empty box, gives 0, as in FastAvgiftGasTxt.
+		FastAvgift = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FastAvgiftTxt.Text)
 	End Sub
 	Private Sub FlodesavgiftM10Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM10Txt.Enter
 		
@@ -158,7 +157,7 @@ Partial Friend Class Energtaxor
 	Private Sub FlodesavgiftM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM10Txt.Leave
 		' The month tables are zero-based, so month n is stored at index n minus 1. Box M10
 		' therefore goes to index 9.
-		FlodesavgiftM(9) = FlodesavgiftM10Txt.Text
+		FlodesavgiftM(9) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM10Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM11Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM11Txt.Enter
@@ -196,7 +195,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FlodesavgiftM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM11Txt.Leave
-		FlodesavgiftM(10) = FlodesavgiftM11Txt.Text
+		FlodesavgiftM(10) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM11Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM12Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM12Txt.Enter
@@ -235,7 +234,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FlodesavgiftM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM12Txt.Leave
-		FlodesavgiftM(11) = FlodesavgiftM12Txt.Text
+		FlodesavgiftM(11) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM12Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM1Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM1Txt.Enter
@@ -274,7 +273,7 @@ Partial Friend Class Energtaxor
 	
 	Private Sub FlodesavgiftM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM1Txt.Leave
 		' Month 1 is stored at index 0.
-		FlodesavgiftM(0) = FlodesavgiftM1Txt.Text
+		FlodesavgiftM(0) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM1Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM2Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM2Txt.Enter
@@ -312,7 +311,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FlodesavgiftM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM2Txt.Leave
-		FlodesavgiftM(1) = FlodesavgiftM2Txt.Text
+		FlodesavgiftM(1) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM2Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM3Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM3Txt.Enter
@@ -350,7 +349,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FlodesavgiftM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM3Txt.Leave
-		FlodesavgiftM(2) = FlodesavgiftM3Txt.Text
+		FlodesavgiftM(2) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM3Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM4Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM4Txt.Enter
@@ -388,7 +387,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FlodesavgiftM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM4Txt.Leave
-		FlodesavgiftM(3) = FlodesavgiftM4Txt.Text
+		FlodesavgiftM(3) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM4Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM5Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM5Txt.Enter
@@ -426,7 +425,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FlodesavgiftM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM5Txt.Leave
-		FlodesavgiftM(4) = FlodesavgiftM5Txt.Text
+		FlodesavgiftM(4) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM5Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM6Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM6Txt.Enter
@@ -464,7 +463,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FlodesavgiftM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM6Txt.Leave
-		FlodesavgiftM(5) = FlodesavgiftM6Txt.Text
+		FlodesavgiftM(5) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM6Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM7Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM7Txt.Enter
@@ -502,7 +501,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FlodesavgiftM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM7Txt.Leave
-		FlodesavgiftM(6) = FlodesavgiftM7Txt.Text
+		FlodesavgiftM(6) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM7Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM8Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM8Txt.Enter
@@ -542,7 +541,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FlodesavgiftM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM8Txt.Leave
-		FlodesavgiftM(7) = FlodesavgiftM8Txt.Text
+		FlodesavgiftM(7) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM8Txt.Text)
 	End Sub
 	
 	Private Sub FlodesavgiftM9Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM9Txt.Enter
@@ -580,7 +579,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub FlodesavgiftM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FlodesavgiftM9Txt.Leave
-		FlodesavgiftM(8) = FlodesavgiftM9Txt.Text
+		FlodesavgiftM(8) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(FlodesavgiftM9Txt.Text)
 	End Sub
 	''' <summary>
 	''' Sets every energy-fee month box, and FJVEnergiTxtbox, back to the normal window colour. Only
@@ -749,7 +748,7 @@ Partial Friend Class Energtaxor
 	Private Sub EnergiavgiftM10Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM10Txt.Leave
 		
 		' Month 10 is stored at index 9 of EnergiavgiftM.
-		EnergiavgiftM(9) = EnergiavgiftM10Txt.Text
+		EnergiavgiftM(9) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(EnergiavgiftM10Txt.Text)
 	End Sub
 	
 	Private Sub EnergiavgiftM11Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM11Txt.Enter
@@ -787,7 +786,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub EnergiavgiftM11Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM11Txt.Leave
-		EnergiavgiftM(10) = EnergiavgiftM11Txt.Text
+		EnergiavgiftM(10) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(EnergiavgiftM11Txt.Text)
 	End Sub
 	
 	Private Sub EnergiavgiftM12Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM12Txt.Enter
@@ -827,7 +826,7 @@ Partial Friend Class Energtaxor
 	End Sub
 	
 	Private Sub EnergiavgiftM12Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM12Txt.Leave
-		EnergiavgiftM(11) = EnergiavgiftM12Txt.Text
+		EnergiavgiftM(11) = Artinsoft.VB6.Utils.StringsHelper.ToDoubleSafe(EnergiavgiftM12Txt.Text)
 	End Sub
 	
 	''' <summary>
