@@ -41,11 +41,11 @@ Partial Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	''' <summary>
-	''' Stores the raw text, with no range check or number conversion, in EnergiavgiftM(0). Field Mn
+	''' Stores the number, 0 for text that does not parse, with no range check in EnergiavgiftM(0). Field Mn
 	''' always writes index n-1. Nothing is recalculated here.
 	''' </summary>
 	Private Sub EnergiavgiftM1Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM1Txt.Leave
-		EnergiavgiftM(0) = EnergiavgiftM1Txt.Text
+		EnergiavgiftM(0) = StringsHelper.ToDoubleSafe(EnergiavgiftM1Txt.Text)
 	End Sub
 
 	''' <summary>
@@ -80,10 +80,10 @@ Partial Class Energtaxor
 		eventArgs.KeyChar = Convert.ToChar(KeyAscii)
 	End Sub
 	''' <summary>
-	''' Month 2 goes to index 1, stored as text.
+	''' Month 2 goes to index 1.
 	''' </summary>
 	Private Sub EnergiavgiftM2Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM2Txt.Leave
-		EnergiavgiftM(1) = EnergiavgiftM2Txt.Text
+		EnergiavgiftM(1) = StringsHelper.ToDoubleSafe(EnergiavgiftM2Txt.Text)
 	End Sub
 
 	''' <summary>
@@ -117,7 +117,7 @@ Partial Class Energtaxor
 	''' Month 3 goes to index 2.
 	''' </summary>
 	Private Sub EnergiavgiftM3Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM3Txt.Leave
-		EnergiavgiftM(2) = EnergiavgiftM3Txt.Text
+		EnergiavgiftM(2) = StringsHelper.ToDoubleSafe(EnergiavgiftM3Txt.Text)
 	End Sub
 
 	Private Sub EnergiavgiftM4Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM4Txt.Enter
@@ -148,7 +148,7 @@ Partial Class Energtaxor
 	''' Month 4 goes to index 3.
 	''' </summary>
 	Private Sub EnergiavgiftM4Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM4Txt.Leave
-		EnergiavgiftM(3) = EnergiavgiftM4Txt.Text
+		EnergiavgiftM(3) = StringsHelper.ToDoubleSafe(EnergiavgiftM4Txt.Text)
 	End Sub
 
 	Private Sub EnergiavgiftM5Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM5Txt.Enter
@@ -179,7 +179,7 @@ Partial Class Energtaxor
 	''' Month 5 goes to index 4.
 	''' </summary>
 	Private Sub EnergiavgiftM5Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM5Txt.Leave
-		EnergiavgiftM(4) = EnergiavgiftM5Txt.Text
+		EnergiavgiftM(4) = StringsHelper.ToDoubleSafe(EnergiavgiftM5Txt.Text)
 	End Sub
 
 	Private Sub EnergiavgiftM6Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM6Txt.Enter
@@ -210,7 +210,7 @@ Partial Class Energtaxor
 	''' Month 6 goes to index 5.
 	''' </summary>
 	Private Sub EnergiavgiftM6Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM6Txt.Leave
-		EnergiavgiftM(5) = EnergiavgiftM6Txt.Text
+		EnergiavgiftM(5) = StringsHelper.ToDoubleSafe(EnergiavgiftM6Txt.Text)
 	End Sub
 
 	Private Sub EnergiavgiftM7Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM7Txt.Enter
@@ -241,7 +241,7 @@ Partial Class Energtaxor
 	''' Month 7 goes to index 6.
 	''' </summary>
 	Private Sub EnergiavgiftM7Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM7Txt.Leave
-		EnergiavgiftM(6) = EnergiavgiftM7Txt.Text
+		EnergiavgiftM(6) = StringsHelper.ToDoubleSafe(EnergiavgiftM7Txt.Text)
 	End Sub
 
 	Private Sub EnergiavgiftM8Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM8Txt.Enter
@@ -272,7 +272,7 @@ Partial Class Energtaxor
 	''' Month 8 goes to index 7.
 	''' </summary>
 	Private Sub EnergiavgiftM8Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM8Txt.Leave
-		EnergiavgiftM(7) = EnergiavgiftM8Txt.Text
+		EnergiavgiftM(7) = StringsHelper.ToDoubleSafe(EnergiavgiftM8Txt.Text)
 	End Sub
 
 	Private Sub EnergiavgiftM9Txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM9Txt.Enter
@@ -303,7 +303,7 @@ Partial Class Energtaxor
 	''' Month 9 goes to index 8.
 	''' </summary>
 	Private Sub EnergiavgiftM9Txt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiavgiftM9Txt.Leave
-		EnergiavgiftM(8) = EnergiavgiftM9Txt.Text
+		EnergiavgiftM(8) = StringsHelper.ToDoubleSafe(EnergiavgiftM9Txt.Text)
 	End Sub
 
 	'UPGRADE_WARNING: Event ElLogavgiftM10Txt.Enter may fire when form is initialized. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="88B12AE1-6DE0-48A0-86F1-60C0686C026A"'
