@@ -246,6 +246,7 @@ Partial Public Class BorrhalFrm
     End Sub
 
     Private Sub BhVarmeledTxt_Leave(sender As Object, e As System.EventArgs) Handles BhVarmeledTxt.Leave
+        If Not IsNumeric(BhVarmeledTxt.Text) Then Exit Sub
 
         ' A value outside 0 to 20 only warns. The value is still stored and used.
         If BhVarmeledTxt.Text > 20 Or BhVarmeledTxt.Text < 0 Then
@@ -338,10 +339,10 @@ Partial Public Class BorrhalFrm
     Private Sub BhLangdTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BhLangdTxt.Leave
 
 
-        If BhLangdTxt.Text <> "" Then
+        If IsNumeric(BhLangdTxt.Text) Then
 
-            ' A value outside 0 to 350 only warns. Empty text skips the update and leaves BhLangd
-            ' unchanged.
+            ' A value outside 0 to 350 only warns. Empty or non-numeric text skips the update and
+            ' leaves BhLangd unchanged.
             If BhLangdTxt.Text > 350 Or BhLangdTxt.Text < 0 Then
                 MessageBox.Show("Kontrollera om värdet är rimlig", "Orimligt värde?",
                                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -382,6 +383,7 @@ Partial Public Class BorrhalFrm
     End Sub
 
     Private Sub BhMarkTempTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BhMarkTempTxt.Leave
+        If Not IsNumeric(BhMarkTempTxt.Text) Then Exit Sub
 
         If BhMarkTempTxt.Text > 15 Or BhMarkTempTxt.Text < 0 Then
             MessageBox.Show("Kontrollera om värdet är rimlig", "Orimligt värde?",
@@ -424,6 +426,7 @@ Partial Public Class BorrhalFrm
     End Sub
 
     Private Sub BhKBFlodeTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BhKBFlodeTxt.Leave
+        If Not IsNumeric(BhKBFlodeTxt.Text) Then Exit Sub
 
 
         ' A value outside 0 to 10 only warns, and the per-hole flow is refreshed from the new
@@ -472,7 +475,7 @@ Partial Public Class BorrhalFrm
 
     Private Sub BhLangdEjAktTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BhLangdEjAktTxt.Leave
 
-        If BhLangdEjAktTxt.Text <> "" Then
+        If IsNumeric(BhLangdEjAktTxt.Text) Then
 
             If BhLangdEjAktTxt.Text > 400 Or BhLangdEjAktTxt.Text < 0 Then
                 MessageBox.Show("Kontrollera om värdet är rimlig", "Orimligt värde?",
@@ -590,6 +593,7 @@ Partial Public Class BorrhalFrm
     End Sub
 
     Private Sub BhKBAvstRorTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BhKBAvstRorTxt.Leave
+        If Not IsNumeric(BhKBAvstRorTxt.Text) Then Exit Sub
 
 
         ' Unlike the list handlers, this handler warns before clamping the spacing to the same
@@ -655,6 +659,7 @@ Partial Public Class BorrhalFrm
     End Sub
 
     Private Sub BhVarmeledVattenTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BhVarmeledVattenTxt.Leave
+        If Not IsNumeric(BhVarmeledVattenTxt.Text) Then Exit Sub
 
 
         BhVarmeledVatten = BhVarmeledVattenTxt.Text
@@ -796,6 +801,7 @@ Partial Public Class BorrhalFrm
     End Sub
 
     Private Sub BhKBPumpVerknTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BhKBPumpVerknTxt.Leave
+        If Not IsNumeric(BhKBPumpVerknTxt.Text) Then Exit Sub
 
 
         ' A value outside 10 to 85 only warns. Only KBTryckfall reruns here, not BhBerakning.
