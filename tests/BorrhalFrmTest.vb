@@ -249,6 +249,12 @@ Public Class BorrhalFrmTest
                     Lamna(b.BhKBAvstRorTxt, "50")
                     Assert.Equal(1, Gui.Meddelanden.Count)
                     Assert.Equal(0.05, BhKBAvstRor, 9)
+
+                    ' An emptied box, or no boreholes at all, leaves the value as it was.
+                    Lamna(b.BhMarkTempTxt, "")
+                    Lamna(b.BhBorrhalAntalTxt, "0")
+                    Assert.Equal(8, BhMarkTemp)
+                    Assert.Equal(1, BhBorrhalAntal)
                 End Sub)
     End Sub
 

@@ -175,6 +175,12 @@ Public Class EnergitaxorTest
                     Assert.True(Tryck(t.EnergiavgiftM5Txt, "a"c).Handled)
                     Assert.Equal("Använd endast siffror.", Gui.Meddelanden.Last())
                     Assert.Equal(","c, Tryck(t.FlodesavgiftM9Txt, "."c).KeyChar)
+                    ' An emptied box, or one left with a comma only, counts as 0.
+                    EffektavgiftFJVM(11) = 5 : ElHogAvgiftM(5) = 5 : FlodesavgiftM(0) = 5
+                    Skriv(t.EffektavgiftM12Txt, "")
+                    Skriv(t.ElHogavgiftM6Txt, ",")
+                    Skriv(t.FlodesavgiftM1Txt, "")
+                    Assert.Equal(New Double() {0, 0, 0}, {EffektavgiftFJVM(11), ElHogAvgiftM(5), FlodesavgiftM(0)})
                 End Sub)
     End Sub
 

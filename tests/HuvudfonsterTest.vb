@@ -29,6 +29,15 @@ Public Class HuvudfonsterTest
                     Assert.Equal(f.Medeleffektlbl.Text, Gui.Fonster.Resultatfrm.Medeleffektlbl.Text)
                     ' Hot water a year: 0.25 × 30 × 8.333 / 10.5 (January's share) / 720 h × 8760 h = 72.4 m³.
                     Assert.Equal("72,4", Gui.Fonster.VSVVtabell.TotVVMangdTxt.Text)
+                    ' Without heat-pump output the pump covers nothing; gas has no key-figure median,
+                    ' however often it is recalculated.
+                    energimodul.Energitackning = 40
+                    Array.Clear(energimodul.Q1M, 0, 12)
+                    f.EnergiCP.SelectedIndex = 6
+                    f.UAPrd()
+                    f.UAPrd()
+                    Assert.Equal(0, energimodul.Energitackning)
+                    Assert.Equal(0, energimodul.NyckEneMed)
                 End Sub)
     End Sub
 

@@ -4,8 +4,8 @@ Public Class StartTest
     Public Sub Start_visar_notiserna_och_huvudfonstret_som_Avsluta_stanger()
         Dim meny As String = ""
         Gui.Kor(Sub()
-                    ' A fresh start: no main window yet and no results from earlier tests.
-                    For Each gammalt As Energiberakningar In Application.OpenForms.OfType(Of Energiberakningar)().ToList()
+                    ' A fresh start: no window yet and no results from earlier tests.
+                    For Each gammalt As Form In Application.OpenForms.Cast(Of Form)().ToList()
                         gammalt.Close()
                     Next
                     energimodul.Medeleffekt = 0

@@ -69,6 +69,7 @@ Public Class VarmepumpTest
     <Fact>
     Public Sub Intro_Q1_och_COPv_ger_Q2_och_El_och_Atergå_raknar_medeleffekten()
         Dim q2 As String = "", el As String = "", q1m As Double, driftpunkt As String = "", synlig As Boolean, medel As String = "", fel As String = ""
+        Dim utanCop As String = ""
         Gui.Kor(Sub()
                     Dim vi As VarmepumpIntro = OppnaIntro()
                     vi.KondNumUpDown.Value = 50
@@ -80,6 +81,9 @@ Public Class VarmepumpTest
                     vi.Command1.PerformClick()
                     synlig = vi.Visible
                     medel = Gui.Fonster.Energiberakningar.Medeleffektlbl.Text
+                    vi.IndataCOPTxt.Text = "0"
+                    vi.VPQ1PerTxt.Text = "9"
+                    utanCop = Gui.Fonster.Energiberakningar.VPElPeriod.Text
                 End Sub)
         ' Q2 = Q1 - Q1 / COPv = 10 - 2,5; El = 10 / 4.
         Assert.Equal("7,5", q2)
@@ -91,6 +95,8 @@ Public Class VarmepumpTest
         Assert.False(synlig)
         ' 50 MWh / 720 h + 6 kW, utan varmvatten.
         Assert.Equal(Artinsoft.VB6.Utils.StringsHelper.Format(50 / 720 * 1000 + 6 - energimodul.VVeffekt, "# ##0.#") & " kW", medel)
+        ' COPv 0 counts as 3: 9 kW / 3 under 720 h.
+        Assert.Contains("2160 kWh", utanCop)
     End Sub
 
     <Fact>
@@ -134,6 +140,7 @@ Public Class VarmepumpTest
         Dim aktiv As Boolean, etikett As String = ""
         Dim cop134 As Double, cop22 As Double, copKB1 As Double, ruta As String = "", summa As Double
         Dim vpEnergi134 As String = "", vpEnergi22 As String = "", borrhal As Boolean, tillbaka As Boolean
+        Dim varmvatten As Boolean, efter As Double = 1
         Gui.Kor(Sub()
                     Dim v As Varmepump = OppnaAvancerad()
                     aktiv = v.Visible And v.Enabled
@@ -147,6 +154,12 @@ Public Class VarmepumpTest
                     copKB1 = energimodul.COPM(0)
                     ruta = v.COPM1Txt.Text
                     summa = energimodul.Q1M(0) - energimodul.Q2M(0) - energimodul.EM(0)
+                    ' Hot water follows each month's brine temperature.
+                    varmvatten = energimodul.Q2VVM(0) <> energimodul.Q2VVM(6)
+                    ' Connected after the heating system, the condenser works at the supply temperature.
+                    v.VPEfterOpt.Checked = True
+                    efter = energimodul.Q2M(0) - energimodul.VPQ2 * Math.Exp(energimodul.KorrVPQ2T2 * (energimodul.DriftT2(0) - energimodul.Forangning)) * Math.Exp(energimodul.KorrVPQ2T1 * (energimodul.DriftT1(0) - energimodul.Kondensering))
+                    v.VPForeOpt.Checked = True
                     v.KB5Opt.PerformClick()
                     borrhal = Gui.Fonster.BorrhalFrm.Visible And energimodul.KBX = 5
                     Gui.Fonster.BorrhalFrm.Hide()
@@ -162,6 +175,8 @@ Public Class VarmepumpTest
         Assert.Equal(Artinsoft.VB6.Utils.StringsHelper.Format(copKB1, "# ##0.0#"), ruta)
         ' Q1 = Q2 + El varje månad.
         Assert.Equal(0, summa, 9)
+        Assert.True(varmvatten)
+        Assert.Equal(0, efter, 9)
         Assert.True(borrhal)
         ' Återgå döljer Varmepump och visar introfönstret igen.
         Assert.True(tillbaka)
@@ -186,7 +201,7 @@ Public Class VarmepumpTest
 
     <Fact>
     Public Sub Avancerad_egna_manadsvarden_behalls_vid_omrakning_tills_berakna_ersatter_dem()
-        Dim q1 As String = "", cop As Double, fraga As String = "", ersatt As Boolean
+        Dim q1 As String = "", cop As Double, fraga As String = "", ersatt As Boolean, tom As Boolean
         Gui.Kor(Sub()
                     Dim v As Varmepump = OppnaAvancerad()
                     v.EgnaOpt.Checked = True
@@ -194,6 +209,10 @@ Public Class VarmepumpTest
                     Utlos(v.Q1M1Txt, "OnLeave")
                     v.EM1Txt.Text = "3"
                     Utlos(v.EM1Txt, "OnLeave")
+                    ' An emptied box keeps the value it had.
+                    v.Q2M2Txt.Text = ""
+                    Utlos(v.Q2M2Txt, "OnLeave")
+                    tom = v.Q2M2Txt.Text = Artinsoft.VB6.Utils.StringsHelper.Format(energimodul.Q2M(1), "# ##0.0#")
                     v.R22Opt.Checked = True
                     q1 = v.Q1M1Txt.Text
                     cop = energimodul.COPM(0)
@@ -205,6 +224,7 @@ Public Class VarmepumpTest
                     Intro().Hide()
                 End Sub)
         Assert.Equal("12,0", q1)
+        Assert.True(tom)
         ' COPv = Q1 / El = 12 / 3.
         Assert.Equal(4, cop, 9)
         Assert.Equal("Alla värden i tabellen kommer ersättas. Vill du fortsätta?", fraga)
