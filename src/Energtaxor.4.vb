@@ -62,12 +62,12 @@ Partial Friend Class Energtaxor
     End Sub
 
     Private Sub FastAvgiftGasTxt_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FastAvgiftGasTxt.Leave
-        ' Double_ only receives the parse result. What gets stored is the text itself.
-        Dim Double_ As Double = Nothing
+        ' TestNummer only receives the parse result. What gets stored is the text itself.
+        Dim TestNummer As Double = Nothing
 		
 		' The text is parsed by the current culture's rules. A comma from the key filter counts as
 		' the decimal separator only where the current culture uses a comma for that.
-		If Double.TryParse(FastAvgiftGasTxt.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture.NumberFormat, Double_) Then
+		If Double.TryParse(FastAvgiftGasTxt.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture.NumberFormat, TestNummer) Then
 			FastAvgiftGas = FastAvgiftGasTxt.Text
 		Else
 			' An empty or unparsable box stores 0 and writes "0" back, so the box and the stored
