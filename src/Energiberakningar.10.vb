@@ -111,7 +111,7 @@ Partial Friend Class Energiberakningar
 
 	Private Sub UppvStartTempTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UppvStartTempTxt.TextChanged
 		' Clearing the box keeps the previous Innetemperatur.
-		If UppvStartTempTxt.Text = "" OrElse Not IsNumeric(UppvStartTempTxt.Text) Then Exit Sub 
+		If Not IsNumeric(UppvStartTempTxt.Text) Then Exit Sub 
 		Innetemperatur = CDbl(UppvStartTempTxt.Text) 
 		MaxeffektPrd() 
 	End Sub
