@@ -95,7 +95,7 @@ Public Class VarmepumpTest
         Assert.False(synlig)
         ' 50 MWh / 720 h + 6 kW, utan varmvatten.
         Assert.Equal(Artinsoft.VB6.Utils.StringsHelper.Format(50 / 720 * 1000 + 6 - energimodul.VVeffekt, "# ##0.#") & " kW", medel)
-        ' COPv 0 counts as 3: 9 kW / 3 under 720 h.
+        ' COPv 0 räknas som 3: 9 kW / 3 under 720 h.
         Assert.Contains("2160 kWh", utanCop)
     End Sub
 
@@ -154,9 +154,9 @@ Public Class VarmepumpTest
                     copKB1 = energimodul.COPM(0)
                     ruta = v.COPM1Txt.Text
                     summa = energimodul.Q1M(0) - energimodul.Q2M(0) - energimodul.EM(0)
-                    ' Hot water follows each month's brine temperature.
+                    ' Varmvattnet följer varje månads köldbärartemperatur.
                     varmvatten = energimodul.Q2VVM(0) <> energimodul.Q2VVM(6)
-                    ' Connected after the heating system, the condenser works at the supply temperature.
+                    ' Efterkopplad arbetar kondensorn vid framledningstemperaturen.
                     v.VPEfterOpt.Checked = True
                     efter = energimodul.Q2M(0) - energimodul.VPQ2 * Math.Exp(energimodul.KorrVPQ2T2 * (energimodul.DriftT2(0) - energimodul.Forangning)) * Math.Exp(energimodul.KorrVPQ2T1 * (energimodul.DriftT1(0) - energimodul.Kondensering))
                     v.VPForeOpt.Checked = True
@@ -209,7 +209,7 @@ Public Class VarmepumpTest
                     Utlos(v.Q1M1Txt, "OnLeave")
                     v.EM1Txt.Text = "3"
                     Utlos(v.EM1Txt, "OnLeave")
-                    ' An emptied box keeps the value it had.
+                    ' En tömd ruta behåller sitt värde.
                     v.Q2M2Txt.Text = ""
                     Utlos(v.Q2M2Txt, "OnLeave")
                     tom = v.Q2M2Txt.Text = Artinsoft.VB6.Utils.StringsHelper.Format(energimodul.Q2M(1), "# ##0.0#")
