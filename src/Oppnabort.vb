@@ -31,8 +31,9 @@ Public Class Oppnabort
     ''' <summary>
     ''' Writes the current globals and control states to the database. When SparaSomFlagga is set,
     ''' new rows are built in all three tables. Otherwise the fields are written into ProjDataRad,
-    ''' EnergitaxaRad and VarmepumpRad, which Oppnaprojekt_Click, btnDelete_Click and a Spara som
-    ''' set. So in that mode a project must have been opened or saved first, or those rows are Nothing.
+    ''' EnergitaxaRad and VarmepumpRad, found by PINrProj, which Oppnaprojekt_Click and a Spara som
+    ''' set. So in that mode a project must have been opened or saved first, or those rows are
+    ''' Nothing.
     ''' </summary>
     Public Sub Spara()
         'Sparar
@@ -298,6 +299,11 @@ Public Class Oppnabort
             NewVarmepumpRow.VPtimKorr11SDB = VPtimKorr(10)
             NewVarmepumpRow.VPtimKorr12SDB = VPtimKorr(11)
         Else
+            ' Load fills the tables anew at each showing of the dialog, which takes the rows out of
+            ' them, so the rows of the project opened or saved last are found again by its Postindex.
+            ProjDataRad = DSny.Projdata.FindByPostindex(PINrProj)
+            EnergitaxaRad = DSny.Energitaxa.FindByPostindex(PINrProj)
+            VarmepumpRad = DSny.Varmepump.FindByPostindex(PINrProj)
             'Projdata
             ProjDataRad.ByggnadArValjSDB = ProjektFrm.ByggnadArValj.SelectedIndex
             ProjDataRad.FlaggaAvanceratBooleanDB = FlaggaAvancerat
@@ -559,6 +565,7 @@ Public Class Oppnabort
             ProjDataRad = NewProjDataRow
             EnergitaxaRad = NewEnergitaxaRow
             VarmepumpRad = NewVarmepumpRow
+            PINrProj = NewProjDataRow.Postindex
         Else
             ProjdataTableAdapter.Update(ProjDataRad)
             EnergitaxaTableAdapter.Update(EnergitaxaRad)
@@ -684,6 +691,8 @@ Public Class Oppnabort
     ''' </summary>
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Dim TaBortPpst As DialogResult
+        ' A Postindex of its own, so that a later Spara still writes into the project opened or saved.
+        Dim PINrProj As Integer
         ' At least one project must remain, because after a delete inc is set to 0 and row 0 is
         ' read. With a single row left, nothing would be there to show.
         If MaxRows < 2 Then

@@ -128,6 +128,29 @@ Public Class ProjektTest
     End Sub
 
     <Fact>
+    Public Sub Spara_efter_att_ett_annat_projekt_tagits_bort_skriver_i_det_oppnade()
+        Gui.Kor(Sub()
+                    Dim f As Energiberakningar = NyDatabas()
+                    SparaSom(f, "Villa", 1)
+                    SparaSom(f, "Skola", 2)
+                    OppnaBort(f, Sub(d)
+                                     d.btnNext.PerformClick()
+                                     d.Oppnaprojekt.PerformClick()
+                                 End Sub)
+                    ' The dialog loads anew at each showing and starts again at the first row.
+                    Gui.Svar.Enqueue(DialogResult.Yes)
+                    OppnaBort(f, Sub(d)
+                                     d.btnNext.PerformClick()
+                                     d.btnNext.PerformClick()
+                                     d.btnDelete.PerformClick()
+                                 End Sub)
+                    energimodul.Energi2N = 999
+                    Spara(f)
+                End Sub)
+        Assert.Equal({"Projekt 0", "Villa 999"}, New EnDSTableAdapters.ProjdataTableAdapter().GetData().Select(Function(r) r.projSDB & " " & r.Energi2NSDB))
+    End Sub
+
+    <Fact>
     Public Sub Ta_bort_med_Nej_behaller_projektet()
         Gui.Kor(Sub()
                     Dim f As Energiberakningar = NyDatabas()
