@@ -289,8 +289,13 @@ Partial Friend Class Energiberakningar
 	
     Public Sub NyckeltalPrd()
         ' Types 3 to 6 are the four oil grades. Gas (7) falls outside this range, so it gets no
-        ' base value here.
+        ' base value here, and its band and costs stay zero.
         NyckEneMed = 0
+        NyckEneLog = 0
+        NyckEneHog = 0
+        NyckEneKostLog = 0
+        NyckEneKostMed = 0
+        NyckEneKostHog = 0
         If Energityp > 2 And Energityp < 7 Then 'Olja
             If Ort = 1 Then
                 NyckEneMed = 21.9 'olja och gas Göteborg 2009-07-13
@@ -372,8 +377,7 @@ Partial Friend Class Energiberakningar
 
         ' Each tier uses its own price, so the cost range is wider than the energy band. With the
         ' figures above, 138.25 × 0.474 ≈ 65.53, 197.5 × 0.54 = 106.65, and 266.625 × 0.627 ≈
-        ' 167.17. Gas (7) matches none of the three blocks, so its NyckEneKost values keep what
-        ' they held before.
+        ' 167.17. Gas (7) matches none of the three blocks, so its NyckEneKost values stay zero.
         If Energityp = 1 Then 'Fjärrvärme
             NyckEneKostLog = NyckEneLog * 0.474 '(kr/kWh) Fjv kostnad per kWh
             NyckEneKostMed = NyckEneMed * 0.54

@@ -30,7 +30,7 @@ Public Class HuvudfonsterTest
                     ' Hot water a year: 0.25 × 30 × 8.333 / 10.5 (January's share) / 720 h × 8760 h = 72.4 m³.
                     Assert.Equal("72,4", Gui.Fonster.VSVVtabell.TotVVMangdTxt.Text)
                     ' Without heat-pump output the pump covers nothing; gas has no key-figure median,
-                    ' however often it is recalculated.
+                    ' however often it is recalculated, and keeps no band or cost of the fuel before.
                     energimodul.Energitackning = 40
                     Array.Clear(energimodul.Q1M, 0, 12)
                     f.EnergiCP.SelectedIndex = 6
@@ -38,6 +38,8 @@ Public Class HuvudfonsterTest
                     f.UAPrd()
                     Assert.Equal(0, energimodul.Energitackning)
                     Assert.Equal(0, energimodul.NyckEneMed)
+                    Assert.Equal(0, energimodul.NyckEneHog)
+                    Assert.Equal(0, energimodul.NyckEneKostMed)
                 End Sub)
     End Sub
 
