@@ -11,12 +11,14 @@ Partial Public Class BorrhalFrm
         MinuteCount = 0
         StartDelay.Interval = 400
 
-        ' Below 2, every activation resets these defaults and overwrites the user's entries.
-        ' Otherwise only a zero length is recomputed and the other fields keep their values.
-        If ForstagangenBorr < 2 Then
+        ' Below 2, the first activation of an opening resets these defaults. Otherwise only a zero
+        ' length is recomputed and the other fields keep their values.
+        If ForstagangenBorr < 2 And ForstagangenBorr <> ForstagangenBorrSatt Then
+            ForstagangenBorrSatt = ForstagangenBorr
 
             ' Example: VPQ2energiAr 20 gives 20 × 1000 / 160 = 125.
             BhLangd = VPQ2energiAr * 1000 / 160
+            BhBorrhalAntal = 1
 
             If BhLangd > 230 Then
                 BhBorrhalAntal = BhLangd / 200
@@ -58,6 +60,7 @@ Partial Public Class BorrhalFrm
 
             If BhLangd = 0 Then
                 BhLangd = VPQ2energiAr * 1000 / 160
+                BhBorrhalAntal = 1
 
                 If BhLangd > 230 Then
                     BhBorrhalAntal = BhLangd / 200

@@ -43,6 +43,9 @@ Partial Public Class BorrhalFrm
     Dim BhTempM(13) As Double
     Dim BhKollektor As Integer
     Dim MinuteCount As Integer
+    ' The ForstagangenBorr whose defaults Activated has set, so that a later activation of the
+    ' same opening keeps what the user has typed.
+    Dim ForstagangenBorrSatt As Integer = -1
 
     Friend WithEvents BhBorrhalCBox As System.Windows.Forms.ComboBox
 

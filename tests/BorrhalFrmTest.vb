@@ -79,7 +79,8 @@ Public Class BorrhalFrmTest
                     b.BhKollektorCBox.SelectedIndex = 1
                     b.BhKBCBox.SelectedIndex = 1
                     ForstagangenBorr = 0
-                    BhBorrhalAntal = 1
+                    ' A count left by an earlier, larger borehole.
+                    BhBorrhalAntal = 3
                     Dim energi As Double = VPQ2energiAr
                     For m As Integer = 0 To 11
                         VPTyp(4, m) = 99
@@ -94,6 +95,12 @@ Public Class BorrhalFrmTest
                     ' Flow for Re 2800 in PE 40 (fluid choice 1, ν 7.11e-6): 0.5656 m/s × π·0.0352²/4 = 0.55 l/s.
                     Assert.Equal("0,55", b.BhKBFlodeTxt.Text)
                     Assert.Contains("Projekt:", b.Text)
+                    Assert.Equal("1", b.BhBorrhalAntalTxt.Text)
+                    ' A length typed, then the form activated again (after a message, or from
+                    ' another window): the opening keeps what was typed.
+                    Lamna(b.BhLangdTxt, "180")
+                    Fyr(b, "OnActivated")
+                    Assert.Equal("180", b.BhLangdTxt.Text)
 
                     Dim slut As DateTime = DateTime.Now.AddSeconds(3)
                     While b.StartDelay.Enabled AndAlso DateTime.Now < slut
