@@ -562,9 +562,6 @@ Public Class Oppnabort
             DSny.Varmepump.Rows.Add(NewVarmepumpRow)
             VarmepumpTableAdapter.Update(DSny.Varmepump)
             ' A later plain Spara writes into the project just saved.
-            ProjDataRad = NewProjDataRow
-            EnergitaxaRad = NewEnergitaxaRow
-            VarmepumpRad = NewVarmepumpRow
             PINrProj = NewProjDataRow.Postindex
         Else
             ProjdataTableAdapter.Update(ProjDataRad)
